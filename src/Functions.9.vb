@@ -420,7 +420,7 @@ Partial Module Functions
     ''' a zero-length file remains. GetResponse throws WebException on an error status.
     ''' </summary>
     Function obtener_archivos_konesh(ByVal rfc As String, ByVal strletrafolio As String, ByVal intFolio As Integer, ByVal Tipo As String, ByVal Cancelado As String)
-        Dim Path As String = "http://172.20.2.99:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+        Dim Path As String = My.Settings.PortalDocumentos
         Dim Url As String = String.Format(Path, New Object() {rfc, strletrafolio, intFolio, UCase(Tipo)})
 
         Dim Req = System.Net.HttpWebRequest.Create(Url)
@@ -459,7 +459,7 @@ Partial Module Functions
     ''' the two functions overwrite each other's file.
     ''' </summary>
     Function obtener_archivos_konesh_CFD(ByVal rfc As String, ByVal strletrafolio As String, ByVal intFolio As Integer, ByVal Tipo As String, ByVal Cancelado As String)
-        Dim Path As String = "http://172.20.2.100:8085/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+        Dim Path As String = My.Settings.PortalDocumentosCFD
         Dim Url As String = String.Format(Path, New Object() {rfc, strletrafolio, intFolio, UCase(Tipo)})
 
         Dim Req = System.Net.HttpWebRequest.Create(Url)
