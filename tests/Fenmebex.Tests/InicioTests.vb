@@ -2,12 +2,14 @@ Public Class InicioTests
 
     <Fact>
     Public Sub LoginAbreComoAlIniciarElPrograma()
-        Dim login As frmLogin = Fenmebex.My.MyProject.Forms.frmLogin
-        login.Show()
-        Application.DoEvents()
-        Assert.True(login.Visible)
-        Assert.Equal("USUARIO_DEMO", login.txtUsuario.Text)
-        login.Close()
+        EnPantalla(Sub()
+                       Dim login As frmLogin = Fenmebex.My.MyProject.Forms.frmLogin
+                       login.Show()
+                       Esperar()
+                       Assert.True(login.Visible)
+                       Assert.Equal("USUARIO_DEMO", login.txtUsuario.Text)
+                       login.Hide()
+                   End Sub)
     End Sub
 
 End Class

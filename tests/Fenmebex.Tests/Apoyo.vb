@@ -1,0 +1,94 @@
+Imports System.Threading
+Imports System.Runtime.ExceptionServices
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers: every test body runs on one user-interface thread, message boxes are answered and
+''' their texts kept, and other modal dialogs are handed to the test.
+''' </summary>
+Public Module Apoyo
+
+    Public Mensajes As New List(Of String)
+    ''' <summary>Caption of the button pressed on a message box that has it ("Yes", "No", "OK").</summary>
+    Public Respuesta As String = "Yes"
+    ''' <summary>Runs once on the next modal form that is not a message box (a lookup, a save dialog...).</summary>
+    Public AlAbrirDialogo As Action(Of Form)
+
+    Private ReadOnly cola As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private hilo As Thread
+
+    Public Sub EnPantalla(ByVal accion As Action)
+        If hilo Is Nothing Then
+            hilo = New Thread(AddressOf Bucle) With {.IsBackground = True}
+            hilo.SetApartmentState(ApartmentState.STA)
+            hilo.Start()
+        End If
+        Dim fallo As Exception = Nothing
+        Dim hecho As New ManualResetEventSlim
+        cola.Add(Sub()
+                     Try
+                         Mensajes.Clear()
+                         Respuesta = "Yes"
+                         AlAbrirDialogo = Nothing
+                         accion()
+                     Catch ex As Exception
+                         fallo = ex
+                     Finally
+                         hecho.Set()
+                     End Try
+                 End Sub)
+        If Not hecho.Wait(180000) Then Throw New TimeoutException("the test did not finish")
+        If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
+    End Sub
+
+    Private Sub Bucle()
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler reloj.Tick, AddressOf Revisar
+        reloj.Start()
+        Do
+            Dim accion As Action = Nothing
+            If cola.TryTake(accion, 20) Then accion() Else Application.DoEvents()
+        Loop
+    End Sub
+
+    Private Sub Revisar(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
+                Mensajes.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                Dim boton = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Respuesta)
+                If boton Is Nothing Then boton = f.Controls.OfType(Of Button)().First()
+                boton.PerformClick()
+                Exit Sub
+            End If
+            If f.Modal AndAlso AlAbrirDialogo IsNot Nothing Then
+                Dim accion = AlAbrirDialogo
+                AlAbrirDialogo = Nothing
+                accion(f)
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the form's events and timers run for a while.</summary>
+    Public Sub Esperar(Optional ByVal ms As Integer = 300)
+        Dim fin = DateTime.Now.AddMilliseconds(ms)
+        Do While DateTime.Now < fin
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Function Controles(ByVal padre As Control) As IEnumerable(Of Control)
+        Return padre.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controles(c)))
+    End Function
+
+    ''' <summary>Presses the toolbar button with that caption, as a user would.</summary>
+    Public Sub Pulsar(ByVal formulario As Form, ByVal boton As String)
+        Dim b = Controles(formulario).OfType(Of Button)().FirstOrDefault(Function(c) c.Text = boton AndAlso TypeOf c.Parent IsNot Form)
+        Assert.True(b IsNot Nothing, "no button " & boton & " on " & formulario.Name)
+        b.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+End Module
