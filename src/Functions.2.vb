@@ -158,7 +158,7 @@ Partial Module Functions
         tabla.Columns.Add("DESCRIPCION")
         tabla.Columns.Add("ESTATUS")
         Dim Filas As DataRow
-        For Each Unidad In Unidades
+        For Each Unidad As Wsdallavio.Unidades In Unidades
             Filas = tabla.NewRow
             Filas(0) = Unidad.id
             Filas(1) = Unidad.descripcion

@@ -492,7 +492,9 @@ Partial Module Functions
         End If
     End Sub
 
+#If False Then
     Public Sub clase_importar()
         frmImportacion.importar()
     End Sub
+#End If
 End Module

@@ -129,7 +129,8 @@ Public Class UDia
                 Me.BackColor = Color.White
             End If
             Me._seleccion = value
-            Me.BackColor.Transparent()
+            ' Reads Color.Transparent and sets nothing, so the colour chosen above stays.
+            Dim transparente As Color = Me.BackColor.Transparent()
         End Set
 
     End Property

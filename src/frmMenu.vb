@@ -10,6 +10,11 @@ Public Class frmMenu
     ''' </summary>
     Private frmReporte As New RG.Reports.frmViewer
     Dim mMenu As New MenuStrip   'A NIVEL DE LA CLASE AGREGAMOS EL OBJETO MENÚ PRINCIPAL
+    Public ReadOnly Property MenuPrincipal As MenuStrip
+        Get
+            Return mMenu
+        End Get
+    End Property
 
     Private Sub ReporteDesechoLlantas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim tabla As New DataTable

@@ -1,0 +1,18 @@
+''' <summary>
+''' Holds only the controls that frmCatalogo's pick branches fill for this form.
+''' </summary>
+Public Class frmCiudades
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtIDCiudad As New System.Windows.Forms.TextBox
+    Friend WithEvents txtCiudad As New System.Windows.Forms.TextBox
+    Friend WithEvents txtEstado As New System.Windows.Forms.TextBox
+
+    Public Sub New()
+        Dim panel As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .FlowDirection = System.Windows.Forms.FlowDirection.TopDown, .AutoScroll = True}
+        panel.Controls.AddRange({txtIDCiudad, txtCiudad, txtEstado})
+        Me.Controls.Add(panel)
+        Me.Name = "frmCiudades"
+        Me.Text = "frmCiudades"
+    End Sub
+End Class
