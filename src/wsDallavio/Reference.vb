@@ -1323,6 +1323,12 @@ Namespace wsDallavio
             Return CType(results(0),CondicionesProfundidad())
         End Function
         
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Estructura_Precio", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function Estructura_Precio(ByVal intDallavio As Integer, ByVal folio As Integer, ByVal letraFolio As String) As EstructuraPrecio()
+            Dim results() As Object = Me.Invoke("Estructura_Precio", New Object() {intDallavio, folio, letraFolio})
+            Return CType(results(0),EstructuraPrecio())
+        End Function
+        
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Consulta_Cancelacion_Facturas", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function Consulta_Cancelacion_Facturas(ByVal intDallavio As Integer, ByVal folio As Integer, ByVal letraFolio As String) As ConsultaCancelacionesFacturas()
             Dim results() As Object = Me.Invoke("Consulta_Cancelacion_Facturas", New Object() {intDallavio, folio, letraFolio})
