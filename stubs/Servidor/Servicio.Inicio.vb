@@ -18,12 +18,12 @@ Partial Public Class Servicio
         Return lista.ToArray()
     End Function
 
-    ''' <summary>Entries under padre that the group's permission list (idgrupo) opens; top entries only when listed in padres.</summary>
-    Public Function Menu(padre As Integer, idgrupo As String, padres As String) As Menu()
-        Dim permisos = Split(idgrupo, ",")
+    ''' <summary>Entries under padre that the group's permission list (idGrupo) opens; top entries only when listed in padresAccesos.</summary>
+    Public Function Menu(padre As Integer, idGrupo As String, padresAccesos As String) As Menu()
+        Dim permisos = Split(idGrupo, ",")
         Return Almacen.ToArray(Of Menu)(Almacen.Filas("Menus", Function(r) r!intPadre = padre AndAlso r!intActivo = 1 AndAlso
             (r!intPermiso = 0 OrElse permisos.Contains(CStr(r!intPermiso))) AndAlso
-            (padre <> 0 OrElse Split(padres, ",").Contains(CStr(r!intID)))).OrderBy(Function(r) r!intOrden))
+            (padre <> 0 OrElse Split(padresAccesos, ",").Contains(CStr(r!intID)))).OrderBy(Function(r) r!intOrden))
     End Function
 
     ''' <summary>Group 0: every permission; otherwise the group's. Ordered by PADRE so llenar_permisos_padre joins each parent once.</summary>
@@ -42,7 +42,7 @@ Partial Public Class Servicio
     End Function
 
     ''' <summary>Open balances of the branch's live invoices, one row per age bucket (NODIAS 0 = not yet due, 30, 60, 90, 120 = over 90 days past due).</summary>
-    Public Function AntiguedadXDIA(intDallavio As Integer, detallado As Integer, cliente As String, tipoCliente As String, p5 As Integer, dia As String) As AntiguedadXDia()
+    Public Function AntiguedadXDIA(intDallavio As Integer, detallado As Integer, cliente As String, tipoCliente As String, dato5 As Integer, dia As String) As AntiguedadXDia()
         Dim tabla As New DataTable
         tabla.Columns.Add("NODIAS", GetType(Integer))
         tabla.Columns.Add("DIAS")

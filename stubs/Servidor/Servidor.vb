@@ -23,9 +23,9 @@ Public Class Servidor
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
-    ''' <summary>Loads the store (datos.xml next to the exe unless given) and serves http://127.0.0.1:port/ on a background thread.</summary>
+    ''' <summary>Loads the store (datos.xml next to Servidor.exe, also when shadow-copied, unless given) and serves http://127.0.0.1:port/ on a background thread.</summary>
     Public Shared Sub Iniciar(port As Integer, Optional datos As String = Nothing)
-        Almacen.Cargar(If(datos, Path.Combine(Path.GetDirectoryName(GetType(Servidor).Assembly.Location), "datos.xml")))
+        Almacen.Cargar(If(datos, Path.Combine(Path.GetDirectoryName(New Uri(GetType(Servidor).Assembly.CodeBase).LocalPath), "datos.xml")))
         escucha = New HttpListener
         escucha.Prefixes.Add("http://127.0.0.1:" & port & "/")
         escucha.Start()
