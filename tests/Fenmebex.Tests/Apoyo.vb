@@ -42,6 +42,27 @@ Public Module Apoyo
         If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
     End Sub
 
+    Public Puerto As Integer
+
+    ''' <summary>Starts the stand-in server in this process on a free loopback port (once), points the
+    ''' program's services at it and logs in as frmLogin does.</summary>
+    Public Sub Sesion()
+        If Puerto = 0 Then
+            Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            libre.Start()
+            Puerto = CType(libre.LocalEndpoint, Net.IPEndPoint).Port
+            libre.Stop()
+            Servidor.Servidor.Iniciar(Puerto)
+            Dim url = "http://127.0.0.1:" & Puerto
+            ws.Url = url & "/Service1.asmx"
+            Dim ajustes = Fenmebex.My.MySettings.Default
+            ajustes("wsFacturacion_wsFactura") = url & "/wsFactura.asmx"
+            ajustes("PortalDocumentos") = url & "/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+            ajustes("PortalDocumentosCFD") = ajustes("PortalDocumentos")
+        End If
+        Assert.Equal("1", Functions.validacion_usuario("USUARIO_DEMO", "<CONTRASENA>"))
+    End Sub
+
     Private Sub Bucle()
         Dim reloj As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler reloj.Tick, AddressOf Revisar
