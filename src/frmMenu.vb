@@ -227,6 +227,9 @@ Public Class frmMenu
 
     Private Sub mostrarForm(ByVal nombreform As String)
         Dim NuevaInstancia As System.Windows.Forms.Form
+        If nombreform = "ReporteDesechoLlantas" Then ReporteDesechoLlantas_Click(Me, EventArgs.Empty) : Exit Sub
+        If nombreform = "CatalogoOperadores" Then CatalogoOperadores_Click(Me, EventArgs.Empty) : Exit Sub
+        If nombreform = "CatalogoUnidades" Then CatalogoUnidades_Click(Me, EventArgs.Empty) : Exit Sub
         Try
             ' The type name is the assembly name plus "." plus the item's Name, so a form opens
             ' only if its full class name has that form. Any failure, including an unknown name or

@@ -2119,12 +2119,22 @@ Namespace wsDallavio
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class Antiguedad
+        Public Property cliente As String
+        Public Property serie As String
+        Public Property folio As Integer
+        Public Property fecha As Date
+        Public Property vencimiento As Date
+        Public Property NODIAS As String
+        Public Property saldopendiente As Double
     End Class
     
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class AntiguedadXDia
         Public Property NODIAS As String
+        Public Property DIAS As String
+        Public Property FACTURAS As Integer
+        Public Property SALDO As Double
     End Class
     
     <System.SerializableAttribute(),  _
@@ -2592,6 +2602,13 @@ Namespace wsDallavio
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class ListadoFacturasPEMEX
+        Public Property serie As String
+        Public Property folio As Integer
+        Public Property fecha As Date
+        Public Property cliente As String
+        Public Property subtotal As Double
+        Public Property montoiva As Double
+        Public Property total As Double
     End Class
     
     <System.SerializableAttribute(),  _
@@ -2730,6 +2747,12 @@ Namespace wsDallavio
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class Pedidos_Programados
+        Public Property intfolio As Integer
+        Public Property nombre_cliente As String
+        Public Property nombre_producto As String
+        Public Property intLitros As Double
+        Public Property datFechaSolicitadaEntrega As Date
+        Public Property strDomicilioentrega As String
     End Class
     
     <System.SerializableAttribute(),  _
@@ -3198,11 +3221,20 @@ Namespace wsDallavio
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class VentasEntregaPEMEX
+        Public Property cliente As String
+        Public Property facturas As Integer
+        Public Property subtotal As Double
+        Public Property montoiva As Double
+        Public Property total As Double
     End Class
     
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class VentasXProducto
+        Public Property producto As String
+        Public Property cliente As String
+        Public Property litros As Double
+        Public Property total As Double
     End Class
     
 End Namespace
