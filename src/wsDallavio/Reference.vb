@@ -2730,6 +2730,12 @@ Namespace wsDallavio
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class Pedidos_Programados
+        Public Property intfolio As Integer
+        Public Property nombre_cliente As String
+        Public Property nombre_sucursal As String
+        Public Property nombre_producto As String
+        Public Property intLitros As Double
+        Public Property datFechaSolicitadaEntrega As Date
     End Class
     
     <System.SerializableAttribute(),  _
