@@ -2749,10 +2749,10 @@ Namespace wsDallavio
     Partial Public Class Pedidos_Programados
         Public Property intfolio As Integer
         Public Property nombre_cliente As String
+        Public Property nombre_sucursal As String
         Public Property nombre_producto As String
         Public Property intLitros As Double
         Public Property datFechaSolicitadaEntrega As Date
-        Public Property strDomicilioentrega As String
     End Class
     
     <System.SerializableAttribute(),  _
