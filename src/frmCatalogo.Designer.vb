@@ -6,6 +6,8 @@ Partial Class frmCatalogo
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            ' The pick handler disposes the dialog while it is shown; closing it first lets Mono enable the calling form again.
+            If disposing AndAlso Me.Modal Then Me.Close()
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

@@ -22,8 +22,6 @@ Public Class ReportesTests
     Private Shared Sub Tecla(f As Form, tecla As Keys)
         Dim m = f.GetType().GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).First(Function(x) x.Name.EndsWith("_KeyDown"))
         m.Invoke(f, {f, New KeyEventArgs(tecla)})
-        ' Mono's modal loop leaves the owner disabled when the lookup disposes itself on a pick (Windows re-enables it).
-        f.Enabled = True
     End Sub
 
     ''' <summary>On the next lookup dialog, clicks the row whose column has that value.</summary>
