@@ -147,9 +147,7 @@ Partial Module Functions
         ' The total is a Double sum of every row's volumen. An empty result returns 0.
         Dim total As Double = 0
 
-        ' Unlike reporte_compra_pipas, the dates are sent as "dd-MM-yyyy" text, so any conversion
-        ' back to Date depends on how that text is read.
-        ws_compras_pemex = Globales.ws.ComprasPemex(dallavio, fecha1.ToString("dd-MM-yyyy"), fecha2.ToString("dd-MM-yyyy"), producto, vehiculo, siic, operador, tad, numerofactura)
+        ws_compras_pemex = Globales.ws.ComprasPemex(dallavio, fecha1, fecha2, producto, vehiculo, siic, operador, tad, numerofactura)
 
         For Each compra As wsDallavio.ComprasPemex In ws_compras_pemex
             total += compra.volumen

@@ -73,7 +73,7 @@ Public Class frmSaldosConsignacion
     Private Sub BarraMenu_ClickBoton(ByVal Nombre As String) Handles BarraMenu.ClickBoton
         If Nombre = "Guardar" Then
         End If
-        If Nombre = "Limpiar" Then
+        If Nombre = "Limpiar" Or Nombre = "Consultar" Then
             limpiar()
         End If
 
