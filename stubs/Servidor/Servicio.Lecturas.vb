@@ -1,6 +1,6 @@
 ' Stand-in for the company's web services, which can't be had here: dispenser and tank readings, refills, the
 ' daily summary, Pemex purchases, consignment balances and tank levels, answered from the store; plus the
-' vehicle, TAD, fuel and SIIC lookups that the refill and Pemex report forms open.
+' TAD, fuel and SIIC lookups that the Pemex purchases report opens.
 Imports Fenmebex.wsDallavio
 
 Partial Public Class Servicio
@@ -137,11 +137,7 @@ Partial Public Class Servicio
         Return lista.ToArray()
     End Function
 
-    ' Shared lookups (vehicles, TADs, fuels, SIIC numbers).
-
-    Public Function Vehiculo(intDallavio As Integer, descripcion As String) As Vehiculos()
-        Return Almacen.ToArray(Of Vehiculos)(Almacen.Filas("Vehiculos", Function(r) r!intDallavio = intDallavio AndAlso (CStr(r!strEcnonmico) & " " & r!strDescripcion).Contains(UCase(descripcion))))
-    End Function
+    ' Shared lookups (TADs, fuels, SIIC numbers).
 
     Public Function TADS(intDallavio As Integer, descripcion As String) As TADS()
         Return Almacen.ToArray(Of TADS)(Almacen.Filas("TADS", Function(r) r!intDallavio = intDallavio AndAlso CStr(r!Descripcion).Contains(UCase(descripcion))))
