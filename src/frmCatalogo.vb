@@ -1734,8 +1734,6 @@ Partial Public Class frmCatalogo
                 End If
             End If
 
-            ' Closing first ends the modal loop, so Mono enables the calling form again.
-            Me.Close()
             Me.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)

@@ -128,17 +128,4 @@ Partial Public Class Servicio
         Return Almacen.ToArray(Of Pozos)(Almacen.Filas("Pozos", Function(r) r!intDallavio = intDallavio AndAlso CStr(r!nombre).Contains(UCase(descripcion))))
     End Function
 
-    Public Function Vehiculo(intDallavio As Integer, descripcion As String) As Vehiculos()
-        Return Almacen.ToArray(Of Vehiculos)(Almacen.Filas("Vehiculos", Function(r) r!intDallavio = intDallavio AndAlso (r!strEcnonmico & " " & r!strDescripcion).Contains(UCase(descripcion))))
-    End Function
-
-    Public Function Operadores(intDallavio As Integer, descripcion As String) As Operadores()
-        Return Almacen.ToArray(Of Operadores)(Almacen.Filas("Operadores", Function(r) r!intDallavio = intDallavio AndAlso NombreOperador(r!id).Contains(UCase(descripcion))))
-    End Function
-
-    ''' <summary>Fuels are the branch's products.</summary>
-    Public Function ReportesCombustibles(intDallavio As Integer, descripcion As String) As Combustibles()
-        Return Almacen.Filas("Productos", Function(r) r!intDallavio = intDallavio AndAlso CStr(r!descripcion).Contains(UCase(descripcion))).Select(Function(r) New Combustibles With {
-            .intCombustible = r!id, .strDescripcion = r!descripcion, .activo = r!activo, .strDescripcionPemex = r!descripcion, .dblprecio = r!precio, .dblieps = r!ieps}).ToArray()
-    End Function
 End Class
