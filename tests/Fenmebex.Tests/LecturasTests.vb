@@ -3,11 +3,9 @@ Imports Fenmebex.wsDallavio
 
 Public Class LecturasTests
 
-    ''' <summary>Presses an F-key on the form. The lookup disposes itself inside ShowDialog (frmCatalogo.vb, end of the
-    ''' pick handler) and Mono then leaves the calling form disabled, so it is enabled again here.</summary>
+    ''' <summary>Presses an F-key on the form.</summary>
     Private Shared Sub Tecla(ByVal f As Form, ByVal k As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
-        f.Enabled = True
     End Sub
 
     ''' <summary>Clicks the grid row whose column holds valor, as a user picks it, through the form's click handler.</summary>
