@@ -200,7 +200,7 @@ Public Class LecturasTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:="Mono's Chart throws NotImplementedException in BeginInit and Series.Add, so frmTanques does not open under Mono")>
+    <Fact>
     Public Sub J57_TanquesDibujaInventarioYDisponiblePorTanque()
         EnPantalla(Sub()
                        Sesion()
