@@ -73,6 +73,8 @@ Public Module Apoyo
         Loop
     End Sub
 
+    Private ReadOnly atendidos As New HashSet(Of Form)
+
     Private Sub Revisar(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
@@ -82,13 +84,23 @@ Public Module Apoyo
                 boton.PerformClick()
                 Exit Sub
             End If
-            If f.Modal AndAlso AlAbrirDialogo IsNot Nothing Then
-                Dim accion = AlAbrirDialogo
-                AlAbrirDialogo = Nothing
-                accion(f)
-                Exit Sub
-            End If
         Next
+        If AlAbrirDialogo Is Nothing Then Exit Sub
+        Dim dialogo = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso Not atendidos.Contains(f))
+        If dialogo Is Nothing Then Exit Sub
+        Dim accion = AlAbrirDialogo
+        AlAbrirDialogo = Nothing
+        ' A timer does not tick while its handler runs: another one answers what the action opens in turn.
+        Dim otro As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler otro.Tick, AddressOf Revisar
+        atendidos.Add(dialogo)
+        otro.Start()
+        Try
+            accion(dialogo)
+        Finally
+            otro.Dispose()
+            atendidos.Remove(dialogo)
+        End Try
     End Sub
 
     ''' <summary>Lets the form's events and timers run for a while.</summary>
