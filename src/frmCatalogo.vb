@@ -1586,8 +1586,8 @@ Partial Public Class frmCatalogo
                     forma.txtTipoRemision.Text = dgResultados.Rows(fila).Cells("TipoRemision").Value.ToString
                     forma.txtTotalizador.Text = dgResultados.Rows(fila).Cells("lectura").Value.ToString
                     forma.txtNombreVehiculo.Text = dgResultados.Rows(fila).Cells("Vehiculo").Value.ToString
-                    forma.dtFechaEntrega.Value = dgResultados.Rows(fila).Cells("FechaEntrega").Value.ToString
-                    forma.dtFechaRemision.Value = dgResultados.Rows(fila).Cells("FechaRemision").Value.ToString
+                    forma.dtFechaEntrega.Value = Date.ParseExact(dgResultados.Rows(fila).Cells("FechaEntrega").Value.ToString, "dd/MM/yyyy", Nothing)
+                    forma.dtFechaRemision.Value = Date.ParseExact(dgResultados.Rows(fila).Cells("FechaRemision").Value.ToString, "dd/MM/yyyy", Nothing)
 
                     idvehiculo = dgResultados.Rows(fila).Cells("intvehiculo").Value.ToString
                     intCombustible = dgResultados.Rows(fila).Cells("intCombustible").Value.ToString
