@@ -55,11 +55,6 @@ Partial Public Class Servicio
         Return valores.intSalida
     End Function
 
-    ''' <summary>The text in columna of the row of tabla whose id column holds id; "" when there is none.</summary>
-    Private Function Nombre(tabla As String, id As String, valor As Integer, columna As String) As String
-        Return Almacen.Filas(tabla, Function(r) r(id) = valor).Select(Function(r) CStr(r(columna))).DefaultIfEmpty("").First()
-    End Function
-
     ''' <summary>Remisiones of the branch with fecha_remision in the range; each other argument filters when not 0.</summary>
     Public Function Salidas(intDallavio As Integer, fechaInicial As Date, fechaFinal As Date, intTipoRemision As Integer, intCombustible As Integer, intCliente As Integer, intOperador As Integer, intVehiculo As Integer, intEstatus As Integer) As Salidas()
         Return Almacen.ToArray(Of Salidas)(Almacen.Filas("Salidas", Function(r) r!intDallavio = intDallavio AndAlso r!fecha_remision >= fechaInicial.Date AndAlso r!fecha_remision < fechaFinal.Date.AddDays(1) AndAlso
@@ -80,12 +75,6 @@ Partial Public Class Servicio
         Return Almacen.ToArray(Of TipoRemision)(Almacen.Filas("TiposRemision", Function(r) CStr(r!descripcion).Contains(UCase(descripcion))).OrderBy(Function(r) r!id))
     End Function
 
-    ''' <summary>The branch's products as fuels, with their price and IEPS.</summary>
-    Public Function ReportesCombustibles(intDallavio As Integer, descripcion As String) As Combustibles()
-        Return Almacen.Filas("Productos", Function(r) r!intDallavio = intDallavio AndAlso CStr(r!descripcion).Contains(UCase(descripcion))).Select(Function(r) New Combustibles With {
-            .intCombustible = r!id, .strDescripcion = r!descripcion, .activo = r!activo, .strDescripcionPemex = r!descripcion, .dblprecio = r!precio, .dblieps = r!ieps}).ToArray()
-    End Function
-
     Public Function Posiciones(intDallavio As Integer, descripcion As String) As Posiciones()
         Return Almacen.ToArray(Of Posiciones)(Almacen.Filas("Posiciones", Function(r) r!intDallavio = intDallavio AndAlso CStr(r!descripcion).Contains(UCase(descripcion))))
     End Function
@@ -94,21 +83,6 @@ Partial Public Class Servicio
     Public Function Tanques_Foraneos(intDallavio As Integer, descripcion As String) As Tanques()
         Return Almacen.ToArray(Of Tanques)(Almacen.Filas("Tanques", Function(r) r!intDallavio = intDallavio AndAlso r!foraneo = 1 AndAlso CStr(r!descripcion).Contains(UCase(descripcion))))
     End Function
-
-    ''' <summary>Operators of the branch whose full name holds descripcion.</summary>
-    Public Function Operadores(intDallavio As Integer, descripcion As String) As Operadores()
-        Return Almacen.ToArray(Of Operadores)(Almacen.Filas("Operadores", Function(r) r!intDallavio = intDallavio AndAlso (r!nombre & " " & r!paterno & " " & r!materno).Contains(UCase(descripcion))))
-    End Function
-
-    ''' <summary>Vehicles of the branch whose economic number or description holds descripcion.</summary>
-    Public Function Vehiculo(intDallavio As Integer, descripcion As String) As Vehiculos()
-        Return Almacen.ToArray(Of Vehiculos)(Almacen.Filas("Vehiculos", Function(r) r!intDallavio = intDallavio AndAlso (r!strEcnonmico & " " & r!strDescripcion).Contains(UCase(descripcion))))
-    End Function
-
-    Public Function TADS(intDallavio As Integer, descripcion As String) As TADS()
-        Return Almacen.ToArray(Of TADS)(Almacen.Filas("TADS", Function(r) r!intDallavio = intDallavio AndAlso CStr(r!Descripcion).Contains(UCase(descripcion))))
-    End Function
-
     ''' <summary>The customer's areas whose name or address holds descripcion, with the customer's credit, its open
     ''' invoice balance and the amount of its live remisiones (pending or reviewed).</summary>
     Public Function ClientesAreasV3(intDallavio As Integer, intCliente As Integer, descripcion As String) As ClientesAreas()
