@@ -2450,6 +2450,13 @@ Namespace wsDallavio
     <System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
     Partial Public Class EstructuraPrecio
+        Public Property partida As Integer
+        Public Property descripcion As String
+        Public Property cantidad As Double
+        Public Property precio As Double
+        Public Property ieps As Double
+        Public Property precio_siniva As Double
+        Public Property totaliva As Double
     End Class
     
     <System.SerializableAttribute(),  _

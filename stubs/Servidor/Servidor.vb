@@ -130,13 +130,19 @@ Public Class Servidor
         Dim fila = Almacen.Filas("Facturas", Function(r) r!rfcemisor = q("rfcemisor") AndAlso r!serie = q("serie") AndAlso CStr(r!folio) = q("folio")).FirstOrDefault()
         If fila Is Nothing Then
             Responder(ctx, 404, New Byte() {}, "text/plain")
-        ElseIf UCase(q("tipo")) = "PDF" Then
-            Responder(ctx, 200, Pdf(fila.Table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName & ": " & CStr(fila(c))).ToList()), "application/pdf")
         Else
-            Dim x As New XElement("Comprobante", fila.Table.Columns.Cast(Of DataColumn).Select(Function(c) New XAttribute(c.ColumnName, If(TypeOf fila(c) Is Date, CDate(fila(c)).ToString("s"), CStr(fila(c))))))
-            Responder(ctx, 200, New UTF8Encoding(False).GetBytes("<?xml version=""1.0"" encoding=""utf-8""?>" & vbLf & x.ToString()), "text/xml; charset=utf-8")
+            Responder(ctx, 200, Archivo(fila, q("tipo")), If(UCase(q("tipo")) = "PDF", "application/pdf", "text/xml; charset=utf-8"))
         End If
     End Sub
+
+    ''' <summary>The invoice's PDF (tipo "PDF") or XML document, with its lines (FacturasDetalle).</summary>
+    Friend Shared Function Archivo(fila As DataRow, tipo As String) As Byte()
+        Dim lineas = Almacen.Filas("FacturasDetalle", Function(r) r!serie = fila!serie AndAlso r!folio = fila!folio)
+        If UCase(tipo) = "PDF" Then Return Pdf(fila.Table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName & ": " & CStr(fila(c))).Concat(lineas.Select(Function(r) String.Join("  ", r.ItemArray))).ToList())
+        Dim x As New XElement("Comprobante", fila.Table.Columns.Cast(Of DataColumn).Select(Function(c) New XAttribute(c.ColumnName, If(TypeOf fila(c) Is Date, CDate(fila(c)).ToString("s"), CStr(fila(c))))),
+                              lineas.Select(Function(r) New XElement("Concepto", r.Table.Columns.Cast(Of DataColumn).Select(Function(c) New XAttribute(c.ColumnName, CStr(r(c)))))))
+        Return New UTF8Encoding(False).GetBytes("<?xml version=""1.0"" encoding=""utf-8""?>" & vbLf & x.ToString())
+    End Function
 
     Private Shared Function Pdf(lineas As List(Of String)) As Byte()
         Dim texto = "BT /F1 10 Tf 50 780 Td 14 TL " & String.Join(" ", lineas.Select(Function(l) "(" & l.Replace("\", "\\").Replace("(", "\(").Replace(")", "\)") & ") '")) & " ET"
