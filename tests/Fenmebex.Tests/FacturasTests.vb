@@ -1,0 +1,271 @@
+Imports System.Reflection
+Imports Servidor
+
+Public Class FacturasTests
+
+    ''' <summary>A remisión waiting to be invoiced (status 2) for customer 1, diesel.</summary>
+    Private Function NuevaRemision(litros As Double, Optional tipo As Integer = 2) As Integer
+        Dim id = Almacen.SiguienteId("Remisiones", "intSalida")
+        Almacen.Inserta("Remisiones", New With {.intSalida = id, .intDallavio = 1, litros, .intCombustible = 1, .intcliente = 1, .inttipoRemision = tipo, .intestatusremision = 2, .dblfactura = 0.0, .strletrafolio = ""})
+        Return id
+    End Function
+
+    Private Function Remision(id As Integer) As DataRow
+        Return Almacen.Filas("Remisiones", Function(r) r!intSalida = id).First()
+    End Function
+
+    Private Function Factura(serie As String, folio As Integer) As DataRow
+        Return Almacen.Filas("Facturas", Function(r) r!serie = serie AndAlso r!folio = folio).First()
+    End Function
+
+    ''' <summary>Calls a form's private handler as its event would.</summary>
+    Private Sub Llamar(objeto As Object, metodo As String, ParamArray args As Object())
+        objeto.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(objeto, args)
+    End Sub
+
+    Private Sub Tecla(f As Form, manejador As String, tecla As Keys)
+        Llamar(f, manejador, f, New KeyEventArgs(tecla))
+    End Sub
+
+    ''' <summary>Next modal: the report host (checked and closed), then the save dialog answered with ruta.</summary>
+    Private Sub VerReporteYGuardar(ruta As String, filas As Action(Of DataTable))
+        AlAbrirDialogo = Sub(visor)
+                             filas(CType(RG.Reports.frmViewer.Ultimo.Datos, DataTable))
+                             AlAbrirDialogo = Sub(d) Guardar(d, ruta)
+                             visor.Close()
+                         End Sub
+    End Sub
+
+    ''' <summary>Mono's save dialog is a Form: type the path in its file name box and accept.</summary>
+    Private Sub Guardar(d As Form, ruta As String)
+        Controles(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ruta
+        CType(d.AcceptButton, Button).PerformClick()
+    End Sub
+
+    Private Function Carpeta() As String
+        Dim c = IO.Path.Combine(IO.Path.GetTempPath(), "fenmebex-facturas-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(c)
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub J26_FacturaUnaRemisionEnLitrosLaMuestraYGuardaSuXmlYPdf()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim id = NuevaRemision(1000)
+                       Dim f As New frmFacturacionXRemision
+                       f.Show()
+                       ' What F4's pick (frmCatalogo, remisiones por facturar) sets:
+                       f.txtID.Text = CStr(id)
+                       intcliente = 1
+                       factor_retencion_flete = 4
+                       inttipoRemision = 2
+                       ' What F5's pick (the customer's branch) sets, with its preview lines:
+                       clientearea = 1
+                       f.txtSucursal.Text = "TRANSPORTES DEL NORTE PATIO MONTERREY"
+                       f.lblFlete.Text = "100"
+                       llenar_factura_remision(f.dgFactura, 100, 0, 0.04, id, False, maquina_session, usuario_session, "", "", "", 1, 0, 0)
+                       Assert.Equal({"DIESEL", "FLETE"}, CType(f.dgFactura.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r!Descripcion)).ToArray())
+                       Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
+                       Dim dir = Carpeta()
+                       Dim reporte As DataTable = Nothing
+                       VerReporteYGuardar(IO.Path.Combine(dir, "AAA010101AAA-A-" & folio & ".xml"), Sub(t) reporte = t)
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
+                       Assert.Contains("Remision " & id & " Facturada en Documento Serie: A Factura " & folio, Mensajes)
+                       Assert.Equal(CStr(folio), reporte.Rows(0)!NoFactura)
+                       Assert.Equal(2, reporte.Rows.Count)
+                       Dim fac = Factura("A", folio)
+                       ' 1000 L at 22.5 with IVA -> 19396.60 + freight 100; retention 4% of the freight.
+                       Assert.Equal(19396.6 + 100, CDbl(fac!subtotal), 2)
+                       Assert.Equal(19396.6 + 100 + (19396.6 + 100) * 0.16 - 4, CDbl(fac!total), 1)
+                       Assert.Equal(3, CInt(Remision(id)!intestatusremision))
+                       Assert.Equal(folio, CInt(Remision(id)!dblfactura))
+                       Assert.Contains("<Comprobante", IO.File.ReadAllText(IO.Path.Combine(dir, "AAA010101AAA-A-" & folio & ".xml")))
+                       Assert.StartsWith("%PDF", IO.File.ReadAllText(IO.Path.Combine(dir, "AAA010101AAA-A-" & folio & ".pdf")))
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J26_SinSucursalNoFactura()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim id = NuevaRemision(500)
+                       Dim f As New frmFacturacionXRemision
+                       f.Show()
+                       f.txtID.Text = CStr(id)
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
+                       Assert.Contains("Favor de seleccionar la sucursal", Mensajes)
+                       Assert.Equal(2, CInt(Remision(id)!intestatusremision))
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J28_J29_CorregirLitrosYDesmarcarLaRemision()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim id = NuevaRemision(800)
+                       Dim f As New frmFacturacionXRemision
+                       f.Show()
+                       f.txtID.Text = CStr(id)
+                       f.txtLitros.Text = "750"
+                       Llamar(f, "Label7_Click", f, EventArgs.Empty)
+                       Assert.Equal(750, CDbl(Remision(id)!litros))
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Canc Remisión")
+                       Assert.Contains("Remisión " & id & " desmarcada", Mensajes)
+                       Assert.Equal(1, CInt(Remision(id)!intestatusremision))
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J30_FacturaDirectaDeDosProductosEnLaSerieDeLaSucursal()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim f As New frmFacturacionDirecta
+                       f.Show()
+                       ' What the F1 (customer), F2 (branch) and F3/F4 (products) picks set:
+                       intcliente = 2
+                       f.txtID.Text = "2"
+                       clientearea = 2
+                       f.txtSucursal.Text = "ESTACION LAS PALMAS CARRETERA"
+                       f.lblP1.Text = "1" : f.txtCantidad1.Text = "100"
+                       f.lblP2.Text = "2" : f.txtCantidad2.Text = "200"
+                       Llamar(f, "actualiza_grid")
+                       Assert.Equal(2, CType(f.dgFactura.DataSource, DataTable).Rows.Count)
+                       Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "F").First()!ultimo_folio) + 1
+                       Dim dir = Carpeta()
+                       Dim reporte As DataTable = Nothing
+                       VerReporteYGuardar(IO.Path.Combine(dir, "directa.xml"), Sub(t) reporte = t)
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
+                       Assert.Contains("Factura realizada en Documento Serie: F Factura " & folio, Mensajes)
+                       Assert.Equal(2, reporte.Rows.Count)
+                       Dim fac = Factura("F", folio)
+                       Assert.Equal(2, CInt(fac!intCliente))
+                       Assert.Equal(Math.Round(100 * Math.Round(22.5 / 1.16, 4), 2) + Math.Round(200 * Math.Round(21.8 / 1.16, 4), 2), CDbl(fac!subtotal), 2)
+                       Assert.True(IO.File.Exists(IO.Path.Combine(dir, "directa.pdf")))
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>Invoices remisión id as frmFacturacionXRemision does and answers its folio in series A.</summary>
+    Private Function Facturada(id As Integer) As Integer
+        ws.FacturacionXRemisionV5(1, 0, 0, 0, id, True, "", "", "", "EFECTIVO", "1234", 1, 0, 0)
+        Return CInt(Remision(id)!dblfactura)
+    End Function
+
+    <Fact>
+    Public Sub J33_J34_J37_BuscarUnaFacturaVerSuEstructuraYCancelarla()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim id = NuevaRemision(300)
+                       Dim folio = Facturada(id)
+                       Dim f As New frmFacturaCancelacion
+                       f.Show()
+                       ' F4 lists the series (LetraFolio); the pick fills txtLetraFolio.
+                       AlAbrirDialogo = Sub(d)
+                                            Dim c = CType(d, frmCatalogo)
+                                            c.dgResultados.CurrentCell = c.dgResultados.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "A").Cells(0)
+                                            Llamar(c, "dgResultados_CellContentClick", c.dgResultados, New DataGridViewCellEventArgs(0, c.dgResultados.CurrentCell.RowIndex))
+                                            d.Close()
+                                        End Sub
+                       Tecla(f, "frmFacturaCancelacion_KeyDown", Keys.F4)
+                       Assert.Equal("A", f.txtLetraFolio.Text)
+                       f.txtFolio.Text = CStr(folio)
+                       Llamar(f, "buscar_factura")
+                       Assert.Equal("TRANSPORTES DEL NORTE SA DE CV", f.txtCliente.Text)
+                       Assert.Equal(CStr(id), f.txtRemision.Text)
+                       Dim lineas As Object = Nothing
+                       AlAbrirDialogo = Sub(d)
+                                            lineas = CType(d, frmEstructuraPrecio).dgResultados.DataSource
+                                            d.Close()
+                                        End Sub
+                       Llamar(f, "BarraMenu_ClickBoton", "Est.Precio")
+                       Assert.Equal("DIESEL", CType(lineas, wsDallavio.EstructuraPrecio())(0).descripcion)
+                       Llamar(f, "BarraMenu_ClickBoton", "Cancelar")
+                       Assert.Contains("Factura A-" & folio & " cancelada", Mensajes)
+                       Assert.Equal(1, CInt(Factura("A", folio)!cancelado))
+                       Assert.Equal(2, CInt(Remision(id)!intestatusremision))
+                       ' A cancelled invoice is no longer found.
+                       f.txtLetraFolio.Text = "A"
+                       f.txtFolio.Text = CStr(folio)
+                       Llamar(f, "buscar_factura")
+                       Assert.Contains("No se encontraron resultados!", Mensajes)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J35_ReimprimirReenviaAlCorreoDeLaFactura()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim folio = Facturada(NuevaRemision(200))
+                       Factura("A", folio)!correo = "compras@palmas.demo.local"
+                       Dim f As New frmFacturaCancelacion
+                       f.Show()
+                       f.txtLetraFolio.Text = "A"
+                       f.txtFolio.Text = CStr(folio)
+                       Llamar(f, "buscar_factura")
+                       Dim reporte As DataTable = Nothing
+                       AlAbrirDialogo = Sub(visor)
+                                            reporte = CType(RG.Reports.frmViewer.Ultimo.Datos, DataTable)
+                                            visor.Close()
+                                        End Sub
+                       Llamar(f, "BarraMenu_ClickBoton", "Imprimir")
+                       Assert.Contains("Factura A-" & folio & " reenviada a compras@palmas.demo.local", Mensajes)
+                       Assert.Equal("TRANSPORTES DEL NORTE SA DE CV", reporte.Rows(0)!NomCliente)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J39_J40_NotaDeCreditoSobreUnaFacturaYSuCancelacion()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim saldo = CDbl(Factura("A", 102)!saldopendiente)
+                       Dim f As New frmNotasCredito
+                       f.Show()
+                       ' What the customer, branch and invoice picks set:
+                       f.txtIDCliente.Text = "2" : f.txtCliente.Text = "ESTACION LAS PALMAS"
+                       f.txtIDSucursal.Text = "2"
+                       f.cboLetraFolio.SelectedValue = "A"
+                       f.txtFactura.Text = "102"
+                       f.txtDescripcionNota.Text = "BONIFICACION POR VOLUMEN"
+                       f.txtPrecioNota.Text = "1160"
+                       Llamar(f, "agregar_registro", f.dgResultados)
+                       Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "NC").First()!ultimo_folio) + 1
+                       Pulsar(f, "Guardar")
+                       Assert.Contains("La nota de credito se ha emitido:NC-" & folio & ", descarguelo desde el Extractor de facturas!", Mensajes)
+                       Assert.Equal(saldo - 1160, CDbl(Factura("A", 102)!saldopendiente), 2)
+                       f.Close()
+
+                       Dim c As New frmCancelarNotasCredito
+                       c.Show()
+                       c.txtFolio.Text = CStr(folio)
+                       c.txtLetraFolio.Text = "NC"
+                       Llamar(c, "BarraMenu_ClickBoton", "Consultar")
+                       Assert.Equal("1,160.00", c.txtMontoNota.Text)
+                       Pulsar(c, "Cancelar")
+                       Assert.Contains("Nota NC-" & folio & " eliminada", Mensajes)
+                       Assert.Equal(saldo, CDbl(Factura("A", 102)!saldopendiente), 2)
+                       Assert.Empty(Almacen.Filas("NotasCredito", Function(r) r!folio = folio))
+                       c.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NotaDeCreditoSinFacturaSeRechaza()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim f As New frmNotasCredito
+                       f.Show()
+                       f.txtIDCliente.Text = "2"
+                       f.txtIDSucursal.Text = "2"
+                       Pulsar(f, "Guardar")
+                       Assert.Contains("Seleccione una factura!", Mensajes)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+End Class
