@@ -145,28 +145,40 @@ Partial Public Class Servicio
         Return If(partes.Length < 2, "", partes(1) & "," & partes(0))
     End Function
 
-    ''' <summary>Consignment: the customer's consignment remisiones (status 2) invoiced together for monto, in the branch's FACTURA series; answers "folio,serie".</summary>
-    Public Function FacturacionConsignacion(intDallavio As Integer, intCliente As Integer, retencion As Double, maniobra As Double, ivaRetencion As Double, idRemision As Integer, facturar As Integer, maquina As String, usuario As String, observacion As String, formaPago As String, cuentaPago As String, intArea As Integer, intDepto As Integer, diaSiguiente As Integer, operador As String, unidad As String, sellos As String, entrega As String, fecha As Date) As String
-        Dim remisiones = Almacen.Filas("Remisiones", Function(r) r!intcliente = intCliente AndAlso r!inttipoRemision = 3 AndAlso r!intestatusremision = 2)
-        If remisiones.Count = 0 Then Return "Sin remisiones por facturar"
-        Dim lineas As New List(Of FacturacionXRemision)
-        For Each r In remisiones
-            Dim p = Almacen.Filas("Productos", Function(x) x!id = r!intCombustible).First()
-            lineas.Add(Linea(lineas.Count + 1, p!descripcion & " REMISION " & r!intSalida, p!nombre_unidad, r!litros, p!precio, p!ieps, 0))
-        Next
-        Cargos(lineas, retencion, maniobra, ivaRetencion)
-        Dim f = Emitir(intDallavio, SerieFactura(intDallavio, "FACTURA"), intCliente, intArea, lineas, 0, 3, observacion, formaPago, cuentaPago, diaSiguiente, operador, unidad, sellos, entrega)
-        For Each r In remisiones
-            r!dblfactura = f!folio
-            r!strletrafolio = f!serie
-            r!intestatusremision = 3
-        Next
-        Return f!folio & "," & f!serie
+    ''' <summary>Consignment remisiones of the customer with that type and status; amounts: litres at the product's price, and what was invoiced of them (ConsignacionFacturada).</summary>
+    Public Function Salidas_consignacion(intDallavio As Integer, fechaInicial As Date, fechaFinal As Date, intTipoRemision As Integer, intCombustible As Integer, intCliente As Integer, intOperador As Integer, intVehiculo As Integer, intEstatus As Integer) As Salidas()
+        Return Consignadas(intDallavio, intCliente, intTipoRemision, intEstatus).Select(Function(r) Almacen.Llena(New Salidas With {
+            .nombre_cliente = Almacen.Filas("Clientes", Function(c) c!id = r!intcliente).First()!nombre, .nombre_combustible = Almacen.Filas("Productos", Function(p) p!id = r!intCombustible).First()!descripcion,
+            .dblTotalPesosRemision = PesosRemision(r), .dblTotalPesosFacturados = PesosFacturados(r)}, r)).ToArray()
     End Function
 
-    ''' <summary>Consignment remisiones (type 3) of the customer with that status.</summary>
-    Public Function Salidas_consignacion(intDallavio As Integer, fechaInicial As Date, fechaFinal As Date, intTipoRemision As Integer, intCombustible As Integer, intCliente As Integer, intOperador As Integer, intVehiculo As Integer, intEstatus As Integer) As Salidas()
-        Return Almacen.ToArray(Of Salidas)(Almacen.Filas("Remisiones", Function(r) r!intDallavio = intDallavio AndAlso r!intcliente = intCliente AndAlso r!inttipoRemision = 3 AndAlso r!intestatusremision = intEstatus))
+    Private Shared Function Consignadas(intDallavio As Integer, intCliente As Integer, tipo As Integer, estatus As Integer) As List(Of DataRow)
+        Return Almacen.Filas("Remisiones", Function(r) r!intDallavio = intDallavio AndAlso r!intcliente = intCliente AndAlso r!inttipoRemision = tipo AndAlso r!intestatusremision = estatus)
+    End Function
+
+    Private Shared Function PesosRemision(r As DataRow) As Double
+        Return Math.Round(r!litros * Almacen.Filas("Productos", Function(p) p!id = r!intCombustible).First()!precio, 2)
+    End Function
+
+    Private Shared Function PesosFacturados(r As DataRow) As Double
+        Return Almacen.Filas("ConsignacionFacturada", Function(c) c!remision = r!intSalida).Sum(Function(c) CDbl(c!importe))
+    End Function
+
+    ''' <summary>Consignment: invoices the amount (facturar, IVA included) of the customer's consignment stock (type 1, status 3, as
+    ''' frmFacturacionConsignacion lists it), charged to its remisiones oldest first; answers "folio,serie".</summary>
+    Public Function FacturacionConsignacion(intDallavio As Integer, intCliente As Integer, retencion As Double, maniobra As Double, ivaRetencion As Double, idRemision As Integer, facturar As Integer, maquina As String, usuario As String, observacion As String, formaPago As String, cuentaPago As String, intArea As Integer, intDepto As Integer, diaSiguiente As Integer, operador As String, unidad As String, sellos As String, entrega As String, fecha As Date) As String
+        Dim remisiones = Consignadas(intDallavio, intCliente, 1, 3).OrderBy(Function(r) r!intSalida).ToList()
+        If facturar > remisiones.Sum(Function(r) PesosRemision(r) - PesosFacturados(r)) + 0.005 Then Return "El importe excede lo consignado sin facturar"
+        Dim lineas As New List(Of FacturacionXRemision) From {Linea(1, "COMBUSTIBLE EN CONSIGNACION", "SERVICIO", 1, facturar, 0, 0)}
+        Dim f = Emitir(intDallavio, SerieFactura(intDallavio, "FACTURA"), intCliente, intArea, lineas, 0, 1, observacion, formaPago, cuentaPago, diaSiguiente, operador, unidad, sellos, entrega)
+        Dim resta As Double = facturar
+        For Each r In remisiones
+            Dim parte = Math.Min(resta, PesosRemision(r) - PesosFacturados(r))
+            If parte <= 0 Then Continue For
+            Almacen.Inserta("ConsignacionFacturada", New With {.remision = CInt(r!intSalida), .serie = CStr(f!serie), .folio = CInt(f!folio), .importe = parte})
+            resta -= parte
+        Next
+        Return f!folio & "," & f!serie
     End Function
 
     Private Shared Function UnaFactura(folio As Integer, serie As String) As DataRow
@@ -240,8 +252,9 @@ Partial Public Class Servicio
         Return Almacen.ToArray(Of ExtraerFacturas)(Extraer(rfc, serie, folioInicial, folioFinal)).Select(Function(x) Llenar(x, "FACTURA")).ToArray()
     End Function
 
+    ''' <summary>Invoices issued as CFD (before 2014), their XML text in tipo_documento as the extractor writes it.</summary>
     Public Function ExtraerFacturas_CFD(rfc As String, serie As String, folioInicial As String, folioFinal As String, fechaInicial As String, fechaFinal As String) As ExtraerFacturas()
-        Return ExtraerFacturas(rfc, serie, folioInicial, folioFinal, fechaInicial, fechaFinal)
+        Return Extraer(rfc, serie, folioInicial, folioFinal).Where(Function(r) r!fecha < #1/1/2014#).Select(Function(r) Llenar(Almacen.Llena(New ExtraerFacturas, r), Text.Encoding.UTF8.GetString(Servidor.Archivo(r, "XML")))).ToArray()
     End Function
 
     Public Function ExtraerFacturasSIO8(rfc As String, serie As String, folioInicial As String, folioFinal As String, fechaInicial As String, fechaFinal As String) As ExtraerFacturasSIO8()

@@ -52,6 +52,7 @@ Public Class FacturasTests
     Public Sub J26_FacturaUnaRemisionEnLitrosLaMuestraYGuardaSuXmlYPdf()
         EnPantalla(Sub()
                        Sesion()
+                       generar_factura = "0"
                        Dim id = NuevaRemision(1000)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
@@ -264,6 +265,173 @@ Public Class FacturasTests
                        f.txtIDSucursal.Text = "2"
                        Pulsar(f, "Guardar")
                        Assert.Contains("Seleccione una factura!", Mensajes)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>Picks the lookup's row whose column holds valor, as a click on it does (the pick disposes the lookup).</summary>
+    Private Sub Elegir(d As Form, columna As String, valor As String)
+        Dim c = CType(d, frmCatalogo)
+        c.dgResultados.CurrentCell = c.dgResultados.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(columna).Value) = valor).Cells(columna)
+        Llamar(c, "dgResultados_CellContentClick", c.dgResultados, New DataGridViewCellEventArgs(c.dgResultados.CurrentCell.ColumnIndex, c.dgResultados.CurrentCell.RowIndex))
+    End Sub
+
+    Private Sub Hasta(condicion As Func(Of Boolean), Optional ms As Integer = 15000)
+        Dim fin = Date.Now.AddMilliseconds(ms)
+        Do Until condicion() OrElse Date.Now > fin
+            Esperar(50)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub J27_J32_ConfigYFacturaEnGalonesParaElDiaSiguiente()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim id = NuevaRemision(3785.411784)
+                       Dim f As New frmFacturacionXRemision
+                       f.Show()
+                       f.txtID.Text = CStr(id)
+                       intcliente = 1
+                       clientearea = 1
+                       f.txtSucursal.Text = "TRANSPORTES DEL NORTE PATIO MONTERREY"
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Config")
+                       Dim config As frmAdicionalFactura = Fenmebex.My.MyProject.Forms.frmAdicionalFactura
+                       Assert.Equal("Corresponde a Remisión: #" & id, config.txtObservacion.Text)
+                       config.txtFormaPago.Text = "CHEQUE"
+                       config.txtCuentaPago.Text = "9876"
+                       config.txtSellos.Text = "S-1 S-2"
+                       config.rdSiguiente.Checked = True
+                       Pulsar(config, "Listo")
+                       Assert.Equal("1", generar_factura)
+                       Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Galones")
+                       generar_factura = "0"
+                       Assert.Contains("Los archivos se mandaran por correo hasta que se emitan!", Mensajes)
+                       Dim fac = Factura("A", folio)
+                       Assert.Equal(Date.Today.AddDays(1), CDate(fac!fecha))
+                       Assert.Equal("CHEQUE", fac!formapago)
+                       Assert.Equal("Corresponde a Remisión: #" & id, fac!observacion)
+                       Dim linea = Almacen.Filas("FacturasDetalle", Function(r) r!serie = "A" AndAlso r!folio = folio).First()
+                       Assert.Equal("GALON", linea!unidad)
+                       Assert.Equal(1000, CDbl(linea!cantidad), 3)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J31_FacturaUnImporteDeLaConsignacionDelCliente()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim a = NuevaRemision(100, 1), b = NuevaRemision(200, 1)
+                       Remision(a)!intestatusremision = 3
+                       Remision(b)!intestatusremision = 3
+                       Dim f As New frmFacturacionConsignacion
+                       f.Show()
+                       AlAbrirDialogo = Sub(d) Elegir(d, "NOMBRE", "TRANSPORTES DEL NORTE SA DE CV")
+                       Tecla(f, "frmCapturaNotas_KeyDown", Keys.F4)
+                       Dim listadas = CType(f.dgResultados.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList()
+                       Assert.Contains(a, listadas)
+                       Assert.Contains(b, listadas)
+                       ' What F5's pick (the customer's branch) sets:
+                       clientearea = 1
+                       f.txtSucursal.Text = "TRANSPORTES DEL NORTE PATIO MONTERREY"
+                       f.txtImporteAFacturar.Text = "3000"
+                       Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
+                       VerReporteYGuardar(IO.Path.Combine(Carpeta(), "consigna.xml"), Sub(t) Assert.Equal(CStr(folio), t.Rows(0)!NoFactura))
+                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Facturar")
+                       Assert.Contains("Factura Serie: A Factura " & folio, Mensajes)
+                       Assert.Equal(3000, CDbl(Factura("A", folio)!total), 1)
+                       Dim cargos = Almacen.Filas("ConsignacionFacturada", Function(r) r!folio = folio)
+                       Assert.Equal({2250.0, 750.0}, cargos.Select(Function(r) CDbl(r!importe)).ToArray())
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J36_ArchivosGuardaXmlYPdfYLosManda()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim folio = Facturada(NuevaRemision(150))
+                       Factura("A", folio)!correo = "compras@transnorte.com.mx"
+                       Dim escucha As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+                       escucha.Start()
+                       correo_puerto = CStr(CType(escucha.LocalEndpoint, Net.IPEndPoint).Port)
+                       Dim correo = Threading.Tasks.Task.Run(Function() Smtp(escucha))
+                       Dim f As New frmFacturaCancelacion
+                       f.Show()
+                       f.txtLetraFolio.Text = "A"
+                       f.txtFolio.Text = CStr(folio)
+                       Llamar(f, "buscar_factura")
+                       ' envio_correo takes the pair from the program's folder, where the dialog saves it.
+                       Dim ruta = Application.StartupPath & "\XAXX010101000-A-" & folio
+                       IO.File.Delete(ruta & ".xml")
+                       AlAbrirDialogo = Sub(d) Guardar(d, ruta & ".xml")
+                       Llamar(f, "BarraMenu_ClickBoton", "Archivos")
+                       Assert.Contains("Archivo guardado exitosamente!", Mensajes)
+                       Hasta(Function() correo.IsCompleted)
+                       Assert.True(correo.IsCompleted, String.Join(" | ", Mensajes))
+                       Dim texto = correo.Result
+                       Assert.Contains("compras@transnorte.com.mx", texto)
+                       Assert.Contains("XAXX010101000-A-" & folio & ".pdf", texto)
+                       IO.File.Delete(ruta & ".xml")
+                       IO.File.Delete(ruta & ".pdf")
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>A minimal SMTP receiver for one message: answers every command, returns the envelope and data.</summary>
+    Private Function Smtp(escucha As Net.Sockets.TcpListener) As String
+        Dim texto As New Text.StringBuilder
+        Using cliente = escucha.AcceptTcpClient(), flujo = cliente.GetStream(), lector As New IO.StreamReader(flujo), escritor As New IO.StreamWriter(flujo) With {.AutoFlush = True, .NewLine = vbCrLf}
+            escritor.WriteLine("220 localhost")
+            Do
+                Dim linea = lector.ReadLine()
+                If linea Is Nothing Then Exit Do
+                texto.AppendLine(linea)
+                If linea.StartsWith("DATA") Then
+                    escritor.WriteLine("354 fin con .")
+                    Do
+                        linea = lector.ReadLine()
+                        texto.AppendLine(linea)
+                    Loop Until linea = "." OrElse linea Is Nothing
+                    escritor.WriteLine("250 ok")
+                ElseIf linea.StartsWith("QUIT") Then
+                    escritor.WriteLine("221 adios")
+                    Exit Do
+                Else
+                    escritor.WriteLine("250 ok")
+                End If
+            Loop
+        End Using
+        escucha.Stop()
+        Return texto.ToString()
+    End Function
+
+    <Fact>
+    Public Sub J41_ExtraeLosDocumentosDeUnaSerieYRangoDeFolios()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim folio = Facturada(NuevaRemision(120))
+                       Dim f As New frmExtractorFacturas
+                       f.Show()
+                       f.txtSerie.Text = "A"
+                       f.txtFolioInicial.Text = CStr(folio)
+                       f.txtFolioFinal.Text = CStr(folio)
+                       f.btnExtraer.PerformClick()
+                       Hasta(Function() Mensajes.Contains("Archivos creados"))
+                       Assert.Contains("Archivos creados", Mensajes)
+                       Assert.Equal("Procesadas 2 de WS(1): 2", f.lblMensaje.Text)
+                       Assert.Equal(2, f.ProgressBar1.Value)
+                       Dim nombre = "DEM010101AB1-A-" & folio
+                       For Each archivo In {"C:\GalnodorSystem\Temporales\XAXX010101AB1\KONESH\XML\ " & nombre & ".xml", "C:\GalnodorSystem\Temporales\XAXX010101AB1\KONESH\PDF\ " & nombre & ".pdf",
+                                            "C:\GalnodorSystem\Temporales\EMP800101AB1\SIO8\" & nombre & ".xml", "C:\GalnodorSystem\Temporales\EMP800101AB1\SIO8\" & nombre & ".pdf"}
+                           Assert.True(IO.File.Exists(archivo), archivo)
+                           IO.File.Delete(archivo)
+                       Next
+                       Dim rfc = "RFC MAL"
+                       f.txtRFC.Text = rfc
+                       f.btnExtraer.PerformClick()
+                       Assert.Contains("RFC Cliente invalido!", Mensajes)
                        f.Close()
                    End Sub)
     End Sub
