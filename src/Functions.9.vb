@@ -241,10 +241,11 @@ Partial Module Functions
             .Columns.Add("Vehiculo")
             .Columns.Add("Cliente")
             .Columns.Add("Litros")
+            For Each c In {"Fecharegistro", "Dia", "Mes", "Anio", "FechaEntrega", "Dallavio", "Producto", "Unidad", "Sellos", "Operador", "Direccion", "TelefonoDallavio"} : .Columns.Add(c) : Next
         End With
 
         dr = dt.NewRow()
-        ' Each returned record adds one row. An empty result returns the table with only its four
+        ' Each returned record adds one row. An empty result returns the table with only its
         ' columns.
         rsList = ws.Consulta_Remision(idremision)
         For Each item In rsList

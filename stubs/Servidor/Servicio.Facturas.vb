@@ -266,6 +266,26 @@ Partial Public Class Servicio
         Return x
     End Function
 
+    ''' <summary>The remisión as printed: its customer, product, branch, and what it carries of unit, seals, operator and address.</summary>
+    Public Function Consulta_Remision(idRemision As Integer) As Remision()
+        Return Almacen.Filas("Remisiones", Function(r) r!intSalida = idRemision).Select(Function(r)
+            Dim x = Almacen.Llena(New Remision, r)
+            Dim suc = Almacen.Filas("Sucursales", Function(s) s!intDallavio = r!intDallavio).First()
+            x.idRemision = idRemision
+            x.FechaRegistro = If(r.Table.Columns.Contains("fecha_remision"), CDate(r!fecha_remision), Date.Today)
+            x.Dia = x.FechaRegistro.Day : x.Mes = x.FechaRegistro.Month : x.Anio = x.FechaRegistro.Year
+            x.Cliente = Almacen.Filas("Clientes", Function(c) c!id = r!intcliente).First()!nombre
+            x.Producto = Almacen.Filas("Productos", Function(p) p!id = r!intCombustible).First()!descripcion
+            x.Dallavio = suc!strdallavio : x.TelefonoDallavio = suc!telefono
+            x.Unidad = Columna(r, "nombre_vehiculo") : x.Sellos = Columna(r, "strsellos") : x.Operador = Columna(r, "nombre_operador") : x.Direccion = Columna(r, "strdireccion")
+            Return x
+        End Function).ToArray()
+    End Function
+
+    Private Shared Function Columna(r As DataRow, nombre As String) As String
+        Return If(r.Table.Columns.Contains(nombre), CStr(r(nombre)), "")
+    End Function
+
     ''' <summary>Invoices of the customer (and branch area when given) in the series, live, for a credit note.</summary>
     Public Function qrySIE_SEL_FacturaNotaCredito(intDallavio As Integer, letraFolio As String, intCliente As Integer, intArea As Integer) As FacturaNotaCredito()
         Return Almacen.Filas("Facturas", Function(r) r!intDallavio = intDallavio AndAlso r!serie = letraFolio AndAlso r!intCliente = intCliente AndAlso (intArea = 0 OrElse r!intArea = intArea) AndAlso r!cancelado = 0).Select(

@@ -436,4 +436,25 @@ Public Class FacturasTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J38_ImprimeLaRemisionDeLaFactura()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim id = NuevaRemision(640)
+                       Dim folio = Facturada(id)
+                       Dim f As New frmFacturaCancelacion
+                       f.Show()
+                       f.txtLetraFolio.Text = "A"
+                       f.txtFolio.Text = CStr(folio)
+                       Llamar(f, "buscar_factura")
+                       Llamar(f, "btnRemision_Click", f.btnRemision, EventArgs.Empty)
+                       Dim datos = CType(RG.Reports.frmViewer.Ultimo.Datos, DataTable)
+                       Assert.Equal("# " & id, datos.Rows(0)!IdRemision)
+                       Assert.Equal("640.00", datos.Rows(0)!Litros)
+                       Assert.Equal("TRANSPORTES DEL NORTE SA DE CV", datos.Rows(0)!Cliente)
+                       RG.Reports.frmViewer.Ultimo.Close()
+                       f.Close()
+                   End Sub)
+    End Sub
+
 End Class
