@@ -1,6 +1,7 @@
 ' Stand-in for the company's web services, which can't be had here: invoicing (remisión, direct sale,
 ' consignment), invoice lookup, cancellation, documents and credit notes, answered from the store.
-' Invoices: Facturas (header) and FacturasDetalle (lines); series folios: LetraFolios; notes: NotasCredito.
+' Invoices: Facturas (header) and FacturasDetalle (lines); series folios: LetraFolios; notes: NotasCredito; remisiones:
+' Salidas (intestatusremision 1 pending, 2 waiting to be invoiced, 3 invoiced).
 Imports Fenmebex.wsDallavio
 Imports Fenmebex.wsFacturacion
 
@@ -53,7 +54,7 @@ Partial Public Class Servicio
 
     ''' <summary>The remisión's lines (litres at the product's price); with facturar, invoiced and the remisión marked with its folio and series.</summary>
     Private Shared Function FacturaRemision(intDallavio As Integer, retencion As Double, maniobra As Double, ivaRetencion As Double, idRemision As Integer, facturar As Boolean, observacion As String, formaPago As String, cuentaPago As String, intArea As Integer, diaSiguiente As Integer, galones As Boolean) As FacturacionXRemision()
-        Dim rem_ = Almacen.Filas("Remisiones", Function(r) r!intSalida = idRemision).First()
+        Dim rem_ = Almacen.Filas("Salidas", Function(r) r!intSalida = idRemision).First()
         Dim producto = Almacen.Filas("Productos", Function(r) r!id = rem_!intCombustible).First()
         Dim lineas As New List(Of FacturacionXRemision)
         If galones Then
@@ -66,7 +67,7 @@ Partial Public Class Servicio
             Dim f = Emitir(intDallavio, SerieFactura(intDallavio, "FACTURA"), rem_!intcliente, intArea, lineas, idRemision, rem_!inttipoRemision, observacion, formaPago, cuentaPago, diaSiguiente)
             rem_!dblfactura = f!folio
             rem_!strletrafolio = f!serie
-            rem_!intestatusremision = 3
+            Marca(rem_, 3)
         End If
         Return lineas.ToArray()
     End Function
@@ -91,14 +92,14 @@ Partial Public Class Servicio
 
     ''' <summary>Unmarks the remisión (back to status 1, not waiting to be invoiced).</summary>
     Public Function Desmarca_Remision(intDallavio As Integer, idRemision As Integer, litros As Double, maquina As String, usuario As String) As Object
-        Dim r = Almacen.Filas("Remisiones", Function(x) x!intSalida = idRemision AndAlso x!intestatusremision = 2).FirstOrDefault()
+        Dim r = Almacen.Filas("Salidas", Function(x) x!intSalida = idRemision AndAlso x!intestatusremision = 2).FirstOrDefault()
         If r Is Nothing Then Return "La remisión " & idRemision & " no está por facturar"
-        r!intestatusremision = 1
+        Marca(r, 1)
         Return "Remisión " & idRemision & " desmarcada"
     End Function
 
     Public Function Modifica_Remision(intDallavio As Integer, idRemision As Integer, litros As Double, maquina As String, usuario As String) As Object
-        Dim r = Almacen.Filas("Remisiones", Function(x) x!intSalida = idRemision AndAlso x!intestatusremision = 2).FirstOrDefault()
+        Dim r = Almacen.Filas("Salidas", Function(x) x!intSalida = idRemision AndAlso x!intestatusremision = 2).FirstOrDefault()
         If r Is Nothing Then Return "La remisión " & idRemision & " no está por facturar"
         r!litros = litros
         Return "Remisión " & idRemision & " modificada a " & litros & " litros"
@@ -147,13 +148,18 @@ Partial Public Class Servicio
 
     ''' <summary>Consignment remisiones of the customer with that type and status; amounts: litres at the product's price, and what was invoiced of them (ConsignacionFacturada).</summary>
     Public Function Salidas_consignacion(intDallavio As Integer, fechaInicial As Date, fechaFinal As Date, intTipoRemision As Integer, intCombustible As Integer, intCliente As Integer, intOperador As Integer, intVehiculo As Integer, intEstatus As Integer) As Salidas()
-        Return Consignadas(intDallavio, intCliente, intTipoRemision, intEstatus).Select(Function(r) Almacen.Llena(New Salidas With {
-            .nombre_cliente = Almacen.Filas("Clientes", Function(c) c!id = r!intcliente).First()!nombre, .nombre_combustible = Almacen.Filas("Productos", Function(p) p!id = r!intCombustible).First()!descripcion,
-            .dblTotalPesosRemision = PesosRemision(r), .dblTotalPesosFacturados = PesosFacturados(r)}, r)).ToArray()
+        Return Consignadas(intDallavio, intCliente, intTipoRemision, intEstatus).Select(Function(r)
+                                                                                           Dim x = Almacen.Llena(New Salidas, r)
+                                                                                           x.nombre_cliente = Almacen.Filas("Clientes", Function(c) c!id = r!intcliente).First()!nombre
+                                                                                           x.nombre_combustible = Almacen.Filas("Productos", Function(p) p!id = r!intCombustible).First()!descripcion
+                                                                                           x.dblTotalPesosRemision = PesosRemision(r)
+                                                                                           x.dblTotalPesosFacturados = PesosFacturados(r)
+                                                                                           Return x
+                                                                                       End Function).ToArray()
     End Function
 
     Private Shared Function Consignadas(intDallavio As Integer, intCliente As Integer, tipo As Integer, estatus As Integer) As List(Of DataRow)
-        Return Almacen.Filas("Remisiones", Function(r) r!intDallavio = intDallavio AndAlso r!intcliente = intCliente AndAlso r!inttipoRemision = tipo AndAlso r!intestatusremision = estatus)
+        Return Almacen.Filas("Salidas", Function(r) r!intDallavio = intDallavio AndAlso r!intcliente = intCliente AndAlso r!inttipoRemision = tipo AndAlso r!intestatusremision = estatus)
     End Function
 
     Private Shared Function PesosRemision(r As DataRow) As Double
@@ -198,10 +204,10 @@ Partial Public Class Servicio
         If f Is Nothing OrElse f!cancelado = 1 Then Return "La factura " & letraFolio & "-" & folio & " no existe o ya está cancelada"
         f!cancelado = 1
         f!saldopendiente = 0
-        For Each r In Almacen.Filas("Remisiones", Function(x) x!dblfactura = folio AndAlso x!strletrafolio = letraFolio)
+        For Each r In Almacen.Filas("Salidas", Function(x) x!dblfactura = folio AndAlso x!strletrafolio = letraFolio)
             r!dblfactura = 0
             r!strletrafolio = ""
-            r!intestatusremision = 2
+            Marca(r, 2)
         Next
         Return "Factura " & letraFolio & "-" & folio & " cancelada"
     End Function
@@ -268,7 +274,7 @@ Partial Public Class Servicio
 
     ''' <summary>The remisión as printed: its customer, product, branch, and what it carries of unit, seals, operator and address.</summary>
     Public Function Consulta_Remision(idRemision As Integer) As Remision()
-        Return Almacen.Filas("Remisiones", Function(r) r!intSalida = idRemision).Select(Function(r)
+        Return Almacen.Filas("Salidas", Function(r) r!intSalida = idRemision).Select(Function(r)
             Dim x = Almacen.Llena(New Remision, r)
             Dim suc = Almacen.Filas("Sucursales", Function(s) s!intDallavio = r!intDallavio).First()
             x.idRemision = idRemision
@@ -282,8 +288,14 @@ Partial Public Class Servicio
         End Function).ToArray()
     End Function
 
+    ''' <summary>Sets the remisión's status and, where the table keeps it, its name (EstatusRemisiones).</summary>
+    Private Shared Sub Marca(r As DataRow, estatus As Integer)
+        r!intestatusremision = estatus
+        If r.Table.Columns.Contains("estatus") Then r!estatus = Columna(Almacen.Filas("EstatusRemisiones", Function(e) e!intEstatus = estatus).FirstOrDefault(), "Descripcion")
+    End Sub
+
     Private Shared Function Columna(r As DataRow, nombre As String) As String
-        Return If(r.Table.Columns.Contains(nombre), CStr(r(nombre)), "")
+        Return If(r IsNot Nothing AndAlso r.Table.Columns.Contains(nombre), CStr(r(nombre)), "")
     End Function
 
     ''' <summary>Invoices of the customer (and branch area when given) in the series, live, for a credit note.</summary>

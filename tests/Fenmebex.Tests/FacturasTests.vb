@@ -5,13 +5,13 @@ Public Class FacturasTests
 
     ''' <summary>A remisión waiting to be invoiced (status 2) for customer 1, diesel.</summary>
     Private Function NuevaRemision(litros As Double, Optional tipo As Integer = 2) As Integer
-        Dim id = Almacen.SiguienteId("Remisiones", "intSalida")
-        Almacen.Inserta("Remisiones", New With {.intSalida = id, .intDallavio = 1, litros, .intCombustible = 1, .intcliente = 1, .inttipoRemision = tipo, .intestatusremision = 2, .dblfactura = 0.0, .strletrafolio = ""})
+        Dim id = Almacen.SiguienteId("Salidas", "intSalida")
+        Almacen.Inserta("Salidas", New With {.intSalida = id, .intDallavio = 1, litros, .intCombustible = 1, .intcliente = 1, .inttipoRemision = tipo, .intestatusremision = 2, .dblfactura = 0.0, .strletrafolio = ""})
         Return id
     End Function
 
     Private Function Remision(id As Integer) As DataRow
-        Return Almacen.Filas("Remisiones", Function(r) r!intSalida = id).First()
+        Return Almacen.Filas("Salidas", Function(r) r!intSalida = id).First()
     End Function
 
     Private Function Factura(serie As String, folio As Integer) As DataRow
