@@ -6,6 +6,8 @@ Partial Class frmEESSTAD
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            ' The form disposes itself while it is shown; closing it first ends ShowDialog under Mono.
+            If disposing AndAlso Me.Modal Then Me.Close()
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

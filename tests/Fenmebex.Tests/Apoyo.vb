@@ -64,9 +64,13 @@ Public Module Apoyo
     End Sub
 
     Private Sub Bucle()
-        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler reloj.Tick, AddressOf Revisar
-        reloj.Start()
+        ' A timer does not tick while its own handler runs, so several take turns: while one runs a dialog's action,
+        ' another answers what that action opens in turn.
+        For i = 1 To 6
+            Dim reloj As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler reloj.Tick, AddressOf Revisar
+            reloj.Start()
+        Next
         Do
             Dim accion As Action = Nothing
             If cola.TryTake(accion, 20) Then accion() Else Application.DoEvents()
@@ -90,15 +94,10 @@ Public Module Apoyo
         If dialogo Is Nothing Then Exit Sub
         Dim accion = AlAbrirDialogo
         AlAbrirDialogo = Nothing
-        ' A timer does not tick while its handler runs: another one answers what the action opens in turn.
-        Dim otro As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler otro.Tick, AddressOf Revisar
         atendidos.Add(dialogo)
-        otro.Start()
         Try
             accion(dialogo)
         Finally
-            otro.Dispose()
             atendidos.Remove(dialogo)
         End Try
     End Sub
@@ -121,7 +120,6 @@ Public Module Apoyo
         Dim b = Controles(formulario).OfType(Of Button)().FirstOrDefault(Function(c) c.Text = boton AndAlso TypeOf c.Parent IsNot Form)
         Assert.True(b IsNot Nothing, "no button " & boton & " on " & formulario.Name)
         b.PerformClick()
-        Application.DoEvents()
     End Sub
 
 End Module

@@ -3,56 +3,24 @@ Imports RG.Reports
 
 Public Class RemisionesTests
 
-    ''' <summary>Every job goes through F8's dialog, which opens the customer lookup in turn. Under Mono that dialog then
-    ''' neither takes PerformClick nor ends its ShowDialog on Close while the test runs inside it (helper timer), so the
-    ''' test hangs until EnPantalla's timeout.</summary>
-    Const Pendiente As String = "F8's modal dialog does not close under the test helper (Mono nested ShowDialog); see the class note"
-
     ''' <summary>Raises a protected On... event method of a control, as the user's key, click or focus change does.</summary>
     Private Shared Sub Disparar(c As Control, metodo As String, e As EventArgs)
         c.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
-    ''' <summary>Clicks a toolbar button of a dialog; under Mono a dialog that opened a lookup in turn stays disabled
-    ''' for PerformClick (Pulsar) while the test runs inside it.</summary>
-    Private Shared Sub Boton(f As Form, texto As String)
-        Disparar(Controles(f).OfType(Of Button)().First(Function(b) b.Text = texto AndAlso TypeOf b.Parent IsNot Form), "OnClick", EventArgs.Empty)
     End Sub
 
     Private Shared Sub Tecla(f As Form, k As Keys)
         Disparar(f, "OnKeyDown", New KeyEventArgs(k))
     End Sub
 
-    ''' <summary>Runs a dialog's action with a second timer answering the message boxes and dialogs it opens in turn (the
-    ''' helper's timer is busy running this action, and would hand AlAbrirDialogo to this outer dialog).</summary>
+    ''' <summary>Runs a dialog's action; what fails inside it closes the dialog and is raised in the test (Revisado).</summary>
     Private Shared Function Dialogo(accion As Action(Of Form)) As Action(Of Form)
         Return Sub(d)
-                   Dim abiertos = Application.OpenForms.Cast(Of Form).ToList()
-                   Using t As New Timer With {.Interval = 100}
-                       AddHandler t.Tick, Sub()
-                                              For Each w In Application.OpenForms.Cast(Of Form).Except(abiertos).ToList()
-                                                  If w.GetType().Name = "MessageBoxForm" Then
-                                                      Mensajes.Add(CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w)))
-                                                      Dim b = w.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = Respuesta)
-                                                      If b Is Nothing Then b = w.Controls.OfType(Of Button)().First()
-                                                      b.PerformClick()
-                                                      Exit Sub
-                                                  ElseIf w.Modal AndAlso AlAbrirDialogo IsNot Nothing Then
-                                                      Dim a = AlAbrirDialogo
-                                                      AlAbrirDialogo = Nothing
-                                                      a(w)
-                                                      Exit Sub
-                                                  End If
-                                              Next
-                                          End Sub
-                       t.Start()
-                       Try
-                           accion(d)
-                       Catch ex As Exception
-                           Fallo = ex
-                           If Not d.IsDisposed Then d.Close()
-                       End Try
-                   End Using
+                   Try
+                       accion(d)
+                   Catch ex As Exception
+                       Fallo = ex
+                       If Not d.IsDisposed Then d.Close()
+                   End Try
                End Sub
     End Function
 
@@ -94,7 +62,6 @@ Public Class RemisionesTests
     End Sub
 
     ''' <summary>F8: each customer (id, part of its name, litres) in its slot through F1..F7, the first one's delivery address, "Listo".</summary>
-    Private Shared direccion As Boolean
 
     Private Shared Sub Clientes(r As frmRemision, ParamArray clientes As String()())
         AlAbrirDialogo = Dialogo(Sub(m)
@@ -105,11 +72,9 @@ Public Class RemisionesTests
                                  litros.Text = clientes(i)(2)
                                  Disparar(litros, "OnLostFocus", EventArgs.Empty)
                              Next
-                             If direccion Then
-                                 AlAbrirDialogo = Elegir("INTCLIENTE", clientes(0)(0))
-                                 Disparar(multi.txtEntrega1, "OnClick", EventArgs.Empty)
-                             End If
-                             Boton(multi, "Listo")
+                             AlAbrirDialogo = Elegir("INTCLIENTE", clientes(0)(0))
+                             Disparar(multi.txtEntrega1, "OnClick", EventArgs.Empty)
+                             Pulsar(multi, "Listo")
                          End Sub)
         Tecla(r, Keys.F8)
         Revisado()
@@ -144,7 +109,7 @@ Public Class RemisionesTests
         r.Dispose()
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J19_GuardarRegistraLaRemisionYLaAbreEnElVisorSinTipoOFechaDeEntregaAnteriorSeRechaza()
         EnPantalla(Sub()
                        Sesion()
@@ -173,7 +138,7 @@ Public Class RemisionesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J20_PedidosConvierteUnPedidoPendienteEnRemision()
         EnPantalla(Sub()
                        Sesion()
@@ -194,7 +159,7 @@ Public Class RemisionesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J21_F1CargaUnaRemisionYGuardarLaModifica()
         EnPantalla(Sub()
                        Sesion()
@@ -214,7 +179,7 @@ Public Class RemisionesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J22_RevisionMarcaEntregadaYConDevolucionRegistraElRelleno_LaSumaDebeCuadrar()
         EnPantalla(Sub()
                        Sesion()
@@ -226,16 +191,16 @@ Public Class RemisionesTests
                        AlAbrirDialogo = Dialogo(Sub(d)
                                             Dim rev = CType(d, frmRecepcionRemision)
                                             rev.txtLitros1.Text = "4800"
-                                            Boton(rev, "Guardar")
+                                            Pulsar(rev, "Guardar")
                                             descuadre = rev.MensajeError.GetError(rev.txtLitros)
                                             rev.txtDevolucion.Text = "200"
-                                            Boton(rev, "Guardar")
+                                            Pulsar(rev, "Guardar")
                                         End Sub)
                        Pulsar(r, "Revisión")
                        Revisado()
                        Assert.Equal("No cuadra la suma de los litros con el total de la remisión!", descuadre)
                        Assert.Equal({"2", "4800", "200"}, {Salida(id)!intestatusremision, Salida(id)!litros, Salida(id)!devolucion}.Select(Function(v) CStr(v)))
-                       Dim relleno = Servidor.Almacen.Filas("Salidas", Function(s) s!idRemisionRelacionada = id).Single()
+                       Dim relleno = Servidor.Almacen.Filas("Salidas", Function(s) Not IsDBNull(s!idRemisionRelacionada) AndAlso s!idRemisionRelacionada = id).Single()
                        Assert.Equal(8, relleno!inttipoRemision)
                        Assert.Equal("ECN_rptReporteRelleno.rdlc", frmViewer.Ultimo.Text)
                        Assert.Equal(CInt(relleno!intSalida), Reportada())
@@ -244,7 +209,7 @@ Public Class RemisionesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J23_CancelarPideMotivoDeAlMenos10CaracteresYCancela()
         EnPantalla(Sub()
                        Sesion()
@@ -256,10 +221,10 @@ Public Class RemisionesTests
                        AlAbrirDialogo = Dialogo(Sub(d)
                                             Dim c = CType(d, frmCancelacionRemision)
                                             c.txtMotivoCancelacion.Text = "NO QUISO"
-                                            Boton(c, "Listo")
+                                            Pulsar(c, "Listo")
                                             corto = c.MensajeError.GetError(c.txtMotivoCancelacion)
                                             c.txtMotivoCancelacion.Text = "CLIENTE NO RECIBIO EL PRODUCTO"
-                                            Boton(c, "Listo")
+                                            Pulsar(c, "Listo")
                                         End Sub)
                        Pulsar(r, "Cancelar")
                        Revisado()
@@ -270,7 +235,7 @@ Public Class RemisionesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J24_ImprimirReimprimeLaRemisionCargada()
         EnPantalla(Sub()
                        Sesion()
@@ -287,7 +252,7 @@ Public Class RemisionesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:=Pendiente)>
+    <Fact>
     Public Sub J25_F8RepartePorClienteYGuardarRegistraUnaRemisionPorCliente()
         EnPantalla(Sub()
                        Sesion()
