@@ -87,7 +87,7 @@ Public Class Servidor
                 Dim salida = If(m.ReturnType Is GetType(Void), New XmlReflectionMember() {}, {New XmlReflectionMember With {.MemberName = m.Name & "Result", .MemberType = m.ReturnType, .XmlAttributes = New XmlAttributes(m.ReturnTypeCustomAttributes)}})
                 Dim mapas = {imp.ImportMembersMapping(If(a.RequestElementName <> "", a.RequestElementName, m.Name), If(a.RequestNamespace, NS), entrada, True),
                              imp.ImportMembersMapping(If(a.ResponseElementName <> "", a.ResponseElementName, m.Name & "Response"), If(a.ResponseNamespace, NS), salida, True)}
-                cache(m.DeclaringType.Name & "." & m.Name) = XmlSerializer.FromMappings(mapas)
+                cache(m.DeclaringType.Name & "." & m.Name) = mapas.Select(Function(x) XmlSerializer.FromMappings({x})(0)).ToArray()
             End If
             Return cache(m.DeclaringType.Name & "." & m.Name)
         End SyncLock
