@@ -11,6 +11,9 @@ Partial Public Class Servicio
 
     ''' <summary>intCliente 0 adds the customer; otherwise updates it. Answers the customer id.</summary>
     Public Function GuardaCliente_V3(intDallavio As Integer, dato2 As Integer, intCliente As Integer, intArea As Integer, credito As Double, intCondicion As Integer, dato7 As Integer, nombre As String, rfc As String, intEstatus As Integer, intDallavio2 As Integer, usuario As String, maquina As String, intAutoconsumo As Integer, consumoAproximado As Decimal, tipoCliente As String, folioFianza As String, montoFianza As Double, fechaVencimientoFianza As String, usuarioWeb As String, contrasenaWeb As String) As Object
+        ' The short date comes in the caller's culture: es-MX (the program sets it on its invoicing forms) or the machine's.
+        Dim vence As Date
+        If Not Date.TryParse(fechaVencimientoFianza, Globalization.CultureInfo.GetCultureInfo("es-MX"), Globalization.DateTimeStyles.None, vence) Then vence = Date.Parse(fechaVencimientoFianza)
         Dim fila = Almacen.Filas("Clientes", Function(r) r!id = intCliente).FirstOrDefault()
         If fila Is Nothing Then fila = Almacen.Inserta("Clientes", New With {.id = Almacen.SiguienteId("Clientes", "id"), .intDallavio = intDallavio})
         fila!rfc = rfc : fila!nombre = nombre : fila!dblCreditoAutorizado = credito : fila!intAutoConsumo = intAutoconsumo
@@ -19,18 +22,8 @@ Partial Public Class Servicio
         fila!nombre_estatus = NombreDe("EstatusClientes", "intEstatus", intEstatus, "strNombre")
         fila!nombre_autoconsumo = If(NombreDe("AutoconsumosCliente", "ID", intAutoconsumo, "NOMBRE"), "NO")
         fila!ConsumoAproximado = consumoAproximado : fila!strFolioFianza = folioFianza : fila!dblMontoFianza = montoFianza
-        fila!datFechaVencimientoFianza = Date.Parse(fechaVencimientoFianza) : fila!strusuarioweb = usuarioWeb : fila!strcontrasenaweb = contrasenaWeb
+        fila!datFechaVencimientoFianza = vence : fila!strusuarioweb = usuarioWeb : fila!strcontrasenaweb = contrasenaWeb
         Return CStr(fila!id)
-    End Function
-
-    ''' <summary>Branches of the customer whose name contains descripcion; id, nombre and direccion hold intArea, strnomarea and strDireccion.</summary>
-    Public Function ClientesAreasV3(intDallavio As Integer, intCliente As Integer, descripcion As String) As ClientesAreas()
-        Return Almacen.Filas("ClientesAreas", Function(r) r!intDallavio = intDallavio AndAlso r!intCliente = intCliente AndAlso CStr(r!nombre).Contains(UCase(descripcion))).Select(
-            Function(r)
-                Dim a = Almacen.Llena(New ClientesAreas, r)
-                a.intArea = r!id : a.strnomarea = r!nombre : a.strDireccion = r!direccion
-                Return a
-            End Function).ToArray()
     End Function
 
     ''' <summary>Updates the customer's branch intArea, or adds one when the customer has none of that id.</summary>
@@ -146,10 +139,6 @@ Partial Public Class Servicio
         If fila Is Nothing Then fila = Almacen.Inserta("KMSPemex", New With {.intID = Almacen.SiguienteId("KMSPemex", "intID"), .intKMS = 0.0, .dblImporteM3 = 0.0, .dblImporteLitro = 0.0, .estatus = 0})
         fila!intKMS = kms : fila!dblImporteM3 = valorM3 : fila!dblImporteLitro = valorLitro : fila!estatus = estatus
         Return "Registro " & CStr(fila!intID) & " guardado"
-    End Function
-
-    Public Function Dallavios() As Dallavios()
-        Return Almacen.Filas("Sucursales", Function(r) True).Select(Function(r) New Dallavios With {.intDallavio = r!intDallavio, .strDescripcion = r!strdallavio}).ToArray()
     End Function
 
     Public Function Anios() As Anios()
