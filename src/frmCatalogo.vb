@@ -1554,7 +1554,6 @@ Partial Public Class frmCatalogo
                 KMS_TAD = dgResultados.Columns(columna).Name.ToString
                 KMS_EESS = dgResultados.Rows(fila).Cells("EESS").Value.ToString
                 KMS_distancia = dgResultados.Rows(fila).Cells(dgResultados.Columns(columna).Name.ToString).Value.ToString
-                Me.Close()
                 Me.Dispose()
             End If
 
@@ -1735,7 +1734,6 @@ Partial Public Class frmCatalogo
                 End If
             End If
 
-            Me.Close()
             Me.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)

@@ -56,7 +56,6 @@ Public Class frmEESSTAD
         KMS_distancia = "0"
         KMS_EESS = ""
         KMS_TAD = ""
-        Me.Close()
         Me.Dispose()
     End Sub
 
