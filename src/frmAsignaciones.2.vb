@@ -38,7 +38,7 @@ Partial Public Class frmAsignaciones
     ''' <summary>
     ''' Close raises FormClosing, which resets intTipo_vehiculo.
     ''' </summary>
-    Private Sub BarraMenu_Cerrar()
+    Private Sub BarraMenu_Cerrar() Handles BarraMenu.Cerrar
         Me.Close()
     End Sub
 
@@ -46,7 +46,7 @@ Partial Public Class frmAsignaciones
     ''' Nombre is compared with the captions given to AgregarBoton, so the case labels must match
     ''' "Buscar" and "KM Unidad" exactly.
     ''' </summary>
-    Private Sub BarraMenu_ClickBoton(ByVal Nombre As System.String)
+    Private Sub BarraMenu_ClickBoton(ByVal Nombre As System.String) Handles BarraMenu.ClickBoton
         Select Case Nombre
             Case "Buscar"
                 ' Both are set before ShowDialog, because the modal catalog opens and closes

@@ -21,7 +21,52 @@ Partial Public Class frmAsignaciones
         layout.Visible = True
         layout.Enabled = True
         For pos = 1 To llantas
+            Me.Controls.Find(prefijo & "Llanta" & pos, True)(0).ContextMenuStrip = Menu_llantas
             revision_llantas_asignadas(CInt(txtUnidad.Text), intdallavio_session, pos, Me.Controls.Find(prefijo & "Llanta" & pos, True)(0), Me.Controls.Find(prefijo & "lblLlanta" & pos, True)(0), Me.Controls.Find(prefijo & "lblProf" & pos, True)(0), Mensaje_cursor)
         Next
+    End Sub
+
+    ''' <summary>Position of the tyre panel the context menu was opened on: TortonLlanta7 gives 7.</summary>
+    Private Function posicion_menu() As Integer
+        Return CInt(System.Text.RegularExpressions.Regex.Match(Menu_llantas.SourceControl.Name, "\d+$").Value)
+    End Function
+
+    ''' <summary>Fills the vehicle, position, tyre, km and depth boxes that frmLecturaKM and frmDesechoLlantas read.</summary>
+    Private Sub llenar_llanta(ByVal forma As Object, ByVal pos As Integer)
+        Dim nombre As String = Menu_llantas.SourceControl.Name
+        Dim prefijo As String = nombre.Substring(0, nombre.IndexOf("Llanta"))
+        Dim etiqueta As Control = Me.Controls.Find(prefijo & "lblLlanta" & pos, True)(0)
+        forma.txtIDVehiculo.Text = txtUnidad.Text
+        forma.txtVehiculo.Text = lblEconomico.Text
+        forma.txtIDPosicion.Text = CStr(pos)
+        forma.txtIDLlanta.Text = CStr(idllantas(pos))
+        forma.txtLlanta.Text = Mid(Mensaje_cursor.GetToolTip(etiqueta), InStr(Mensaje_cursor.GetToolTip(etiqueta), ",") + 1)
+        forma.txtKM.Text = etiqueta.Text
+        forma.txtProfundidad.Text = Mensaje_cursor.GetToolTip(Me.Controls.Find(prefijo & "lblProf" & pos, True)(0))
+    End Sub
+
+    Private Sub LecturaKM_Click(sender As Object, e As EventArgs) Handles LecturaKM.Click
+        llenar_llanta(frmLecturaKM, posicion_menu())
+        frmLecturaKM.ShowDialog()
+        revision_llantas_unidad(intTipo_vehiculo)
+    End Sub
+
+    Private Sub Desecho_Click(sender As Object, e As EventArgs) Handles Desecho.Click
+        llenar_llanta(frmDesechoLlantas, posicion_menu())
+        frmDesechoLlantas.ShowDialog()
+        revision_llantas_unidad(intTipo_vehiculo)
+    End Sub
+
+    Private Sub Desmontar_Click(sender As Object, e As EventArgs) Handles Desmontar.Click
+        Dim pos As Integer = posicion_menu()
+        MessageBox.Show(ws.GuardaDesmontajeLlanta(CInt(txtUnidad.Text), pos, idllantas(pos), intdallavio_session, maquina_session, usuario_session), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        revision_llantas_unidad(intTipo_vehiculo)
+    End Sub
+
+    Private Sub Asignar_Click(sender As Object, e As EventArgs) Handles Asignar.Click
+        frmAsignarLlanta.txtIDVehiculo.Text = txtUnidad.Text
+        frmAsignarLlanta.txtIDPosicion.Text = CStr(posicion_menu())
+        frmAsignarLlanta.ShowDialog()
+        revision_llantas_unidad(intTipo_vehiculo)
     End Sub
 End Class

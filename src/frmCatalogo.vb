@@ -714,7 +714,7 @@ Partial Public Class frmCatalogo
                     intcliente = dgResultados.Rows(fila).Cells("IDCLIENTE").Value.ToString
                 End If
             End If
-            If formulario_origen = "frmDesechoLlantas" Then
+            If formulario_origen = "frmOperador_DesechoLlantas" Then
                 If formulario.name = "frmDesechoLlantas" Then
                     Dim forma As frmDesechoLlantas
                     forma = formulario
@@ -738,20 +738,20 @@ Partial Public Class frmCatalogo
                     forma.txtDescripcion.Text = dgResultados.Rows(fila).Cells(1).Value.ToString
                     forma.txtKMInicial.Text = dgResultados.Rows(fila).Cells(2).Value.ToString
                     forma.txtKMFinal.Text = dgResultados.Rows(fila).Cells(3).Value.ToString
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "YellowGreen" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "YellowGreen" Then
                         forma.rdVerde.Checked = True
                     End If
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "Gold" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "Gold" Then
                         forma.rdAmarillo.Checked = True
                     End If
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "Orange" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "Orange" Then
                         forma.rdNaranja.Checked = True
                     End If
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "Tomato" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "Tomato" Then
                         forma.rdRojo.Checked = True
                     End If
                     frmCondicionesKM.chkEstatus.Enabled = True
-                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "ACTIVO" Then
+                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "ACTIVO" Then
                         forma.chkEstatus.Checked = True
                     Else
                         forma.chkEstatus.Checked = False
@@ -785,20 +785,20 @@ Partial Public Class frmCatalogo
                     forma.txtDescripcion.Text = dgResultados.Rows(fila).Cells(1).Value.ToString
                     forma.txtProf_inicial.Text = dgResultados.Rows(fila).Cells(2).Value.ToString
                     forma.txtProf_final.Text = dgResultados.Rows(fila).Cells(3).Value.ToString
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "YellowGreen" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "YellowGreen" Then
                         forma.rdVerde.Checked = True
                     End If
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "Gold" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "Gold" Then
                         forma.rdAmarillo.Checked = True
                     End If
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "Orange" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "Orange" Then
                         forma.rdNaranja.Checked = True
                     End If
-                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "Tomato" Then
+                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "Tomato" Then
                         forma.rdRojo.Checked = True
                     End If
                     forma.chkEstatus.Enabled = True
-                    If dgResultados.Rows(fila).Cells(5).Value.ToString = "ACTIVO" Then
+                    If dgResultados.Rows(fila).Cells(4).Value.ToString = "ACTIVO" Then
                         forma.chkEstatus.Checked = True
                     Else
                         forma.chkEstatus.Checked = False

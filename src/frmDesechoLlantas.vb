@@ -9,6 +9,7 @@ Public Class frmDesechoLlantas
         If e.KeyCode = Keys.F4 Then
             ' This must be set before ShowDialog so the catalog can read it once it is open.
             formulario_origen = "frmOperador_DesechoLlantas"
+            frmCatalogo.formulario = Me
             If e.KeyCode = Keys.F4 Then
                 frmCatalogo.ShowDialog()
             End If

@@ -23,6 +23,7 @@ Public Class frmLlantaHistorico
     Private Sub frmLlantaHistorico_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         formulario_origen = "frmLlantaHistorico"
         If e.KeyCode = Keys.F4 Then
+            frmCatalogo.formulario = Me
             frmCatalogo.ShowDialog()
             ' While numero is still 0 after the catalogue closes, the grid and labels are left
             ' unchanged.

@@ -31,6 +31,6 @@ Public Class frmReporteGrafica
     End Sub
 
     Private Sub cboReporte_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboReporte.SelectedIndexChanged
-
+        consulta_reporte_pie(Chart1, cboReporte.Text, Label1, Label1.Text)
     End Sub
 End Class

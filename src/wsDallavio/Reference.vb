@@ -1521,6 +1521,12 @@ Namespace wsDallavio
             Return CType(results(0),Grupos())
         End Function
         
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GuardaAsignacionLlanta", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GuardaAsignacionLlanta(ByVal idVehiculo As Integer, ByVal idPosicion As Integer, ByVal idLlanta As Integer, ByVal km As Integer, ByVal profundidad As Double, ByVal intDallavio As Integer, ByVal maquina As String, ByVal usuario As String) As String
+            Dim results() As Object = Me.Invoke("GuardaAsignacionLlanta", New Object() {idVehiculo, idPosicion, idLlanta, km, profundidad, intDallavio, maquina, usuario})
+            Return CType(results(0),String)
+        End Function
+        
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GuardaCliente_V3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GuardaCliente_V3(ByVal intDallavio As Integer, ByVal dato2 As Integer, ByVal intCliente As Integer, ByVal intArea As Integer, ByVal credito As Double, ByVal intCondicion As Integer, ByVal dato7 As Integer, ByVal nombre As String, ByVal rfc As String, ByVal intEstatus As Integer, ByVal intDallavio2 As Integer, ByVal usuario As String, ByVal maquina As String, ByVal intAutoconsumo As Integer, ByVal consumoAproximado As Decimal, ByVal tipoCliente As String, ByVal folioFianza As String, ByVal montoFianza As Double, ByVal fechaVencimientoFianza As String, ByVal usuarioWeb As String, ByVal contrasenaWeb As String) As Object
             Dim results() As Object = Me.Invoke("GuardaCliente_V3", New Object() {intDallavio, dato2, intCliente, intArea, credito, intCondicion, dato7, nombre, rfc, intEstatus, intDallavio2, usuario, maquina, intAutoconsumo, consumoAproximado, tipoCliente, folioFianza, montoFianza, fechaVencimientoFianza, usuarioWeb, contrasenaWeb})
@@ -1554,6 +1560,12 @@ Namespace wsDallavio
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GuardaDesechoLlanta", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GuardaDesechoLlanta(ByVal idVehiculo As Integer, ByVal idPosicion As Integer, ByVal idLlanta As Integer, ByVal kmFinal As Integer, ByVal profundidadFinal As Double, ByVal fecha As Date, ByVal observacion As String, ByVal intDallavio As Integer, ByVal psi As Double, ByVal idOperador As Integer, ByVal maquina As String, ByVal usuario As String) As String
             Dim results() As Object = Me.Invoke("GuardaDesechoLlanta", New Object() {idVehiculo, idPosicion, idLlanta, kmFinal, profundidadFinal, fecha, observacion, intDallavio, psi, idOperador, maquina, usuario})
+            Return CType(results(0),String)
+        End Function
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GuardaDesmontajeLlanta", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GuardaDesmontajeLlanta(ByVal idVehiculo As Integer, ByVal idPosicion As Integer, ByVal idLlanta As Integer, ByVal intDallavio As Integer, ByVal maquina As String, ByVal usuario As String) As String
+            Dim results() As Object = Me.Invoke("GuardaDesmontajeLlanta", New Object() {idVehiculo, idPosicion, idLlanta, intDallavio, maquina, usuario})
             Return CType(results(0),String)
         End Function
         
