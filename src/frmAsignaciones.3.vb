@@ -21,28 +21,44 @@ Partial Public Class frmAsignaciones
         layout.Visible = True
         layout.Enabled = True
         For pos = 1 To llantas
-            Me.Controls.Find(prefijo & "Llanta" & pos, True)(0).ContextMenuStrip = Menu_llantas
+            Dim panel As Control = Me.Controls.Find(prefijo & "Llanta" & pos, True)(0)
+            panel.ContextMenuStrip = Menu_llantas
+            RemoveHandler panel.MouseDown, AddressOf Llanta_MouseDown
+            AddHandler panel.MouseDown, AddressOf Llanta_MouseDown
             revision_llantas_asignadas(CInt(txtUnidad.Text), intdallavio_session, pos, Me.Controls.Find(prefijo & "Llanta" & pos, True)(0), Me.Controls.Find(prefijo & "lblLlanta" & pos, True)(0), Me.Controls.Find(prefijo & "lblProf" & pos, True)(0), Mensaje_cursor)
         Next
     End Sub
 
-    ''' <summary>Position of the tyre panel the context menu was opened on: TortonLlanta7 gives 7.</summary>
+    ''' <summary>The tyre panel the context menu was opened on (kept at opening: the menu forgets it once closed).</summary>
+    Dim panel_menu As Control
+
+    Private Sub Menu_llantas_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Menu_llantas.Opening
+        If Menu_llantas.SourceControl IsNot Nothing Then panel_menu = Menu_llantas.SourceControl
+    End Sub
+
+    ''' <summary>Mono leaves SourceControl empty; there the panel pressed last stands for it.</summary>
+    Private Sub Llanta_MouseDown(sender As Object, e As MouseEventArgs)
+        panel_menu = sender
+    End Sub
+
+    ''' <summary>Position of that panel: TortonLlanta7 gives 7.</summary>
     Private Function posicion_menu() As Integer
-        Return CInt(System.Text.RegularExpressions.Regex.Match(Menu_llantas.SourceControl.Name, "\d+$").Value)
+        Return CInt(System.Text.RegularExpressions.Regex.Match(panel_menu.Name, "\d+$").Value)
     End Function
 
     ''' <summary>Fills the vehicle, position, tyre, km and depth boxes that frmLecturaKM and frmDesechoLlantas read.</summary>
-    Private Sub llenar_llanta(ByVal forma As Object, ByVal pos As Integer)
-        Dim nombre As String = Menu_llantas.SourceControl.Name
+    Private Sub llenar_llanta(ByVal forma As Form, ByVal pos As Integer)
+        Dim nombre As String = panel_menu.Name
         Dim prefijo As String = nombre.Substring(0, nombre.IndexOf("Llanta"))
         Dim etiqueta As Control = Me.Controls.Find(prefijo & "lblLlanta" & pos, True)(0)
-        forma.txtIDVehiculo.Text = txtUnidad.Text
-        forma.txtVehiculo.Text = lblEconomico.Text
-        forma.txtIDPosicion.Text = CStr(pos)
-        forma.txtIDLlanta.Text = CStr(idllantas(pos))
-        forma.txtLlanta.Text = Mid(Mensaje_cursor.GetToolTip(etiqueta), InStr(Mensaje_cursor.GetToolTip(etiqueta), ",") + 1)
-        forma.txtKM.Text = etiqueta.Text
-        forma.txtProfundidad.Text = Mensaje_cursor.GetToolTip(Me.Controls.Find(prefijo & "lblProf" & pos, True)(0))
+        Dim caja = Function(n As String) forma.Controls.Find(n, True)(0)
+        caja("txtIDVehiculo").Text = txtUnidad.Text
+        caja("txtVehiculo").Text = lblEconomico.Text
+        caja("txtIDPosicion").Text = CStr(pos)
+        caja("txtIDLlanta").Text = CStr(idllantas(pos))
+        caja("txtLlanta").Text = Mid(Mensaje_cursor.GetToolTip(etiqueta), InStr(Mensaje_cursor.GetToolTip(etiqueta), ",") + 1)
+        caja("txtKM").Text = etiqueta.Text
+        caja("txtProfundidad").Text = Mensaje_cursor.GetToolTip(Me.Controls.Find(prefijo & "lblProf" & pos, True)(0))
     End Sub
 
     Private Sub LecturaKM_Click(sender As Object, e As EventArgs) Handles LecturaKM.Click

@@ -34,6 +34,9 @@ Public Class frmCatalogo_Unidades
 
         txtTipoDescripcion.Text = "Todos"
         txtVID.Text = "Todos"
+        ' Opens on the current month (the designer fixes June 2015).
+        UCalendar1.Mes = Now.Month
+        UCalendar1.year = Now.Year
         dgResultados.DataSource = Nothing
         actualiza_dias()
 
