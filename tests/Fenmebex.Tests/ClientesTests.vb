@@ -191,7 +191,7 @@ Public Class ClientesTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:="Hangs under Mono: the message box of frmEESSTAD's Guardar, pressed from a lookup handler, is never answered by Apoyo.Revisar")>
+    <Fact>
     Public Sub J15_KMsEligeEstacionYTADGuardaLaDistanciaYLaListaLaMuestra()
         EnPantalla(Sub()
                        Sesion()

@@ -5,11 +5,9 @@ Public Class FlotaTests
 
     Private Shared ReadOnly Privado As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    ''' <summary>Presses a key on the form, through its KeyDown handler (KeyPreview). frmCatalogo's pick disposes the
-    ''' dialog inside ShowDialog; Mono then leaves the calling form disabled (Windows enables it again), so it is enabled here.</summary>
+    ''' <summary>Presses a key on the form, through its KeyDown handler (KeyPreview).</summary>
     Private Shared Sub Tecla(ByVal forma As Form, ByVal tecla As Keys)
         forma.GetType().GetMethods(Privado).First(Function(m) m.Name.EndsWith("_KeyDown")).Invoke(forma, {forma, New KeyEventArgs(tecla)})
-        forma.Enabled = True
     End Sub
 
     ''' <summary>Clicks, in the lookup dialog, the row whose column holds valor.</summary>
@@ -21,18 +19,18 @@ Public Class FlotaTests
         GetType(frmCatalogo).GetMethod("dgResultados_CellContentClick", Privado).Invoke(dialogo, {grid, New DataGridViewCellEventArgs(celda.ColumnIndex, fila.Index)})
     End Sub
 
-    ''' <summary>Runs the steps on the next modal form from its own message loop, not from inside the helper's timer, so the
-    ''' message boxes and lookups they open are answered too. A failure closes the form; Comprobar throws it afterwards.</summary>
+    ''' <summary>Runs the steps on the next modal form. A failure closes the form; Comprobar throws it afterwards.</summary>
     Private Shared Sub EnDialogo(ByVal pasos As Action(Of Form))
         fallo = Nothing
-        AlAbrirDialogo = Sub(d) d.BeginInvoke(New MethodInvoker(Sub()
-                                                                   Try
-                                                                       pasos(d)
-                                                                   Catch ex As Exception
-                                                                       fallo = ex
-                                                                       d.Close()
-                                                                   End Try
-                                                               End Sub))
+        AlAbrirDialogo = Sub(d)
+                             Try
+                                 pasos(d)
+                                 If Not d.IsDisposed AndAlso d.Visible Then Throw New Exception("the dialog stayed open")
+                             Catch ex As Exception
+                                 fallo = ex
+                                 d.Close()
+                             End Try
+                         End Sub
     End Sub
 
     Private Shared fallo As Exception
@@ -52,7 +50,6 @@ Public Class FlotaTests
         f.Show()
         AlAbrirDialogo = Sub(d) Elegir(d, "ECNONOMICO", "PIPA-01")
         Pulsar(f, "Buscar")
-        f.Enabled = True
         Return f
     End Function
 
@@ -62,7 +59,6 @@ Public Class FlotaTests
         GetType(Control).GetMethod("OnMouseDown", Privado).Invoke(panel, {New MouseEventArgs(MouseButtons.Right, 1, 3, 3, 0)})
         f.Menu_llantas.Show(panel, New System.Drawing.Point(3, 3))
         opcion.PerformClick()
-        Application.DoEvents()
     End Sub
 
     <Fact>
@@ -106,7 +102,7 @@ Public Class FlotaTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:="Hangs under Mono: the message box opened from within the modal frmAsignarLlanta is not answered by the test helper yet")>
+    <Fact>
     Public Sub J60_AsignarMontaLaLlantaElegidaConF4EnLaPosicion()
         EnPantalla(Sub()
                        Dim f = Asignaciones()
@@ -128,7 +124,7 @@ Public Class FlotaTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:="Hangs under Mono: the message box opened from within the modal frmLecturaKM is not answered by the test helper yet")>
+    <Fact>
     Public Sub J61_LecturaKmGuardaKmYProfundidadYRechazaUnaProfundidadMayor()
         EnPantalla(Sub()
                        Dim f = Asignaciones()
@@ -139,6 +135,7 @@ Public Class FlotaTests
                                             l.txtProfundidadFinal.Text = "12"
                                             l.txtPSI.Text = "100"
                                             l.txtObservacion.Text = "REVISION"
+                                            l.dtFecha.Value = Date.Today
                                             Pulsar(l, "Guardar")
                                             Assert.Equal("La Profundiad final no puede ser mayor al actual en el sistema!", l.MensajeError.GetError(l.txtProfundidad))
                                             l.txtProfundidadFinal.Text = "8.5"
@@ -169,7 +166,7 @@ Public Class FlotaTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:="Hangs under Mono: the lookup and message box opened from within the modal frmDesechoLlantas are not answered by the test helper yet")>
+    <Fact>
     Public Sub J63_DesechoConOperadorPorF4DesechaLaLlanta()
         EnPantalla(Sub()
                        Dim f = Asignaciones()
@@ -183,6 +180,7 @@ Public Class FlotaTests
                                             l.txtProfundidadFinal.Text = "17"
                                             l.txtPSI.Text = "90"
                                             l.txtObservacion.Text = "CORTADA"
+                                            l.dtFecha.Value = Date.Today
                                             Pulsar(l, "Guardar")
                                             Assert.Equal("La Profundidad Final incorrecto!", l.MensajeError.GetError(l.txtProfundidadFinal))
                                             l.txtProfundidadFinal.Text = "3"
@@ -334,7 +332,7 @@ Public Class FlotaTests
                    End Sub)
     End Sub
 
-    <Fact(Skip:="Mono DataVisualization: DataPoint is not implemented, so consulta_reporte_pie cannot run here")>
+    <Fact>
     Public Sub J69_GraficaDibujaElPastelDelCatalogoElegido()
         EnPantalla(Sub()
                        Sesion()
