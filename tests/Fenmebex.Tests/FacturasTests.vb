@@ -6,7 +6,7 @@ Public Class FacturasTests
     ''' <summary>A remisión waiting to be invoiced (status 2) for customer 1, diesel.</summary>
     Private Function NuevaRemision(litros As Double, Optional tipo As Integer = 2) As Integer
         Dim id = Almacen.SiguienteId("Salidas", "intSalida")
-        Almacen.Inserta("Salidas", New With {.intSalida = id, .intDallavio = 1, litros, .intCombustible = 1, .intcliente = 1, .inttipoRemision = tipo, .intestatusremision = 2, .dblfactura = 0.0, .strletrafolio = ""})
+        Almacen.Inserta("Salidas", New With {.intSalida = id, .intDallavio = 1, litros, .intCombustible = 1, .intcliente = 1, .inttipoRemision = tipo, .intestatusremision = 2, .dblfactura = 0.0, .strletrafolio = "", .fecha_remision = Date.Today, .fecha_entrega = Date.Today, .nombre_cliente = "TRANSPORTES DEL NORTE SA DE CV", .nombre_combustible = "DIESEL", .dblRetencionflete = 4.0})
         Return id
     End Function
 
@@ -56,29 +56,21 @@ Public Class FacturasTests
                        Dim id = NuevaRemision(1000)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       ' What F4's pick (frmCatalogo, remisiones por facturar) sets:
-                       f.txtID.Text = CStr(id)
-                       intcliente = 1
-                       factor_retencion_flete = 4
-                       inttipoRemision = 2
-                       ' What F5's pick (the customer's branch) sets, with its preview lines:
-                       clientearea = 1
-                       f.txtSucursal.Text = "TRANSPORTES DEL NORTE PATIO MONTERREY"
-                       f.lblFlete.Text = "100"
-                       llenar_factura_remision(f.dgFactura, 100, 0, 0.04, id, False, maquina_session, usuario_session, "", "", "", 1, 0, 0)
-                       Assert.Equal({"DIESEL", "FLETE"}, CType(f.dgFactura.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r!Descripcion)).ToArray())
+                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
+                       Con(f, "frmRemision_KeyDown", Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
+                       Assert.Equal({"DIESEL", "FLETE", "MANIOBRA"}, CType(f.dgFactura.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r!Descripcion)).ToArray())
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
                        Dim dir = Carpeta()
                        Dim reporte As DataTable = Nothing
                        VerReporteYGuardar(IO.Path.Combine(dir, "AAA010101AAA-A-" & folio & ".xml"), Sub(t) reporte = t)
-                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
+                       Pulsar(f, "Fact.Litros")
                        Assert.Contains("Remision " & id & " Facturada en Documento Serie: A Factura " & folio, Mensajes)
                        Assert.Equal(CStr(folio), reporte.Rows(0)!NoFactura)
-                       Assert.Equal(2, reporte.Rows.Count)
+                       Assert.Equal(3, reporte.Rows.Count)
                        Dim fac = Factura("A", folio)
-                       ' 1000 L at 22.5 with IVA -> 19396.60 + freight 100; retention 4% of the freight.
-                       Assert.Equal(19396.6 + 100, CDbl(fac!subtotal), 2)
-                       Assert.Equal(19396.6 + 100 + (19396.6 + 100) * 0.16 - 4, CDbl(fac!total), 1)
+                       ' 1000 L at 22.5 with IVA -> 19396.60 + the branch's freight 0.50 and handling 0.25; retention 4% of the freight.
+                       Assert.Equal(19396.6 + 0.75, CDbl(fac!subtotal), 2)
+                       Assert.Equal((19396.6 + 0.75) * 1.16 - 0.02, CDbl(fac!total), 1)
                        Assert.Equal(3, CInt(Remision(id)!intestatusremision))
                        Assert.Equal(folio, CInt(Remision(id)!dblfactura))
                        Assert.Contains("<Comprobante", IO.File.ReadAllText(IO.Path.Combine(dir, "AAA010101AAA-A-" & folio & ".xml")))
@@ -94,7 +86,8 @@ Public Class FacturasTests
                        Dim id = NuevaRemision(500)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       f.txtID.Text = CStr(id)
+                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
+                       ' The invoicing buttons only appear once a branch is picked.
                        Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
                        Assert.Contains("Favor de seleccionar la sucursal", Mensajes)
                        Assert.Equal(2, CInt(Remision(id)!intestatusremision))
@@ -109,11 +102,11 @@ Public Class FacturasTests
                        Dim id = NuevaRemision(800)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       f.txtID.Text = CStr(id)
+                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
                        f.txtLitros.Text = "750"
                        Llamar(f, "Label7_Click", f, EventArgs.Empty)
                        Assert.Equal(750, CDbl(Remision(id)!litros))
-                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Canc Remisión")
+                       Pulsar(f, "Canc Remisión")
                        Assert.Contains("Remisión " & id & " desmarcada", Mensajes)
                        Assert.Equal(1, CInt(Remision(id)!intestatusremision))
                        f.Close()
@@ -126,20 +119,18 @@ Public Class FacturasTests
                        Sesion()
                        Dim f As New frmFacturacionDirecta
                        f.Show()
-                       ' What the F1 (customer), F2 (branch) and F3/F4 (products) picks set:
-                       intcliente = 2
-                       f.txtID.Text = "2"
-                       clientearea = 2
-                       f.txtSucursal.Text = "ESTACION LAS PALMAS CARRETERA"
-                       f.lblP1.Text = "1" : f.txtCantidad1.Text = "100"
-                       f.lblP2.Text = "2" : f.txtCantidad2.Text = "200"
-                       Llamar(f, "actualiza_grid")
+                       Con(f, "frmRemision_KeyDown", Keys.F1, "NOMBRE", "ESTACION LAS PALMAS")
+                       Con(f, "frmRemision_KeyDown", Keys.F2, "strNomarea", "ESTACION LAS PALMAS CARRETERA")
+                       Con(f, "frmRemision_KeyDown", Keys.F3, "DESCRIPCION", "DIESEL")
+                       f.txtCantidad1.Text = "100"
+                       Con(f, "frmRemision_KeyDown", Keys.F4, "DESCRIPCION", "GASOLINA MAGNA")
                        Assert.Equal(2, CType(f.dgFactura.DataSource, DataTable).Rows.Count)
+                       f.txtCantidad2.Text = "200"
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "F").First()!ultimo_folio) + 1
                        Dim dir = Carpeta()
                        Dim reporte As DataTable = Nothing
                        VerReporteYGuardar(IO.Path.Combine(dir, "directa.xml"), Sub(t) reporte = t)
-                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
+                       Pulsar(f, "Fact.Litros")
                        Assert.Contains("Factura realizada en Documento Serie: F Factura " & folio, Mensajes)
                        Assert.Equal(2, reporte.Rows.Count)
                        Dim fac = Factura("F", folio)
@@ -182,9 +173,9 @@ Public Class FacturasTests
                                             lineas = CType(d, frmEstructuraPrecio).dgResultados.DataSource
                                             d.Close()
                                         End Sub
-                       Llamar(f, "BarraMenu_ClickBoton", "Est.Precio")
+                       Pulsar(f, "Est.Precio")
                        Assert.Equal("DIESEL", CType(lineas, wsDallavio.EstructuraPrecio())(0).descripcion)
-                       Llamar(f, "BarraMenu_ClickBoton", "Cancelar")
+                       Pulsar(f, "Cancelar")
                        Assert.Contains("Factura A-" & folio & " cancelada", Mensajes)
                        Assert.Equal(1, CInt(Factura("A", folio)!cancelado))
                        Assert.Equal(2, CInt(Remision(id)!intestatusremision))
@@ -213,7 +204,7 @@ Public Class FacturasTests
                                             reporte = CType(RG.Reports.frmViewer.Ultimo.Datos, DataTable)
                                             visor.Close()
                                         End Sub
-                       Llamar(f, "BarraMenu_ClickBoton", "Imprimir")
+                       Pulsar(f, "Imprimir")
                        Assert.Contains("Factura A-" & folio & " reenviada a compras@palmas.demo.local", Mensajes)
                        Assert.Equal("TRANSPORTES DEL NORTE SA DE CV", reporte.Rows(0)!NomCliente)
                        f.Close()
@@ -245,7 +236,7 @@ Public Class FacturasTests
                        c.Show()
                        c.txtFolio.Text = CStr(folio)
                        c.txtLetraFolio.Text = "NC"
-                       Llamar(c, "BarraMenu_ClickBoton", "Consultar")
+                       Pulsar(c, "Consultar")
                        Assert.Equal("1,160.00", c.txtMontoNota.Text)
                        Pulsar(c, "Cancelar")
                        Assert.Contains("Nota NC-" & folio & " eliminada", Mensajes)
@@ -276,6 +267,16 @@ Public Class FacturasTests
         Llamar(c, "dgResultados_CellContentClick", c.dgResultados, New DataGridViewCellEventArgs(c.dgResultados.CurrentCell.ColumnIndex, c.dgResultados.CurrentCell.RowIndex))
     End Sub
 
+    ''' <summary>Presses an F-key on the form and picks the lookup's row whose column holds valor.</summary>
+    Private Sub Con(f As Form, manejador As String, tecla As Keys, columna As String, valor As String)
+        AlAbrirDialogo = Sub(d) Elegir(d, columna, valor)
+        Try
+            Me.Tecla(f, manejador, tecla)
+        Catch ex As Exception
+            Throw New Exception(String.Join(" | ", Mensajes), ex)
+        End Try
+    End Sub
+
     Private Sub Hasta(condicion As Func(Of Boolean), Optional ms As Integer = 15000)
         Dim fin = Date.Now.AddMilliseconds(ms)
         Do Until condicion() OrElse Date.Now > fin
@@ -288,13 +289,16 @@ Public Class FacturasTests
         EnPantalla(Sub()
                        Sesion()
                        Dim id = NuevaRemision(3785.411784)
+                       ' A branch of the customer invoiced in gallons.
+                       Dim areas = Almacen.Tabla("ClientesAreas"), galones = areas.NewRow()
+                       galones.ItemArray = Almacen.Filas("ClientesAreas", Function(r) r!id = 1).First().ItemArray
+                       galones!id = Almacen.SiguienteId("ClientesAreas", "id") : galones!nombre = "TRANSPORTES DEL NORTE PATIO GALONES" : galones!dblFacGalones = 1
+                       areas.Rows.Add(galones)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       f.txtID.Text = CStr(id)
-                       intcliente = 1
-                       clientearea = 1
-                       f.txtSucursal.Text = "TRANSPORTES DEL NORTE PATIO MONTERREY"
-                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Config")
+                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
+                       Con(f, "frmRemision_KeyDown", Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO GALONES")
+                       Pulsar(f, "Config")
                        Dim config As frmAdicionalFactura = Fenmebex.My.MyProject.Forms.frmAdicionalFactura
                        Assert.Equal("Corresponde a Remisión: #" & id, config.txtObservacion.Text)
                        config.txtFormaPago.Text = "CHEQUE"
@@ -304,7 +308,7 @@ Public Class FacturasTests
                        Pulsar(config, "Listo")
                        Assert.Equal("1", generar_factura)
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
-                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Galones")
+                       Pulsar(f, "Fact.Galones")
                        generar_factura = "0"
                        Assert.Contains("Los archivos se mandaran por correo hasta que se emitan!", Mensajes)
                        Dim fac = Factura("A", folio)
@@ -332,13 +336,11 @@ Public Class FacturasTests
                        Dim listadas = CType(f.dgResultados.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList()
                        Assert.Contains(a, listadas)
                        Assert.Contains(b, listadas)
-                       ' What F5's pick (the customer's branch) sets:
-                       clientearea = 1
-                       f.txtSucursal.Text = "TRANSPORTES DEL NORTE PATIO MONTERREY"
+                       Con(f, "frmCapturaNotas_KeyDown", Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
                        f.txtImporteAFacturar.Text = "3000"
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
                        VerReporteYGuardar(IO.Path.Combine(Carpeta(), "consigna.xml"), Sub(t) Assert.Equal(CStr(folio), t.Rows(0)!NoFactura))
-                       Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Facturar")
+                       Pulsar(f, "Facturar")
                        Assert.Contains("Factura Serie: A Factura " & folio, Mensajes)
                        Assert.Equal(3000, CDbl(Factura("A", folio)!total), 1)
                        Dim cargos = Almacen.Filas("ConsignacionFacturada", Function(r) r!folio = folio)
@@ -366,7 +368,7 @@ Public Class FacturasTests
                        Dim ruta = Application.StartupPath & "\XAXX010101000-A-" & folio
                        IO.File.Delete(ruta & ".xml")
                        AlAbrirDialogo = Sub(d) Guardar(d, ruta & ".xml")
-                       Llamar(f, "BarraMenu_ClickBoton", "Archivos")
+                       Pulsar(f, "Archivos")
                        Assert.Contains("Archivo guardado exitosamente!", Mensajes)
                        Hasta(Function() correo.IsCompleted)
                        Assert.True(correo.IsCompleted, String.Join(" | ", Mensajes))
