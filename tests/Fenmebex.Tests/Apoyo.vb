@@ -115,6 +115,11 @@ Public Module Apoyo
         Return padre.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controles(c)))
     End Function
 
+    ''' <summary>Presses a key on the form as the keyboard does (KeyPreview hands it to the form's KeyDown).</summary>
+    Public Sub Tecla(ByVal formulario As Form, ByVal tecla As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(formulario, {New KeyEventArgs(tecla)})
+    End Sub
+
     ''' <summary>Presses the toolbar button with that caption, as a user would.</summary>
     Public Sub Pulsar(ByVal formulario As Form, ByVal boton As String)
         Dim b = Controles(formulario).OfType(Of Button)().FirstOrDefault(Function(c) c.Text = boton AndAlso TypeOf c.Parent IsNot Form)

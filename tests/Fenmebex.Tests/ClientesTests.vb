@@ -3,10 +3,6 @@ Imports Servidor
 
 Public Class ClientesTests
 
-    Private Shared Sub Tecla(ByVal forma As Form, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(forma, {New KeyEventArgs(k)})
-    End Sub
-
     ''' <summary>Clicks, in the open frmCatalogo, the row whose cell in columna holds valor: on the cell in column clicEn, else on that cell, else on the row's first visible one.</summary>
     Private Shared Sub Clic(ByVal d As Form, ByVal columna As String, ByVal valor As String, Optional ByVal clicEn As String = Nothing)
         Dim cat = CType(d, frmCatalogo)

@@ -23,10 +23,6 @@ Public Class FacturasTests
         objeto.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(objeto, args)
     End Sub
 
-    Private Sub Tecla(f As Form, manejador As String, tecla As Keys)
-        Llamar(f, manejador, f, New KeyEventArgs(tecla))
-    End Sub
-
     ''' <summary>Next modal: the report host (checked and closed), then the save dialog answered with ruta.</summary>
     Private Sub VerReporteYGuardar(ruta As String, filas As Action(Of DataTable))
         AlAbrirDialogo = Sub(visor)
@@ -56,8 +52,8 @@ Public Class FacturasTests
                        Dim id = NuevaRemision(1000)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
-                       Con(f, "frmRemision_KeyDown", Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
+                       Con(f, Keys.F4, "Salida", CStr(id))
+                       Con(f, Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
                        Assert.Equal({"DIESEL", "FLETE", "MANIOBRA"}, CType(f.dgFactura.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r!Descripcion)).ToArray())
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
                        Dim dir = Carpeta()
@@ -86,7 +82,7 @@ Public Class FacturasTests
                        Dim id = NuevaRemision(500)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
+                       Con(f, Keys.F4, "Salida", CStr(id))
                        ' The invoicing buttons only appear once a branch is picked.
                        Llamar(f, "CtrBarraMenusDinamico1_ClickBoton", "Fact.Litros")
                        Assert.Contains("Favor de seleccionar la sucursal", Mensajes)
@@ -102,7 +98,7 @@ Public Class FacturasTests
                        Dim id = NuevaRemision(800)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
+                       Con(f, Keys.F4, "Salida", CStr(id))
                        f.txtLitros.Text = "750"
                        Llamar(f, "Label7_Click", f, EventArgs.Empty)
                        Assert.Equal(750, CDbl(Remision(id)!litros))
@@ -119,11 +115,11 @@ Public Class FacturasTests
                        Sesion()
                        Dim f As New frmFacturacionDirecta
                        f.Show()
-                       Con(f, "frmRemision_KeyDown", Keys.F1, "NOMBRE", "ESTACION LAS PALMAS")
-                       Con(f, "frmRemision_KeyDown", Keys.F2, "strNomarea", "ESTACION LAS PALMAS CARRETERA")
-                       Con(f, "frmRemision_KeyDown", Keys.F3, "DESCRIPCION", "DIESEL")
+                       Con(f, Keys.F1, "NOMBRE", "ESTACION LAS PALMAS")
+                       Con(f, Keys.F2, "strNomarea", "ESTACION LAS PALMAS CARRETERA")
+                       Con(f, Keys.F3, "DESCRIPCION", "DIESEL")
                        f.txtCantidad1.Text = "100"
-                       Con(f, "frmRemision_KeyDown", Keys.F4, "DESCRIPCION", "GASOLINA MAGNA")
+                       Con(f, Keys.F4, "DESCRIPCION", "GASOLINA MAGNA")
                        Assert.Equal(2, CType(f.dgFactura.DataSource, DataTable).Rows.Count)
                        f.txtCantidad2.Text = "200"
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "F").First()!ultimo_folio) + 1
@@ -162,7 +158,7 @@ Public Class FacturasTests
                                             Llamar(c, "dgResultados_CellContentClick", c.dgResultados, New DataGridViewCellEventArgs(0, c.dgResultados.CurrentCell.RowIndex))
                                             d.Close()
                                         End Sub
-                       Tecla(f, "frmFacturaCancelacion_KeyDown", Keys.F4)
+                       Tecla(f, Keys.F4)
                        Assert.Equal("A", f.txtLetraFolio.Text)
                        f.txtFolio.Text = CStr(folio)
                        Llamar(f, "buscar_factura")
@@ -268,10 +264,10 @@ Public Class FacturasTests
     End Sub
 
     ''' <summary>Presses an F-key on the form and picks the lookup's row whose column holds valor.</summary>
-    Private Sub Con(f As Form, manejador As String, tecla As Keys, columna As String, valor As String)
+    Private Sub Con(f As Form, tecla As Keys, columna As String, valor As String)
         AlAbrirDialogo = Sub(d) Elegir(d, columna, valor)
         Try
-            Me.Tecla(f, manejador, tecla)
+            Apoyo.Tecla(f, tecla)
         Catch ex As Exception
             Throw New Exception(String.Join(" | ", Mensajes), ex)
         End Try
@@ -296,8 +292,8 @@ Public Class FacturasTests
                        areas.Rows.Add(galones)
                        Dim f As New frmFacturacionXRemision
                        f.Show()
-                       Con(f, "frmRemision_KeyDown", Keys.F4, "Salida", CStr(id))
-                       Con(f, "frmRemision_KeyDown", Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO GALONES")
+                       Con(f, Keys.F4, "Salida", CStr(id))
+                       Con(f, Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO GALONES")
                        Pulsar(f, "Config")
                        Dim config As frmAdicionalFactura = Fenmebex.My.MyProject.Forms.frmAdicionalFactura
                        Assert.Equal("Corresponde a Remisión: #" & id, config.txtObservacion.Text)
@@ -332,11 +328,11 @@ Public Class FacturasTests
                        Dim f As New frmFacturacionConsignacion
                        f.Show()
                        AlAbrirDialogo = Sub(d) Elegir(d, "NOMBRE", "TRANSPORTES DEL NORTE SA DE CV")
-                       Tecla(f, "frmCapturaNotas_KeyDown", Keys.F4)
+                       Tecla(f, Keys.F4)
                        Dim listadas = CType(f.dgResultados.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList()
                        Assert.Contains(a, listadas)
                        Assert.Contains(b, listadas)
-                       Con(f, "frmCapturaNotas_KeyDown", Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
+                       Con(f, Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
                        f.txtImporteAFacturar.Text = "3000"
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
                        VerReporteYGuardar(IO.Path.Combine(Carpeta(), "consigna.xml"), Sub(t) Assert.Equal(CStr(folio), t.Rows(0)!NoFactura))

@@ -5,11 +5,6 @@ Public Class FlotaTests
 
     Private Shared ReadOnly Privado As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    ''' <summary>Presses a key on the form, through its KeyDown handler (KeyPreview).</summary>
-    Private Shared Sub Tecla(ByVal forma As Form, ByVal tecla As Keys)
-        forma.GetType().GetMethods(Privado).First(Function(m) m.Name.EndsWith("_KeyDown")).Invoke(forma, {forma, New KeyEventArgs(tecla)})
-    End Sub
-
     ''' <summary>Clicks, in the lookup dialog, the row whose column holds valor.</summary>
     Private Shared Sub Elegir(ByVal dialogo As Form, ByVal columna As String, ByVal valor As String)
         Dim grid = CType(dialogo, frmCatalogo).dgResultados

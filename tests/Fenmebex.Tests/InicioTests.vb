@@ -93,7 +93,7 @@ Public Class InicioTests
         IO.File.WriteAllText(exe & ".config", Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(exe & ".config"), "127\.0\.0\.1:\d+", "127.0.0.1:" & Puerto))
         Using programa = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
             Threading.Thread.Sleep(6000)
-            For Each tecla In teclas
+            For Each tecla As String In teclas
                 Process.Start("xdotool", "key " & tecla).WaitForExit()
                 Threading.Thread.Sleep(4000)
             Next

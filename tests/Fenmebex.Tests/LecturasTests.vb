@@ -3,11 +3,6 @@ Imports Fenmebex.wsDallavio
 
 Public Class LecturasTests
 
-    ''' <summary>Presses an F-key on the form.</summary>
-    Private Shared Sub Tecla(ByVal f As Form, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
-    End Sub
-
     ''' <summary>Clicks the grid row whose column holds valor, as a user picks it, through the form's click handler.</summary>
     Private Shared Sub ClicFila(ByVal f As Form, ByVal dg As DataGridView, ByVal columna As String, ByVal valor As String)
         Dim fila = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(columna).Value) = valor)

@@ -2,12 +2,6 @@ Imports System.Reflection
 
 Public Class PistoleosTests
 
-    ''' <summary>Presses a key on the form as the keyboard does (KeyPreview hands it to the form's KeyDown).</summary>
-    Private Shared Sub Tecla(ByVal f As Form, ByVal tecla As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>In the lookup (frmCatalogo), clicks the row whose column holds that value.</summary>
     Private Shared Function Elegir(ByVal columna As String, ByVal valor As String) As Action(Of Form)
         Return Sub(d)

@@ -8,10 +8,6 @@ Public Class RemisionesTests
         c.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    Private Shared Sub Tecla(f As Form, k As Keys)
-        Disparar(f, "OnKeyDown", New KeyEventArgs(k))
-    End Sub
-
     ''' <summary>Runs a dialog's action; what fails inside it closes the dialog and is raised in the test (Revisado).</summary>
     Private Shared Function Dialogo(accion As Action(Of Form)) As Action(Of Form)
         Return Sub(d)

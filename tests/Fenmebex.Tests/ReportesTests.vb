@@ -19,11 +19,6 @@ Public Class ReportesTests
         Return CType(v.Datos, DataTable).Rows.Cast(Of DataRow).ToList()
     End Function
 
-    Private Shared Sub Tecla(f As Form, tecla As Keys)
-        Dim m = f.GetType().GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).First(Function(x) x.Name.EndsWith("_KeyDown"))
-        m.Invoke(f, {f, New KeyEventArgs(tecla)})
-    End Sub
-
     ''' <summary>On the next lookup dialog, clicks the row whose column has that value.</summary>
     Private Shared Sub Elegir(columna As String, valor As String)
         AlAbrirDialogo = Sub(d)
