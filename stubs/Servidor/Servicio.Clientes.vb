@@ -5,10 +5,6 @@ Imports Fenmebex.wsDallavio
 
 Partial Public Class Servicio
 
-    Private Shared Function NombreDe(tabla As String, clave As String, id As Integer, columna As String) As String
-        Return Almacen.Filas(tabla, Function(r) CInt(r(clave)) = id).Select(Function(r) CStr(r(columna))).FirstOrDefault()
-    End Function
-
     ''' <summary>intCliente 0 adds the customer; otherwise updates it. Answers the customer id.</summary>
     Public Function GuardaCliente_V3(intDallavio As Integer, dato2 As Integer, intCliente As Integer, intArea As Integer, credito As Double, intCondicion As Integer, dato7 As Integer, nombre As String, rfc As String, intEstatus As Integer, intDallavio2 As Integer, usuario As String, maquina As String, intAutoconsumo As Integer, consumoAproximado As Decimal, tipoCliente As String, folioFianza As String, montoFianza As Double, fechaVencimientoFianza As String, usuarioWeb As String, contrasenaWeb As String) As Object
         ' The short date comes in the caller's culture: es-MX (the program sets it on its invoicing forms) or the machine's.
@@ -18,9 +14,10 @@ Partial Public Class Servicio
         If fila Is Nothing Then fila = Almacen.Inserta("Clientes", New With {.id = Almacen.SiguienteId("Clientes", "id"), .intDallavio = intDallavio})
         fila!rfc = rfc : fila!nombre = nombre : fila!dblCreditoAutorizado = credito : fila!intAutoConsumo = intAutoconsumo
         fila!intEstatus = intEstatus : fila!intCondCredito = intCondicion : fila!TipoCliente = tipoCliente
-        fila!nombre_condicion = NombreDe("CondicionesClientes", "intCondicion", intCondicion, "nombre")
-        fila!nombre_estatus = NombreDe("EstatusClientes", "intEstatus", intEstatus, "strNombre")
-        fila!nombre_autoconsumo = If(NombreDe("AutoconsumosCliente", "ID", intAutoconsumo, "NOMBRE"), "NO")
+        fila!nombre_condicion = Servicio.Nombre("CondicionesClientes", "intCondicion", intCondicion, "nombre")
+        fila!nombre_estatus = Servicio.Nombre("EstatusClientes", "intEstatus", intEstatus, "strNombre")
+        Dim autoconsumo = Servicio.Nombre("AutoconsumosCliente", "ID", intAutoconsumo, "NOMBRE")
+        fila!nombre_autoconsumo = If(autoconsumo = "", "NO", autoconsumo)
         fila!ConsumoAproximado = consumoAproximado : fila!strFolioFianza = folioFianza : fila!dblMontoFianza = montoFianza
         fila!datFechaVencimientoFianza = vence : fila!strusuarioweb = usuarioWeb : fila!strcontrasenaweb = contrasenaWeb
         Return CStr(fila!id)
@@ -34,11 +31,11 @@ Partial Public Class Servicio
         Dim valores As New Dictionary(Of String, Object) From {
             {"intDepto", intDepto}, {"nombre", sucursal}, {"strnomdepto", filial}, {"strnombrefiscal", nombreFiscal}, {"direccion", direccion},
             {"strColonia", colonia}, {"strCP", codigoPostal}, {"entrecalle", entreCalle}, {"ycalle", yCalle}, {"intciudad", intCiudad},
-            {"nombre_ciudad", NombreDe("ClientesCiudades", "intCiudad", intCiudad, "nombre")}, {"strTelefono", telefono}, {"strfax", fax},
-            {"strEmail", email}, {"intvendedor", intVendedor}, {"nombre_vendedor", NombreDe("Vendedores", "intid", intVendedor, "nombre")},
+            {"nombre_ciudad", Servicio.Nombre("ClientesCiudades", "intCiudad", intCiudad, "nombre")}, {"strTelefono", telefono}, {"strfax", fax},
+            {"strEmail", email}, {"intvendedor", intVendedor}, {"nombre_vendedor", Servicio.Nombre("Vendedores", "intid", intVendedor, "nombre")},
             {"strrfc", rfc}, {"strcuenta", cuentaPago}, {"cuenta_pago", cuentaPago}, {"strContacto", contacto}, {"centrifugado", centrifugado},
-            {"flete", flete}, {"maniobra", maniobras}, {"comision", comision}, {"intbanco", intBanco}, {"nombre_banco", NombreDe("Bancos", "intBanco", intBanco, "strnombre")},
-            {"intZonaCob", intZonaCobranza}, {"nombre_zonacobranza", NombreDe("ZonasCobranza", "intid", intZonaCobranza, "nombre")},
+            {"flete", flete}, {"maniobra", maniobras}, {"comision", comision}, {"intbanco", intBanco}, {"nombre_banco", Servicio.Nombre("Bancos", "intBanco", intBanco, "strnombre")},
+            {"intZonaCob", intZonaCobranza}, {"nombre_zonacobranza", Servicio.Nombre("ZonasCobranza", "intid", intZonaCobranza, "nombre")},
             {"forma_pago", formaPago}, {"FleteFijo", fleteFijo}, {"dblManiobraFija", maniobraFija}, {"dblManiobraAparte", maniobraAparte},
             {"dblAvisoCancelacion", avisoCancelacion}, {"dblFacGalones", facturaGalones}, {"interior", interior}, {"exterior", exterior},
             {"strnumerocuenta", noCuenta}, {"strclabe", clabe}, {"streess", eess}, {"dblDescuentoPorcentualFlete", descFlete},
@@ -124,7 +121,7 @@ Partial Public Class Servicio
             fila = Almacen.Inserta("Productos", New With {.id = nuevo, .intDallavio = intDallavio, .original = nuevo})
         End If
         fila!descripcion = descripcion : fila!activo = If(estatus = 1, "ACTIVO", "INACTIVO") : fila!intunidad = idUnidad
-        fila!nombre_unidad = NombreDe("Unidades", "id", idUnidad, "descripcion") : fila!precio = precio : fila!ieps = ieps
+        fila!nombre_unidad = Servicio.Nombre("Unidades", "id", idUnidad, "descripcion") : fila!precio = precio : fila!ieps = ieps
         fila!ieps_acreditable = iepsAcreditable : fila!impuesto_ambiental = impuestoAmbiental : fila!factor_merma = factorMerma
         Return "Producto " & CStr(fila!id) & " guardado"
     End Function
