@@ -297,33 +297,27 @@ Public Class FlotaTests
     Public Sub J68_CalendarioDeUnidadesMuestraMovidasEInmovilesPorDiaYFiltra()
         EnPantalla(Sub()
                        Sesion()
-                       Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
-                       Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-MX")
-                       Try
-                           ' PIPA-01 (ITLOG number 1) loads fuel today; CAM-02 does not.
-                           Almacen.Inserta("ITLOG", New With {.ID_REGISTRO = 9001, .intDallavio = 1, .FECHA_TRANSACCION = Date.Now, .NUMERO_VEHICULO = 1})
-                           Dim f = Fenmebex.My.MyProject.Forms.frmCatalogo_Unidades
-                           f.Show()
-                           Dim hoy = Function() Controles(f.UCalendar1).OfType(Of UDia)().First(Function(d) d.Dia = Date.Today.Day)
-                           Assert.Equal({1.0, 1.0}, {hoy().Terminados, hoy().Cancelados})
-                           hoy().GetType().GetMethod("TableLayoutPanel1_Click", Privado).Invoke(hoy(), {hoy(), EventArgs.Empty})
-                           Assert.Equal({"PIPA-01"}, f.dgResultados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Economico").Value)).ToArray())
-                           f.Button1.PerformClick()
-                           Assert.Equal(Date.Today.AddMonths(1).Month, f.UCalendar1.Mes)
-                           f.Button2.PerformClick()
-                           Assert.Equal(Date.Today.Month, f.UCalendar1.Mes)
-                           AlAbrirDialogo = Sub(c) Elegir(c, "DESCRIPCION", "CAMIONETA")
-                           Tecla(f, Keys.F5)
-                           Assert.Equal({0.0, 1.0}, {hoy().Terminados, hoy().Cancelados})
-                           f.GetType().GetMethod("Label10_Click", Privado).Invoke(f, {f.Label10, EventArgs.Empty})
-                           AlAbrirDialogo = Sub(c) Elegir(c, "ECNONOMICO", "PIPA-01")
-                           Tecla(f, Keys.F4)
-                           Assert.Equal("PIPA-01", f.txtVID.Text)
-                           Assert.Equal({1.0, 0.0}, {hoy().Terminados, hoy().Cancelados})
-                           f.Close()
-                       Finally
-                           Threading.Thread.CurrentThread.CurrentCulture = cultura
-                       End Try
+                       ' PIPA-01 (ITLOG number 1) loads fuel today; CAM-02 does not.
+                       Almacen.Inserta("ITLOG", New With {.ID_REGISTRO = 9001, .intDallavio = 1, .FECHA_TRANSACCION = Date.Now, .NUMERO_VEHICULO = 1})
+                       Dim f = Fenmebex.My.MyProject.Forms.frmCatalogo_Unidades
+                       f.Show()
+                       Dim hoy = Function() Controles(f.UCalendar1).OfType(Of UDia)().First(Function(d) d.Dia = Date.Today.Day)
+                       Assert.Equal({1.0, 1.0}, {hoy().Terminados, hoy().Cancelados})
+                       hoy().GetType().GetMethod("TableLayoutPanel1_Click", Privado).Invoke(hoy(), {hoy(), EventArgs.Empty})
+                       Assert.Equal({"PIPA-01"}, f.dgResultados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Economico").Value)).ToArray())
+                       f.Button1.PerformClick()
+                       Assert.Equal(Date.Today.AddMonths(1).Month, f.UCalendar1.Mes)
+                       f.Button2.PerformClick()
+                       Assert.Equal(Date.Today.Month, f.UCalendar1.Mes)
+                       AlAbrirDialogo = Sub(c) Elegir(c, "DESCRIPCION", "CAMIONETA")
+                       Tecla(f, Keys.F5)
+                       Assert.Equal({0.0, 1.0}, {hoy().Terminados, hoy().Cancelados})
+                       f.GetType().GetMethod("Label10_Click", Privado).Invoke(f, {f.Label10, EventArgs.Empty})
+                       AlAbrirDialogo = Sub(c) Elegir(c, "ECNONOMICO", "PIPA-01")
+                       Tecla(f, Keys.F4)
+                       Assert.Equal("PIPA-01", f.txtVID.Text)
+                       Assert.Equal({1.0, 0.0}, {hoy().Terminados, hoy().Cancelados})
+                       f.Close()
                    End Sub)
     End Sub
 
