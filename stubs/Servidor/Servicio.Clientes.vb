@@ -7,9 +7,9 @@ Partial Public Class Servicio
 
     ''' <summary>intCliente 0 adds the customer; otherwise updates it. Answers the customer id.</summary>
     Public Function GuardaCliente_V3(intDallavio As Integer, dato2 As Integer, intCliente As Integer, intArea As Integer, credito As Double, intCondicion As Integer, dato7 As Integer, nombre As String, rfc As String, intEstatus As Integer, intDallavio2 As Integer, usuario As String, maquina As String, intAutoconsumo As Integer, consumoAproximado As Decimal, tipoCliente As String, folioFianza As String, montoFianza As Double, fechaVencimientoFianza As String, usuarioWeb As String, contrasenaWeb As String) As Object
-        ' The short date comes in the caller's culture: es-MX (the program sets it on its invoicing forms) or the machine's.
+        ' The short date comes in the caller's thread culture: es-MX (its users'), or en-US once frmRemision or a print has set it.
         Dim vence As Date
-        If Not Date.TryParse(fechaVencimientoFianza, Globalization.CultureInfo.GetCultureInfo("es-MX"), Globalization.DateTimeStyles.None, vence) Then vence = Date.Parse(fechaVencimientoFianza)
+        If Not Date.TryParse(fechaVencimientoFianza, Globalization.CultureInfo.GetCultureInfo("es-MX"), Globalization.DateTimeStyles.None, vence) Then vence = Date.Parse(fechaVencimientoFianza, Globalization.CultureInfo.InvariantCulture)
         Dim fila = Almacen.Filas("Clientes", Function(r) r!id = intCliente).FirstOrDefault()
         If fila Is Nothing Then fila = Almacen.Inserta("Clientes", New With {.id = Almacen.SiguienteId("Clientes", "id"), .intDallavio = intDallavio})
         fila!rfc = rfc : fila!nombre = nombre : fila!dblCreditoAutorizado = credito : fila!intAutoConsumo = intAutoconsumo
