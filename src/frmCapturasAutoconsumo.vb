@@ -80,6 +80,7 @@ Public Class frmCapturasAutoconsumo
         Next
         If notas_a_facturar <> "" Then
             MessageBox.Show(ws.FacturacionXRemision_PistoleoAutoConsumo(intdallavio_session, intTanqueDestino, intcliente, dtFecha.Value.ToShortDateString, dtFechaInicial.Value.ToShortDateString, dtFechaFinal.Value.ToShortDateString, tipo_factura, usuario_session, maquina_session, notas_a_facturar), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            notas_a_facturar = ""
         Else
             MessageBox.Show("Debe seleccionar al menos una nota para facturar", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -305,6 +306,7 @@ Public Class frmCapturasAutoconsumo
         ' The values go as text, with the current intpistoleo. The returned string is shown as the
         ' result.
         MessageBox.Show(ws.GuardaPistoleo_AutConsumo(intdallavio_session, intpistoleo, intTanqueDestino, intcliente, txtLitros.Text, txtFolio.Text, dtFecha.Value, chkEstatus.CheckState, usuario_session, maquina_session, txtLitrosAutorizados.Text, txtUnidad.Text, txtOperador.Text, txtTicket.Text), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        intpistoleo = 0
         ' Tank, client and date are kept so several records can be entered in a row.
         txtFolio.Text = ""
         txtLitros.Text = ""

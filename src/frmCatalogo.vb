@@ -750,7 +750,7 @@ Partial Public Class frmCatalogo
                     If dgResultados.Rows(fila).Cells(5).Value.ToString = "Tomato" Then
                         forma.rdRojo.Checked = True
                     End If
-                    frmCondicionesKM.chkEstatus.Enabled = True
+                    forma.chkEstatus.Enabled = True
                     If dgResultados.Rows(fila).Cells(4).Value.ToString = "ACTIVO" Then
                         forma.chkEstatus.Checked = True
                     Else
@@ -1717,7 +1717,7 @@ Partial Public Class frmCatalogo
                         forma.txtLitros.Text = dgResultados.Rows(fila).Cells("DBLLITROS").Value.ToString
                         forma.txtCliente.Text = dgResultados.Rows(fila).Cells("CLIENTE").Value.ToString
                         intCombustible = dgResultados.Rows(fila).Cells("INTPRODUCTO").Value.ToString
-                        forma.dtFechaEntrega.Value = dgResultados.Rows(fila).Cells("FECHA_SOLICITADA").Value
+                        forma.dtFechaEntrega.Value = Date.ParseExact(dgResultados.Rows(fila).Cells("FECHA_SOLICITADA").Value.ToString, "dd/MM/yyyy", Nothing)
                         ieps = dgResultados.Rows(fila).Cells("IEPS").Value.ToString
                         precioprod = dgResultados.Rows(fila).Cells("PRECIO").Value.ToString
                         forma.txtIEPS.Text = dgResultados.Rows(fila).Cells("IEPS").Value.ToString

@@ -169,9 +169,9 @@ Public Class frmRemision
                 ID_Remision_Cancelacion = txtID.Text
                 frmCancelacionRemision.ShowDialog()
             End If
-            ' A reason of 10 characters or fewer stops the cancellation silently; at least 11 are
-            ' needed.
-            If Motivo_Remision_Cancelacion <> "" And Len(Motivo_Remision_Cancelacion) > 10 Then
+            ' A reason shorter than the 10 characters frmCancelacionRemision asks for stops the
+            ' cancellation silently.
+            If Motivo_Remision_Cancelacion <> "" And Len(Motivo_Remision_Cancelacion) >= 10 Then
                 If MessageBox.Show("REALMENTE DESEA REALIZAR LA CANCELACION DE ESTA REMISION?", "MENSAJE DE SISTEMA", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                     ' Cancellation sends the same field set as a save, taken from the first slot
                     ' (intcliente, strSellos1, strDireccionEntrega1) and txtLitros, with the

@@ -206,6 +206,8 @@ Public Class FlotaTests
                        Assert.Equal(FormatNumber(7500 / 35000, 2), f.lblCostoXKM.Text)
                        Assert.Equal(FormatNumber(2.18, 2), f.lblMesesVida.Text)
                        Assert.Equal(FormatNumber(7500 / 2.18, 2), f.lblPrecioMeses.Text)
+                       Dim fila = Function(c As Control) f.TableLayoutPanel1.GetPositionFromControl(c).Row
+                       Assert.Equal({fila(f.Label4), fila(f.lblCosto)}, {fila(f.lblMesesVida), fila(f.lblPrecioLlanta)})
                        f.Close()
                    End Sub)
     End Sub
@@ -241,7 +243,7 @@ Public Class FlotaTests
     Public Sub J66_CondicionesKmGuardaCargaConF4YEdita()
         EnPantalla(Sub()
                        Sesion()
-                       Dim f = Fenmebex.My.MyProject.Forms.frmCondicionesKM
+                       Dim f As New frmCondicionesKM
                        f.Show()
                        f.txtDescripcion.Text = "PRUEBA KM"
                        f.txtKMInicial.Text = "400000"
@@ -258,7 +260,7 @@ Public Class FlotaTests
                        Tecla(f, Keys.F4)
                        Assert.Equal(CStr(fila!id), f.txtID.Text)
                        Assert.True(f.rdRojo.Checked)
-                       Assert.True(f.chkEstatus.Checked)
+                       Assert.True(f.chkEstatus.Checked AndAlso f.chkEstatus.Enabled)
                        f.txtDescripcion.Text = "PRUEBA KM EDITADA"
                        Pulsar(f, "Guardar")
                        Assert.Equal({"PRUEBA KM EDITADA", "Tomato", "ACTIVO"}, {CStr(fila!descripcion), CStr(fila!strcolor), CStr(fila!intActivo)})

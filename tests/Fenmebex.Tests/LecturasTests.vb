@@ -190,6 +190,7 @@ Public Class LecturasTests
                        Pulsar(f, "Consultar")
                        Assert.Equal(antes + 6000, CDbl(Replace(f.lblLitrosRemision2.Text, " Lts", "")), 2)
                        Assert.Equal(CStr(id), f.lblUltimaRemision2.Text)
+                       Assert.Equal(f.TableLayoutPanel4.GetPositionFromControl(f.Label4).Row, f.TableLayoutPanel4.GetPositionFromControl(f.lblUltimaRemision2).Row)
                        Assert.NotNull(f.tlp2.BackgroundImage)
                        f.Close()
                    End Sub)

@@ -105,6 +105,13 @@ Public Class PistoleosTests
                        Assert.Equal("ECO-20", fila.Cells("UNIDAD").Value)
                        Assert.Equal(FormatNumber(180.5, 3), fila.Cells("LITROS").Value)
                        Assert.Equal("", f.txtFolio.Text)
+                       ' A ticket loaded from the grid and saved again; the next one is new.
+                       f.dgResultados.CurrentCell = fila.Cells("FOLIO")
+                       f.GetType().GetMethod("dgResultados_CellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.dgResultados, Nothing})
+                       Pulsar(f, "Guardar")
+                       f.txtFolio.Text = "8102" : f.txtTicket.Text = "55102" : f.txtLitrosAutorizados.Text = "50" : f.txtLitros.Text = "50" : f.txtUnidad.Text = "ECO-21" : f.txtOperador.Text = "LUIS MORA"
+                       Pulsar(f, "Guardar")
+                       Assert.Equal({"SE ACTUALIZO EL AUTOCONSUMO", "SE REGISTRO EL AUTOCONSUMO"}, Mensajes.Skip(Mensajes.Count - 2).ToArray())
                        f.Close()
                    End Sub)
     End Sub
@@ -126,6 +133,8 @@ Public Class PistoleosTests
                        Assert.Equal("NOTAS FACTURADAS: 1 (120.50 LITROS)", Mensajes.Last())
                        Assert.Equal("5", f.dgResultados.Rows(0).Cells("ESTATUS").Value)
                        Assert.True(f.dgResultados.Rows(0).Cells("Facturar").ReadOnly)
+                       Pulsar(f, "Facturar")
+                       Assert.Equal("Debe seleccionar al menos una nota para facturar", Mensajes.Last())
                        f.Close()
                    End Sub)
     End Sub

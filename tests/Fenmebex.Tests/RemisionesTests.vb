@@ -144,6 +144,7 @@ Public Class RemisionesTests
                        Pulsar(r, "Pedidos")
                        Revisado()
                        Assert.Equal({"GASOLINA PREMIUM", "8,000.00", "ESTACION LAS PALMAS", "24.10", "0.4500"}, {r.txtCombustible.Text, r.txtLitros.Text, r.txtCliente.Text, r.txtPrecio.Text, r.txtIEPS.Text})
+                       Assert.Equal(New Date(2024, 6, 5), r.dtFechaEntrega.Value.Date)
                        Llenar(r, combustible:=False)
                        r.dtFechaEntrega.Value = Now
                        Clientes(r, {"2", "PALMAS", "8000"})
@@ -219,14 +220,14 @@ Public Class RemisionesTests
                                             c.txtMotivoCancelacion.Text = "NO QUISO"
                                             Pulsar(c, "Listo")
                                             corto = c.MensajeError.GetError(c.txtMotivoCancelacion)
-                                            c.txtMotivoCancelacion.Text = "CLIENTE NO RECIBIO EL PRODUCTO"
+                                            c.txtMotivoCancelacion.Text = "NO RECIBIO"
                                             Pulsar(c, "Listo")
                                         End Sub)
                        Pulsar(r, "Cancelar")
                        Revisado()
                        Assert.Equal("Indique el Motivo de Cancelacion! o al menos 10 caracteres", corto)
                        Assert.Contains("REMISIÓN N° " & id & " CANCELADA EXITOSAMENTE ", Mensajes)
-                       Assert.Equal({"4", "CLIENTE NO RECIBIO EL PRODUCTO"}, {Salida(id)!intestatusremision, Salida(id)!motivoCancelacion}.Select(Function(v) CStr(v)))
+                       Assert.Equal({"4", "NO RECIBIO"}, {Salida(id)!intestatusremision, Salida(id)!motivoCancelacion}.Select(Function(v) CStr(v)))
                        Cerrar(r)
                    End Sub)
     End Sub
