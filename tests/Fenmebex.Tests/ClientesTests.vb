@@ -53,16 +53,18 @@ Public Class ClientesTests
                        Dim f As New frmClientes
                        f.Show()
                        Esperar()
-                       Dim todos = 0, filtrados = 0, cat As frmCatalogo = Nothing
+                       Dim todos = 0, filtrados = 0, ancho = 0, cat As frmCatalogo = Nothing
                        AlAbrirDialogo = Sub(d)
                                             cat = d
                                             todos = cat.dgResultados.RowCount
+                                            ancho = cat.dgResultados.Columns("NOMBRE").Width
                                             cat.txtDescripcion.Text = "palmas"
                                             filtrados = cat.dgResultados.RowCount
                                             Clic(d, "NOMBRE", "ESTACION LAS PALMAS")
                                         End Sub
                        Tecla(f, Keys.F4)
                        Assert.True(todos >= 3)
+                       Assert.True(ancho > 100, "NOMBRE is " & ancho & " px wide")
                        Assert.Equal(1, filtrados)
                        Assert.True(cat.IsDisposed)
                        Assert.Equal("2", f.txtIDCliente.Text)
