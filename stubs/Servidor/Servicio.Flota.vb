@@ -5,9 +5,11 @@ Imports Fenmebex.wsDallavio
 
 Partial Public Class Servicio
     Const LLANTA_DISPONIBLE As Integer = 1, LLANTA_MONTADA As Integer = 2, LLANTA_DESECHADA As Integer = 3
+    Const LLANTA_NO_EXISTE As String = "LA LLANTA NO EXISTE"
 
+    ''' <summary>The tyre's row, or Nothing when the store doesn't hold it (an empty position sends tyre 0).</summary>
     Private Shared Function Llanta(intDallavio As Integer, idLlanta As Integer) As DataRow
-        Return Almacen.Filas("Llantas", Function(r) r!intDallavio = intDallavio AndAlso r!intLlanta = idLlanta).First()
+        Return Almacen.Filas("Llantas", Function(r) r!intDallavio = intDallavio AndAlso r!intLlanta = idLlanta).FirstOrDefault()
     End Function
 
     ''' <summary>Colour of the first active condition whose range holds the value (km: inicial..final; depth: final..inicial).</summary>
@@ -47,22 +49,26 @@ Partial Public Class Servicio
             (CStr(r!strSerie) & " " & CStr(r!strDescripcion)).ToUpper().Contains(UCase(descripcion))).OrderBy(Function(r) r!intLlanta))
     End Function
 
+    ''' <summary>"valida", or the registration date that fecha falls before; a tyre the store doesn't hold has none (its save refuses it).</summary>
     Public Function Verifica_fecha_movimiento_llanta(intDallavio As Integer, fecha As Date, idLlanta As Integer) As String
-        Dim registro As Date = Llanta(intDallavio, idLlanta)!datFechaRegistro
-        Return If(fecha.Date >= registro.Date, "valida", registro.ToString("dd/MM/yyyy"))
+        Dim l = Llanta(intDallavio, idLlanta)
+        Return If(l Is Nothing OrElse fecha.Date >= CDate(l!datFechaRegistro).Date, "valida", CDate(l!datFechaRegistro).ToString("dd/MM/yyyy"))
     End Function
 
     Public Function GuardaLecturaKM(idVehiculo As Integer, idPosicion As Integer, idLlanta As Integer, kmFinal As Integer, profundidadFinal As Double, fecha As Date, observacion As String, intDallavio As Integer, psi As Double, maquina As String, usuario As String) As String
+        If Llanta(intDallavio, idLlanta) Is Nothing Then Return LLANTA_NO_EXISTE
         Movimiento(intDallavio, idLlanta, "LECTURA KM", LLANTA_MONTADA, idVehiculo, idPosicion, kmFinal, profundidadFinal, fecha, observacion, psi, 0, usuario, maquina)
         Return "LECTURA GUARDADA CORRECTAMENTE"
     End Function
 
     Public Function GuardaDesechoLlanta(idVehiculo As Integer, idPosicion As Integer, idLlanta As Integer, kmFinal As Integer, profundidadFinal As Double, fecha As Date, observacion As String, intDallavio As Integer, psi As Double, idOperador As Integer, maquina As String, usuario As String) As String
+        If Llanta(intDallavio, idLlanta) Is Nothing Then Return LLANTA_NO_EXISTE
         Movimiento(intDallavio, idLlanta, "DESECHO", LLANTA_DESECHADA, idVehiculo, idPosicion, kmFinal, profundidadFinal, fecha, observacion, psi, idOperador, usuario, maquina)
         Return "LLANTA DESECHADA CORRECTAMENTE"
     End Function
 
     Public Function GuardaAsignacionLlanta(idVehiculo As Integer, idPosicion As Integer, idLlanta As Integer, km As Integer, profundidad As Double, intDallavio As Integer, maquina As String, usuario As String) As String
+        If Llanta(intDallavio, idLlanta) Is Nothing Then Return LLANTA_NO_EXISTE
         If Llanta(intDallavio, idLlanta)!intEstatus <> LLANTA_DISPONIBLE Then Return "LA LLANTA NO ESTA DISPONIBLE"
         Movimiento(intDallavio, idLlanta, "ASIGNACION", LLANTA_MONTADA, idVehiculo, idPosicion, km, profundidad, Date.Now, "", 0, 0, usuario, maquina)
         Return "LLANTA ASIGNADA CORRECTAMENTE"
@@ -70,6 +76,7 @@ Partial Public Class Servicio
 
     Public Function GuardaDesmontajeLlanta(idVehiculo As Integer, idPosicion As Integer, idLlanta As Integer, intDallavio As Integer, maquina As String, usuario As String) As String
         Dim l = Llanta(intDallavio, idLlanta)
+        If l Is Nothing Then Return LLANTA_NO_EXISTE
         Movimiento(intDallavio, idLlanta, "DESMONTAJE", LLANTA_DISPONIBLE, idVehiculo, idPosicion, l!intKM, l!dblProfundidad, Date.Now, "", 0, 0, usuario, maquina)
         Return "LLANTA DESMONTADA CORRECTAMENTE"
     End Function

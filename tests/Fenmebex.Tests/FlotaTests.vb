@@ -157,6 +157,8 @@ Public Class FlotaTests
                        Assert.Equal({"LLANTA DESMONTADA CORRECTAMENTE"}, Mensajes.ToArray())
                        Assert.Equal({1, 0}, {CInt(Llanta(4)!intEstatus), CInt(Llanta(4)!intVehiculo)})
                        Assert.Equal("-----", f.TortonlblLlanta3.Text)
+                       Menu(f, 3, f.Desmontar)
+                       Assert.Equal({"LLANTA DESMONTADA CORRECTAMENTE", "LA LLANTA NO EXISTE"}, Mensajes.ToArray())
                        f.Close()
                    End Sub)
     End Sub
