@@ -1,6 +1,6 @@
 ' Stand-in for the company's web services, which can't be had here: the reports (ageing, invoice listings, IEPS,
 ' VAT collected, operators and vehicles) and the catalogs of the invoice listing, computed from the store.
-' Invoices may carry intTipo (invoice type, 3 when absent or 0), intProducto, litros and ieps (the IEPS charged).
+' Invoices may carry intTipo (invoice type, 3 when absent or 0); litres and IEPS come from their lines (FacturasDetalle).
 Imports Fenmebex.wsDallavio
 
 Partial Public Class Servicio
@@ -58,15 +58,19 @@ Partial Public Class Servicio
             .cliente = g.Key, .facturas = g.Count(), .subtotal = g.Sum(Function(r) CDbl(r!subtotal)), .montoiva = g.Sum(Function(r) CDbl(r!montoiva)), .total = g.Sum(Function(r) CDbl(r!total))}).ToArray()
     End Function
 
-    ''' <summary>Live invoices of the date range with their litres and IEPS, split into diesel and the rest (magna).</summary>
+    ''' <summary>Live invoices of the date range with the litres (gallons as litres) and IEPS (quantity times the line's IEPS) of their fuel
+    ''' lines (FacturasDetalle in LITRO or GALON), split into diesel and the rest (magna); the product is that of the first fuel line.</summary>
     Public Function ReportesIEPS(intDallavio As Integer, fechaInicial As String, fechaFinal As String) As RptIEPS()
         Return Facturas(intDallavio, CDate(fechaInicial), CDate(fechaFinal), Function(r) True).OrderBy(Function(r) r!fecha).Select(Function(r)
-            Dim diesel = Almacen.Filas("Productos", Function(p) p!id = Dato(r, "intProducto", 0)).Any(Function(p) CStr(p!descripcion).Contains("DIESEL"))
-            Dim litros = CDbl(Dato(r, "litros", 0.0)), ieps = CDbl(Dato(r, "ieps", 0.0))
+            Dim lineas = Almacen.Filas("FacturasDetalle", Function(d) d!serie = r!serie AndAlso d!folio = r!folio AndAlso (d!unidad = "LITRO" OrElse d!unidad = "GALON")).OrderBy(Function(d) d!partida).ToList()
+            Dim diesel = lineas.Where(Function(d) CStr(d!descripcion).Contains("DIESEL")).ToList(), magna = lineas.Except(diesel).ToList()
+            Dim litrosDe = Function(d As DataRow) CDbl(d!cantidad) * If(d!unidad = "GALON", GALON, 1), iepsDe = Function(d As DataRow) CDbl(d!cantidad) * CDbl(d!ieps)
+            Dim litros = lineas.Sum(litrosDe), iepsDiesel = Math.Round(diesel.Sum(iepsDe), 2), iepsMagna = Math.Round(magna.Sum(iepsDe), 2)
             Return New RptIEPS With {.strletrafolio = r!serie, .dblfactura = r!folio, .dblprecioU = If(litros = 0, 0, r!subtotal / litros), .FechaFactura = r!fecha,
-                .fechaPago = r!fecha, .mesfactura = CDate(r!fecha).Month, .mespago = CStr(CDate(r!fecha).Month), .intproducto = Dato(r, "intProducto", 0),
-                .LitrosDiesel = If(diesel, litros, 0), .LitrosMagna = If(diesel, 0, litros), .dblsubtotal = r!subtotal, .ieps = ieps,
-                .dbliepsdiesel = If(diesel, ieps, 0), .dbliepsmagna = If(diesel, 0, ieps), .intestatus = "VIGENTE"}
+                .fechaPago = r!fecha, .mesfactura = CDate(r!fecha).Month, .mespago = CStr(CDate(r!fecha).Month),
+                .intproducto = Almacen.Filas("Productos", Function(p) lineas.Count > 0 AndAlso p!descripcion = lineas(0)!descripcion).Select(Function(p) CInt(p!id)).FirstOrDefault(),
+                .LitrosDiesel = diesel.Sum(litrosDe), .LitrosMagna = magna.Sum(litrosDe), .dblsubtotal = r!subtotal, .ieps = iepsDiesel + iepsMagna,
+                .dbliepsdiesel = iepsDiesel, .dbliepsmagna = iepsMagna, .intestatus = "VIGENTE"}
         End Function).ToArray()
     End Function
 

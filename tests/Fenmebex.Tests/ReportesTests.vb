@@ -6,12 +6,12 @@ Public Class ReportesTests
     Private Shared siguiente As Integer = 9100
 
     ''' <summary>An invoice in the store, as invoicing leaves it; returns its folio.</summary>
-    Private Shared Function Factura(cliente As Integer, vencidaDias As Integer, total As Double, saldo As Double, Optional tipo As Integer = 3, Optional producto As Integer = 1, Optional litros As Double = 0, Optional ieps As Double = 0) As Integer
+    Private Shared Function Factura(cliente As Integer, vencidaDias As Integer, total As Double, saldo As Double, Optional tipo As Integer = 3) As Integer
         siguiente += 1
         Dim c = Almacen.Filas("Clientes", Function(r) r!id = cliente).First()
         Almacen.Inserta("Facturas", New With {.id = siguiente, .intDallavio = 1, .rfcemisor = "DEM010101AB1", .serie = "A", .folio = siguiente, .intCliente = cliente,
             .cliente = CStr(c!nombre), .rfc = CStr(c!rfc), .TipoCliente = If(cliente = 2, "ESTACIONES", "TRANSPORTISTA"), .fecha = Date.Today, .vencimiento = Date.Today.AddDays(-vencidaDias),
-            .subtotal = total / 1.16, .montoiva = total - total / 1.16, .total = total, .saldopendiente = saldo, .cancelado = 0, .intTipo = tipo, .intProducto = producto, .litros = litros, .ieps = ieps})
+            .subtotal = total / 1.16, .montoiva = total - total / 1.16, .total = total, .saldopendiente = saldo, .cancelado = 0, .intTipo = tipo})
         Return siguiente
     End Function
 
@@ -199,12 +199,13 @@ Public Class ReportesTests
     Public Sub J72_ReporteIEPSDeLasFechas()
         EnPantalla(Sub()
                        Sesion()
-                       Dim diesel = Factura(1, 0, 23200, 23200, producto:=1, litros:=1000, ieps:=400)
+                       ws.FacturacionDirectaV2(1, 0, 0, 0, 1, True, "", "", "", "EFECTIVO", "1234", 1, 0, 0, "1000", "500", "0", "0", "0", "1", "2", "0", "0", "0", "", "", "", "", Date.Today)
+                       Dim folio = CStr(Almacen.Filas("Facturas", Function(r) r!serie = "F").Last()!folio)
                        Dim f As New frmRptIEPS
                        f.Show()
                        Dim visor = ReporteEnVisor(f)
                        Assert.EndsWith("ECN_rptReporteIEPS.rdlc", visor.PathReporte)
-                       Assert.Contains(Renglones(visor), Function(r) r!dblFactura = CStr(diesel) AndAlso r!LitrosDiesel = 1000 AndAlso r!dblIEPSDIESEL = 400 AndAlso r!LitrosMagna = 0)
+                       Assert.Contains(Renglones(visor), Function(r) r!dblFactura = folio AndAlso r!LitrosDiesel = 1000 AndAlso r!dblIEPSDIESEL = 400 AndAlso r!LitrosMagna = 500 AndAlso r!dblIEPSMAGNA = 250 AndAlso r!IEPS = 650)
                        f.Close()
                    End Sub)
     End Sub
