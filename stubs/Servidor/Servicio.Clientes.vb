@@ -90,12 +90,12 @@ Partial Public Class Servicio
         Return Almacen.ToArray(Of ClientesZonaCobranza)(Almacen.Filas("ZonasCobranza", Function(r) r!intDallavio = intDallavio))
     End Function
 
-    ''' <summary>One row element per station (the branches' EESS numbers containing descripcion): EESS and one element per TAD, named after it, with the stored km.</summary>
+    ''' <summary>One row element per station (the branches' EESS numbers containing descripcion): EESS and one element per TAD, named after it, with the stored km (0 while the pair has none).</summary>
     Public Function qryKMS_X_Estacion_TADS(descripcion As String) As String
         Dim tads = Almacen.Filas("TADS", Function(r) True).Select(Function(r) CStr(r!Descripcion)).ToList()
         Dim estaciones = Almacen.Filas("ClientesAreas", Function(r) CStr(r!streess) <> "" AndAlso CStr(r!streess).Contains(UCase(descripcion))).Select(Function(r) CStr(r!streess)).Distinct().OrderBy(Function(s) s)
         Return String.Concat(estaciones.Select(Function(e) New XElement("Fila", New XElement("EESS", e), tads.Select(Function(t) New XElement(Xml.XmlConvert.EncodeName(t),
-            Almacen.Filas("KMSEESS", Function(r) r!eess = e AndAlso r!tad = t).Select(Function(r) CStr(r!distancia)).FirstOrDefault()))).ToString()))
+            Almacen.Filas("KMSEESS", Function(r) r!eess = e AndAlso r!tad = t).Select(Function(r) CStr(r!distancia)).DefaultIfEmpty("0").First()))).ToString()))
     End Function
 
     Public Function qryGuardarKMSEESS(intDallavio As Integer, tad As String, eess As String, distancia As Decimal) As Object

@@ -194,11 +194,11 @@ Public Class ClientesTests
                        Dim f As New frmClientes
                        f.Show()
                        Esperar()
-                       Dim tad = "", eess = "", vista = ""
+                       Dim tad = "", eess = "", antes = "", vista = ""
                        AlAbrirDialogo = Sub(d)
                                             AlAbrirDialogo = Sub(e)
                                                                  Dim k = CType(e, frmEESSTAD)
-                                                                 tad = k.txtTAD.Text : eess = k.txtEESS.Text
+                                                                 tad = k.txtTAD.Text : eess = k.txtEESS.Text : antes = k.txtDistancia.Text
                                                                  k.txtDistancia.Text = "42.5"
                                                                  ' Pressed after this timer tick, so the tick can answer the message box.
                                                                  k.BeginInvoke(New MethodInvoker(Sub()
@@ -218,6 +218,7 @@ Public Class ClientesTests
                        Pulsar(f, "KMs")
                        Assert.Equal("TAD CADEREYTA", tad)
                        Assert.Equal("E01234", eess)
+                       Assert.Equal("0", antes)
                        Assert.Equal({"Distancia guardada: E01234 - TAD CADEREYTA"}, Mensajes.ToArray())
                        Assert.Equal("42.5", vista)
                        f.Close()
