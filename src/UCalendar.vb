@@ -83,6 +83,13 @@ Public Class UCalendar
             celda.Dia = dia
             celda.Dock = System.Windows.Forms.DockStyle.Fill
             celda.Margin = New System.Windows.Forms.Padding(1)
+            ' Mono draws a LinkLabel's right-aligned text shifted out of sight, so each count is left-aligned
+            ' in a label only as wide as its text, and that label is kept at the right of its row.
+            For Each cantidad In {celda.Label4, celda.Label5, celda.Label6}
+                cantidad.AutoSize = True
+                cantidad.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+                cantidad.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+            Next
             AddHandler celda.Seleccionado, AddressOf Dia_Seleccionado
             AddHandler celda.Pendientes_Click, AddressOf Dia_Pendientes_Click
             AddHandler celda.Terminados_Click, AddressOf Dia_Terminados_Click

@@ -303,6 +303,8 @@ Public Class FlotaTests
                        f.Show()
                        Dim hoy = Function() Controles(f.UCalendar1).OfType(Of UDia)().First(Function(d) d.Dia = Date.Today.Day)
                        Assert.Equal({1.0, 1.0}, {hoy().Terminados, hoy().Cancelados})
+                       ' Mono draws a count's text only in a label as wide as the text: at the right of its row, and tall enough.
+                       Assert.Equal({"1.00", hoy().Label6.PreferredWidth, hoy().Label6.Parent.Width - hoy().Label6.Margin.Right, True}, {hoy().Label6.Text, hoy().Label6.Width, hoy().Label6.Right, hoy().Label6.Height >= hoy().Label6.Font.Height})
                        hoy().GetType().GetMethod("TableLayoutPanel1_Click", Privado).Invoke(hoy(), {hoy(), EventArgs.Empty})
                        Assert.Equal({"PIPA-01"}, f.dgResultados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Economico").Value)).ToArray())
                        f.Button1.PerformClick()
