@@ -71,9 +71,16 @@ Public Module Apoyo
             AddHandler reloj.Tick, AddressOf Revisar
             reloj.Start()
         Next
+        ' Each test starts in the culture the program starts in (from LANG): some forms switch the thread's culture as they open.
+        Dim cultura = Thread.CurrentThread.CurrentCulture
         Do
             Dim accion As Action = Nothing
-            If cola.TryTake(accion, 20) Then accion() Else Application.DoEvents()
+            If cola.TryTake(accion, 20) Then
+                Thread.CurrentThread.CurrentCulture = cultura
+                accion()
+            Else
+                Application.DoEvents()
+            End If
         Loop
     End Sub
 
