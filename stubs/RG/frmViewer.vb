@@ -50,6 +50,8 @@ Namespace RG.Reports
             Else
                 FormularioPadre.Controls.Add(Me)
                 Dock = DockStyle.Fill
+                ' Mono's ShowDialog disables every open form, this one inside its host too; the host's Shown gives it back.
+                AddHandler FormularioPadre.Shown, Sub() Enabled = True
             End If
             Show()
         End Sub

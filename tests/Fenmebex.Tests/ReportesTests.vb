@@ -31,13 +31,15 @@ Public Class ReportesTests
     ''' <summary>Presses "Reporte" on a form whose viewer opens in a modal frmReporteMain, closes that host and returns the viewer.</summary>
     Private Shared Function ReporteEnVisor(f As Form) As frmViewer
         frmViewer.Ultimo = Nothing
-        Dim anfitrion As Form = Nothing
+        Dim anfitrion As Form = Nothing, habilitado = False
         AlAbrirDialogo = Sub(d)
                              anfitrion = d
+                             habilitado = frmViewer.Ultimo.Enabled
                              d.Close()
                          End Sub
         Pulsar(f, "Reporte")
         Assert.IsType(Of frmReporteMain)(anfitrion)
+        Assert.True(habilitado, "the viewer can't be used (scrolled) inside its host")
         Return frmViewer.Ultimo
     End Function
 
