@@ -68,8 +68,9 @@ Partial Public Class Servicio
     End Function
 
     Public Function GuardaAsignacionLlanta(idVehiculo As Integer, idPosicion As Integer, idLlanta As Integer, km As Integer, profundidad As Double, intDallavio As Integer, maquina As String, usuario As String) As String
-        If Llanta(intDallavio, idLlanta) Is Nothing Then Return LLANTA_NO_EXISTE
-        If Llanta(intDallavio, idLlanta)!intEstatus <> LLANTA_DISPONIBLE Then Return "LA LLANTA NO ESTA DISPONIBLE"
+        Dim l = Llanta(intDallavio, idLlanta)
+        If l Is Nothing Then Return LLANTA_NO_EXISTE
+        If l!intEstatus <> LLANTA_DISPONIBLE Then Return "LA LLANTA NO ESTA DISPONIBLE"
         Movimiento(intDallavio, idLlanta, "ASIGNACION", LLANTA_MONTADA, idVehiculo, idPosicion, km, profundidad, Date.Now, "", 0, 0, usuario, maquina)
         Return "LLANTA ASIGNADA CORRECTAMENTE"
     End Function
