@@ -241,7 +241,18 @@ Partial Module Functions
             .Columns.Add("Vehiculo")
             .Columns.Add("Cliente")
             .Columns.Add("Litros")
-            For Each c In {"Fecharegistro", "Dia", "Mes", "Anio", "FechaEntrega", "Dallavio", "Producto", "Unidad", "Sellos", "Operador", "Direccion", "TelefonoDallavio"} : .Columns.Add(c) : Next
+            .Columns.Add("Fecharegistro")
+            .Columns.Add("Dia")
+            .Columns.Add("Mes")
+            .Columns.Add("Anio")
+            .Columns.Add("FechaEntrega")
+            .Columns.Add("Dallavio")
+            .Columns.Add("Producto")
+            .Columns.Add("Unidad")
+            .Columns.Add("Sellos")
+            .Columns.Add("Operador")
+            .Columns.Add("Direccion")
+            .Columns.Add("TelefonoDallavio")
         End With
 
         dr = dt.NewRow()
@@ -256,7 +267,7 @@ Partial Module Functions
                 dr.Item("Dia") = .Dia
                 dr.Item("Mes") = nombre_mes(.Mes)
                 dr.Item("Anio") = .Anio
-                dr.Item("FechaEntrega") = "" & .Anio & "-" & nombre_mes(.Mes) & "-" & .Anio
+                dr.Item("FechaEntrega") = "" & .Dia & "-" & nombre_mes(.Mes) & "-" & .Anio
                 dr.Item("Cliente") = UCase(.Cliente)
                 dr.Item("Dallavio") = " " & .Dallavio
                 dr.Item("Litros") = FormatNumber(.Litros, 2)

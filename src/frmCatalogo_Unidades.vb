@@ -25,6 +25,7 @@ Public Class frmCatalogo_Unidades
         End If
     End Sub
     Private Sub frmCalendario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("es-MX")
         chkEstatus.Checked = True
         txtTipoDescripcion.Enabled = False
         txtVID.Enabled = False

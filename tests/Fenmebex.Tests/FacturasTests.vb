@@ -450,6 +450,7 @@ Public Class FacturasTests
                        Assert.Equal("# " & id, datos.Rows(0)!IdRemision)
                        Assert.Equal("640.00", datos.Rows(0)!Litros)
                        Assert.Equal("TRANSPORTES DEL NORTE SA DE CV", datos.Rows(0)!Cliente)
+                       Assert.Equal(datos.Rows(0)!Dia & "-" & datos.Rows(0)!Mes & "-" & datos.Rows(0)!Anio, datos.Rows(0)!FechaEntrega)
                        RG.Reports.frmViewer.Ultimo.Close()
                        f.Close()
                    End Sub)

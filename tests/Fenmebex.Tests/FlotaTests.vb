@@ -303,6 +303,10 @@ Public Class FlotaTests
                        Sesion()
                        ' PIPA-01 (ITLOG number 1) loads fuel today; CAM-02 does not.
                        Almacen.Inserta("ITLOG", New With {.ID_REGISTRO = 9001, .intDallavio = 1, .FECHA_TRANSACCION = Date.Now, .NUMERO_VEHICULO = 1})
+                       ' A remisión opened and closed first leaves the thread in en-US.
+                       Dim remision As New frmRemision
+                       remision.Show()
+                       remision.Close()
                        Dim f = Fenmebex.My.MyProject.Forms.frmCatalogo_Unidades
                        f.Show()
                        Dim hoy = Function() Controles(f.UCalendar1).OfType(Of UDia)().First(Function(d) d.Dia = Date.Today.Day)
