@@ -52,7 +52,9 @@ Partial Public Class Servicio
     ''' <summary>"valida", or the registration date that fecha falls before; a tyre the store doesn't hold has none (its save refuses it).</summary>
     Public Function Verifica_fecha_movimiento_llanta(intDallavio As Integer, fecha As Date, idLlanta As Integer) As String
         Dim l = Llanta(intDallavio, idLlanta)
-        Return If(l Is Nothing OrElse fecha.Date >= CDate(l!datFechaRegistro).Date, "valida", CDate(l!datFechaRegistro).ToString("dd/MM/yyyy"))
+        If l Is Nothing Then Return "valida"
+        Dim registro As Date = l!datFechaRegistro
+        Return If(fecha.Date >= registro.Date, "valida", registro.ToString("dd/MM/yyyy"))
     End Function
 
     Public Function GuardaLecturaKM(idVehiculo As Integer, idPosicion As Integer, idLlanta As Integer, kmFinal As Integer, profundidadFinal As Double, fecha As Date, observacion As String, intDallavio As Integer, psi As Double, maquina As String, usuario As String) As String

@@ -65,11 +65,11 @@ Partial Public Class Servicio
             Dim lineas = Almacen.Filas("FacturasDetalle", Function(d) d!serie = r!serie AndAlso d!folio = r!folio AndAlso (d!unidad = "LITRO" OrElse d!unidad = "GALON")).OrderBy(Function(d) d!partida).ToList()
             Dim diesel = lineas.Where(Function(d) CStr(d!descripcion).Contains("DIESEL")).ToList(), magna = lineas.Except(diesel).ToList()
             Dim litrosDe = Function(d As DataRow) CDbl(d!cantidad) * If(d!unidad = "GALON", GALON, 1), iepsDe = Function(d As DataRow) CDbl(d!cantidad) * CDbl(d!ieps)
-            Dim litros = lineas.Sum(litrosDe), iepsDiesel = Math.Round(diesel.Sum(iepsDe), 2), iepsMagna = Math.Round(magna.Sum(iepsDe), 2)
+            Dim litrosDiesel = diesel.Sum(litrosDe), litrosMagna = magna.Sum(litrosDe), litros = litrosDiesel + litrosMagna, iepsDiesel = Math.Round(diesel.Sum(iepsDe), 2), iepsMagna = Math.Round(magna.Sum(iepsDe), 2)
             Return New RptIEPS With {.strletrafolio = r!serie, .dblfactura = r!folio, .dblprecioU = If(litros = 0, 0, r!subtotal / litros), .FechaFactura = r!fecha,
                 .fechaPago = r!fecha, .mesfactura = CDate(r!fecha).Month, .mespago = CStr(CDate(r!fecha).Month),
                 .intproducto = Almacen.Filas("Productos", Function(p) lineas.Count > 0 AndAlso p!descripcion = lineas(0)!descripcion).Select(Function(p) CInt(p!id)).FirstOrDefault(),
-                .LitrosDiesel = diesel.Sum(litrosDe), .LitrosMagna = magna.Sum(litrosDe), .dblsubtotal = r!subtotal, .ieps = iepsDiesel + iepsMagna,
+                .LitrosDiesel = litrosDiesel, .LitrosMagna = litrosMagna, .dblsubtotal = r!subtotal, .ieps = iepsDiesel + iepsMagna,
                 .dbliepsdiesel = iepsDiesel, .dbliepsmagna = iepsMagna, .intestatus = "VIGENTE"}
         End Function).ToArray()
     End Function
