@@ -171,10 +171,12 @@ Partial Module Functions
         ' The implicit conversion from text to Integer happens outside the Try.
         o_smtp_client.Port = Globales.correo_puerto
 
-        ' These Add calls are also outside the Try. A Nothing or empty address throws to the
-        ' caller.
+        ' These Add calls are also outside the Try. A Nothing or empty recipient address throws
+        ' to the caller; an empty copy list is skipped.
         o_mail_message.To.Add(Globales.correo_cliente_envio)
-        o_mail_message.CC.Add(Replace(Globales.correos_copia, ";", ","))
+        If Not String.IsNullOrEmpty(Globales.correos_copia) Then
+            o_mail_message.CC.Add(Replace(Globales.correos_copia, ";", ","))
+        End If
 
         Try
             o_mail_message.From = _
@@ -192,8 +194,7 @@ Partial Module Functions
             o_mail_message.Priority = System.Net.Mail.MailPriority.High
 
             o_mail_message.DeliveryNotificationOptions = _
-                System.Net.Mail.DeliveryNotificationOptions.OnSuccess
-            o_mail_message.DeliveryNotificationOptions = _
+                System.Net.Mail.DeliveryNotificationOptions.OnSuccess Or _
                 System.Net.Mail.DeliveryNotificationOptions.OnFailure
 
             o_mail_message.IsBodyHtml = True
@@ -205,6 +206,7 @@ Partial Module Functions
             o_mail_message.Dispose()
             o_smtp_client = Nothing
         Catch ex As Exception
+            o_mail_message.Dispose()
             MessageBox.Show(ex.Message.ToString, "error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         ' Returns 1 whether or not Send succeeded. A send failure shows only in the message box.
@@ -297,7 +299,7 @@ Partial Module Functions
 
         Dim dr As DataRow = dt.NewRow
         For Each La_Propiedad As System.Reflection.PropertyInfo In Propiedades
-            dr.Item(La_Propiedad.Name) = La_Propiedad.GetValue(obj, Nothing)
+            dr.Item(La_Propiedad.Name) = If(La_Propiedad.GetValue(obj, Nothing), DBNull.Value)
         Next
         dt.Rows.Add(dr)
     End Sub
