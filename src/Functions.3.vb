@@ -536,6 +536,8 @@ Partial Module Functions
         Dim dt As New DataTable
         Dim dr As DataRow
         Dim f As wsDallavio.FacturacionXRemision
+        Globales.suma_iva = 0
+        Globales.suma_subtotal = 0
         Dim facturadass() As wsDallavio.FacturacionXRemision
         facturadass = ws.FacturacionXRemision_galones(intdallavio_session, retencion, maniobra, ivaretencion, idremision, facturar, maquina, usuario, observacion, formapago, cuentapago, intArea, intDepto, facturada)
         dt.Columns.Add("Partida")
@@ -564,8 +566,8 @@ Partial Module Functions
             dr(9) = f.subtotal
             dr(10) = f.retencion
             dr(11) = f.accion
-            ' This method does not clear suma_subtotal and suma_iva, so its lines are added onto
-            ' whatever those totals already hold.
+            ' suma_subtotal and suma_iva are cleared before the service call, so they hold only
+            ' this invoice's lines.
             Globales.suma_subtotal += CType(f.subtotal, Double)
             Globales.suma_iva += CType(f.totaliva, Double)
             Globales.retencion_flete = CType(f.retencion, Double)
