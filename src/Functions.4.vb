@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 Imports Tools.Formato
 Imports Fenmebex.wsProduccion
 Imports System.Data.SqlClient
+Imports System.Text.RegularExpressions
 
 Partial Module Functions
 
@@ -173,9 +174,9 @@ Partial Module Functions
                 dRow("DetMontoIVA") = FormatCurrency(.DetMontoIVA, 4, , , TriState.True)
                 dRow("DetSubtotal") = FormatCurrency(.DetSubtotal, 4, , , TriState.True)
                 dRow("DetTotal") = FormatCurrency(.DetTotal, 4, , , TriState.True)
-                ' Replace drops every "0 " wherever it occurs: "0 DIESEL" becomes "DIESEL" and "10
-                ' L" becomes "1L".
-                dRow("DetDescripcion") = Replace(.Descripcion, "0 ", "")
+                ' Only a "0 " that is not part of a larger number is dropped: "0 DIESEL" becomes
+                ' "DIESEL" while "10 L" stays as it is.
+                dRow("DetDescripcion") = If(.Descripcion Is Nothing, .Descripcion, Regex.Replace(.Descripcion, "(?<![0-9.,])0 ", ""))
                 dRow("FolioFiscalSAT") = .FolioFiscalSAT
                 dRow("CertificadoSAT") = .CertificadoSAT
                 dRow("FechaCertificadoSAT") = .FechaCertificadoSAT
