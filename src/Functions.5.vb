@@ -295,7 +295,7 @@ Partial Module Functions
             fila(0) = row.intArea
             fila(1) = row.intDepto
             fila(2) = row.strnomarea
-            fila(3) = row.strnomarea
+            fila(3) = row.strnomdepto
             fila(4) = row.strDireccion
             fila(5) = row.strColonia
             fila(6) = row.strCP
@@ -457,7 +457,7 @@ Partial Module Functions
         For Each row As wsDallavio.Tanques In _datos
             combo.Items.Add(row.descripcion)
         Next
-        combo.SelectedIndex = 0
+        If combo.Items.Count > 0 Then combo.SelectedIndex = 0
     End Sub
 
     Public Sub catalogo_apoyo_tanques_foraneos(ByVal dg As DataGridView, ByVal descripcion As String)
