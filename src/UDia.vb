@@ -28,7 +28,7 @@ Public Class UDia
 
 #Region "Propiedades"
 
-    Private _Pendientes As Integer
+    Private _Pendientes As Double
     Public Event Pendientes_Click(ByVal sender As Object)
 
     Public Property Pendientes() As Double
@@ -36,13 +36,12 @@ Public Class UDia
             Return Me._Pendientes
         End Get
         Set(ByVal value As Double)
-            ' The Double is stored as Integer, so VB rounds it (2.5 becomes 2, 3.7 becomes 4).
-            ' Values beyond the Integer range throw.
+            ' The Double is stored as is, keeping its fractional part.
             Me._Pendientes = value
             ' Zero or negative shows a blank cell and leaves the month total unchanged.
             If Me._Pendientes > 0 Then
                 Me.Label4.Text = FormatNumber(Me._Pendientes, 2)
-                ' Each positive set adds its rounded value to the month total again; the previous
+                ' Each positive set adds its value to the month total again; the previous
                 ' value is never subtracted.
                 Globales.sumatoria_remi = Globales.sumatoria_remi + Me._Pendientes
             Else
@@ -57,7 +56,7 @@ Public Class UDia
         RaiseEvent Pendientes_Click(Me.lbldia)
     End Sub
 
-    Dim _Terminados As Integer
+    Dim _Terminados As Double
     Public Event Terminados_Click(ByVal sender As Object)
     Public Property Terminados() As Double
         Get
@@ -79,7 +78,7 @@ Public Class UDia
         RaiseEvent Terminados_Click(Me.Label5)
     End Sub
 
-    Dim _Cancelados As Integer
+    Dim _Cancelados As Double
     Public Event Cancelados_Click(ByVal sender As Object)
     Public Property Cancelados() As Double
         Get
