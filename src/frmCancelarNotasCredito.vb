@@ -30,6 +30,8 @@ Public Class frmCancelarNotasCredito
         End If
         Dim cd As wsDallavio.clsDatosNotaCredito() = ws.Consulta_DatoNotas(intdallavio_session, CInt(txtFolio.Text))
         Dim cds As wsDallavio.clsDatosNotaCredito
+        txtCliente.Text = ""
+        txtMontoNota.Text = ""
 
         ' If several records come back, the last one's customer and amount stay on screen.
         For Each cds In cd
