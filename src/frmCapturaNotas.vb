@@ -175,6 +175,7 @@ Public Class frmCapturaNotas
         chkEstatus.Enabled = False
         txtFolio.Text = ""
         txtLitros.Text = ""
+        intpistoleo = 0
         BarraMenu.QuitarBotones()
         BarraMenu.AgregarBoton("Facturar", My.Resources.revision)
         BarraMenu.AgregarBoton("X Notas", My.Resources.check1)
@@ -207,7 +208,8 @@ Public Class frmCapturaNotas
         txtFolio.Enabled = True
         dtFecha.Enabled = True
         txtLitros.Enabled = True
-        chkEstatus.Enabled = True
+        chkEstatus.Checked = True
+        chkEstatus.Enabled = False
         BarraMenu.QuitarBotones()
         BarraMenu.AgregarBoton("Guardar", My.Resources.diskette)
         BarraMenu.AgregarBoton("Nuevo", My.Resources.nuevo)
