@@ -72,10 +72,10 @@ Public Class frmCatalogo_Unidades
         For i = 1 To num_dias
             ' Days up to and including today load movement data; later days are filled with zeros.
             ' ToShortDateString drops the time, so today still counts.
-            If CDate(Now.ToShortDateString) >= CDate(i & "/" & UCalendar1.Mes & "/" & UCalendar1.year) Then
-                dia_calendario_unidad(UCalendar1, CDate(i & "/" & UCalendar1.Mes & "/" & UCalendar1.year), idvehiculo, 0, intTipo_vehiculo)
+            If CDate(Now.ToShortDateString) >= New Date(UCalendar1.year, UCalendar1.Mes, i) Then
+                dia_calendario_unidad(UCalendar1, New Date(UCalendar1.year, UCalendar1.Mes, i), idvehiculo, 0, intTipo_vehiculo)
             Else
-                llenar_fecha(UCalendar1, 0, 0, 0, CDate(i & "/" & UCalendar1.Mes & "/" & UCalendar1.year))
+                llenar_fecha(UCalendar1, 0, 0, 0, New Date(UCalendar1.year, UCalendar1.Mes, i))
             End If
         Next
     End Sub
