@@ -25,22 +25,6 @@ Partial Public Class frmClientes
     ''' "Nuevo" button.
     ''' </summary>
     Private Sub limpiar()
-        'revisar derechos de acceso a tabpage Costos
-        If InStr(Globales.idgrupo_session, "45") Then
-            txtFlete.Enabled = True
-            chkFleteFijo.Enabled = True
-            txtManiobras.Enabled = True
-            chkAviso.Enabled = True
-            chkGalones.Enabled = True
-            chkManiobraAparte.Enabled = True
-            chkManiobraFijo.Enabled = True
-            txtDescFlete.Enabled = True
-            txtDescProducto.Enabled = True
-            txtDescGasolina.Enabled = True
-            txtMargenComercial.Enabled = True
-            txtVariableCalidad.Enabled = True
-            txtMargenFijo.Enabled = True
-        End If
         ' Group "46" is checked the same way, by position in the session string, and governs the
         ' add-branch button.
         If InStr(Globales.idgrupo_session, "46") Then
@@ -167,6 +151,23 @@ Partial Public Class frmClientes
 
         chkMarino.Enabled = False
         chkMarino.Checked = False
+
+        'revisar derechos de acceso a tabpage Costos
+        If InStr(Globales.idgrupo_session, "45") Then
+            txtFlete.Enabled = True
+            chkFleteFijo.Enabled = True
+            txtManiobras.Enabled = True
+            chkAviso.Enabled = True
+            chkGalones.Enabled = True
+            chkManiobraAparte.Enabled = True
+            chkManiobraFijo.Enabled = True
+            txtDescFlete.Enabled = True
+            txtDescProducto.Enabled = True
+            txtDescGasolina.Enabled = True
+            txtMargenComercial.Enabled = True
+            txtVariableCalidad.Enabled = True
+            txtMargenFijo.Enabled = True
+        End If
 
         ' Focus lands on the name so typing can start at once.
         txtNombreCliente.Select()
