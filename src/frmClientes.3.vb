@@ -82,10 +82,12 @@ Partial Public Class frmClientes
         MessageBox.Show("Cliente guardado", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         ' Dropping the cache makes the background worker rebuild it. RunWorkerAsync raises
-        ' InvalidOperationException while the worker is still busy, so a second save must not
-        ' start before the previous reload completes.
+        ' InvalidOperationException while the worker is still busy, so it is started only when
+        ' no previous reload is running.
         clientes = Nothing
-        CargaClientes.RunWorkerAsync()
+        If Not CargaClientes.IsBusy Then
+            CargaClientes.RunWorkerAsync()
+        End If
 
         ' Branch fields are validated and saved only when a client was loaded with F4 (intcliente
         ' not 0). For a new client the method ends here after the header save, and no branch is
@@ -255,7 +257,11 @@ Partial Public Class frmClientes
     ''' what allows setting a status label on another form here.
     ''' </summary>
     Private Sub Cargaclientes_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CargaClientes.RunWorkerCompleted
-        frmMenu.StatusClientes.Text = "Clientes Cargados Exitosamente!" & Now()
+        If e.Error IsNot Nothing Then
+            frmMenu.StatusClientes.Text = "Error al cargar clientes: " & e.Error.Message & " " & Now()
+        Else
+            frmMenu.StatusClientes.Text = "Clientes Cargados Exitosamente!" & Now()
+        End If
     End Sub
 
     Private Sub frmclientes_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -378,7 +384,10 @@ Partial Public Class frmClientes
         End If
     End Sub
     Private Sub dgSucursales_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgSucursales.Click
-        ' Requires a selected row. With none, Item(0) throws.
+        ' Does nothing when no row is selected.
+        If dgSucursales.SelectedRows.Count = 0 Then
+            Exit Sub
+        End If
         fila = dgSucursales.SelectedRows.Item(0).Index
         llenar_informacion()
     End Sub
