@@ -53,16 +53,26 @@ Public Class frmCondicionesKM
         Else
             MensajeError.Clear()
         End If
-        ' Compared as text before any conversion; each Clear removes every error shown, so only
-        ' the latest failing check stays marked.
-        If txtKMFinal.Text = txtKMInicial.Text Then
+        Dim kmInicial As Double
+        Dim kmFinal As Double
+        If Not Double.TryParse(txtKMInicial.Text, kmInicial) Then
+            MensajeError.SetError(txtKMInicial, "Proporcione un Km Inicial válido")
+            Exit Sub
+        End If
+        If Not Double.TryParse(txtKMFinal.Text, kmFinal) Then
+            MensajeError.SetError(txtKMFinal, "Proporcione un Km Final válido")
+            Exit Sub
+        End If
+        ' Compared as numbers; each Clear removes every error shown, so only the latest failing
+        ' check stays marked.
+        If kmFinal = kmInicial Then
             MensajeError.SetError(txtKMInicial, "El Km Inicial y Final no puede ser igual")
             Exit Sub
         Else
             MensajeError.Clear()
         End If
         ' Example: inicial 100 and final 50 stop here; final 150 passes.
-        If CDbl(txtKMFinal.Text) < CDbl(txtKMInicial.Text) Then
+        If kmFinal < kmInicial Then
             MensajeError.SetError(txtKMFinal, "El Km Final no puede ser menor al inicial")
             Exit Sub
         Else
