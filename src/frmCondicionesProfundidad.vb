@@ -64,15 +64,21 @@ Public Class frmCondicionesProfundidad
             MensajeError.SetError(txtDescripcion, "Proporcione la descrición de Condición!")
         Else
             MensajeError.Clear()
-            ' This compares the raw text, not the numeric values.
-            If txtProf_final.Text = txtProf_inicial.Text Then
+            ' Both depths are read as numbers, then their numeric values are compared.
+            Dim profInicial As Double
+            Dim profFinal As Double
+            If Not Double.TryParse(txtProf_inicial.Text, profInicial) Then
+                MensajeError.SetError(txtProf_inicial, "Proporcione una Profundidad Inicial numérica!")
+            ElseIf Not Double.TryParse(txtProf_final.Text, profFinal) Then
+                MensajeError.SetError(txtProf_final, "Proporcione una Profundidad Final numérica!")
+            ElseIf profFinal = profInicial Then
                 MensajeError.SetError(txtProf_inicial, "La Profunidad Inicial y Final no puede ser igual")
             Else
                 MensajeError.Clear()
                 ' The end depth must not exceed the start depth, e.g. start 10, end 4 passes;
-                ' start 4, end 10 is refused. Non-numeric text makes CDbl throw here, before
+                ' start 4, end 10 is refused. Non-numeric text was already refused above, before
                 ' anything is saved.
-                If CDbl(txtProf_final.Text) > CDbl(txtProf_inicial.Text) Then
+                If profFinal > profInicial Then
                     MensajeError.SetError(txtProf_final, "La Profundidad Final no puede ser mayor al inicial")
                 Else
                     MensajeError.Clear()
