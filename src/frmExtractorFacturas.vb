@@ -6,9 +6,9 @@ Public Class frmExtractorFacturas
     Private Sub btnExtraer_Click(sender As Object, e As EventArgs) Handles btnExtraer.Click
         'Validaciones
         If txtRFC.Text <> "" Then
-            ' A value is rejected only when its length is neither 13 nor 14 and it also fails the
-            ' pattern; a rejected value is cleared so the user retypes it.
-            If Len(txtRFC.Text) <> 13 And Len(txtRFC.Text) <> 14 And Not Regex.IsMatch(txtRFC.Text, "^([A-ZÑ\x26]{3,4}([0-9]{2})(0[1-9]|1[0-2])(0[1-9]|1[0-9]|2[0-9]|3[0-1]))([A-Z\d]{3})?$") Then
+            ' A value is rejected when it fails the pattern; a rejected value is cleared so the
+            ' user retypes it.
+            If Not Regex.IsMatch(txtRFC.Text, "^([A-ZÑ\x26]{3,4}([0-9]{2})(0[1-9]|1[0-2])(0[1-9]|1[0-9]|2[0-9]|3[0-1]))([A-Z\d]{3})?$") Then
                 MsgBox("RFC Cliente invalido!")
                 txtRFC.Text = ""
                 Exit Sub
@@ -29,6 +29,11 @@ Public Class frmExtractorFacturas
         ' An empty end folio means an open upper bound of 9999999.
         If txtFolioFinal.Text = "" Then
             txtFolioFinal.Text = "9999999"
+        End If
+
+        If Not IsNumeric(txtFolioInicial.Text) Or Not IsNumeric(txtFolioFinal.Text) Then
+            MsgBox("Los folios deben ser numericos")
+            Exit Sub
         End If
 
         ' Compared as numbers, not text: as strings "10" would sort before "9".
@@ -156,11 +161,11 @@ Public Class frmExtractorFacturas
                 ProgressBar1.Value = Contador
             Case 20
                 lblMensaje.Text = "Procesadas " & Contador & " de KONESH CFDI(" & Total_Facturas_Konesh & "): " & Total_Facturas_Konesh
-                ProgressBar1.Maximum = Total_Facturas_Konesh
+                ProgressBar1.Maximum = Math.Max(Total_Facturas_Konesh, Contador)
                 ProgressBar1.Value = Contador
             Case 30
                 lblMensaje.Text = "Procesadas " & Contador & " de WS(" & Total_Facturas_SIO8 & "): " & Total_Facturas_Konesh + Total_Facturas_SIO8
-                ProgressBar1.Maximum = Total_Facturas_Konesh + Total_Facturas_SIO8
+                ProgressBar1.Maximum = Math.Max(Total_Facturas_Konesh + Total_Facturas_SIO8, Contador)
                 ProgressBar1.Value = Contador
         End Select
     End Sub
@@ -170,7 +175,7 @@ Public Class frmExtractorFacturas
     ''' shown again.
     ''' </summary>
     Private Sub Hilo_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Hilo.RunWorkerCompleted
-        If conerror = 0 Then
+        If conerror = 0 AndAlso e.Error Is Nothing Then
             MessageBox.Show("Archivos creados", "Proceso Correcto", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("Ocurrio un error, intente mas tarde!", "Error del sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
