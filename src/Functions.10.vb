@@ -152,8 +152,8 @@ Partial Module Functions
     End Function
 
     ''' <summary>
-    ''' Expects nombre_archivo.xml and nombre_archivo.pdf in the startup folder. obtener_xml can
-    ''' write that pair.
+    ''' Expects nombre_archivo.xml and nombre_archivo.pdf; a name without a folder is taken from the
+    ''' startup folder. obtener_xml can write that pair.
     ''' </summary>
     Public Function envio_correo(nombre_archivo As String)
 
@@ -162,9 +162,9 @@ Partial Module Functions
         Dim attachment_XML As System.Net.Mail.Attachment
         ' The attachments open their files here, before the Try, so a missing file throws to the
         ' caller instead of showing a message.
-        attachment_XML = New System.Net.Mail.Attachment(Application.StartupPath + "\" + nombre_archivo + ".xml")
+        attachment_XML = New System.Net.Mail.Attachment(IO.Path.Combine(Application.StartupPath, nombre_archivo + ".xml"))
         Dim attachment_PDF As System.Net.Mail.Attachment
-        attachment_PDF = New System.Net.Mail.Attachment(Application.StartupPath + "\" + nombre_archivo + ".pdf")
+        attachment_PDF = New System.Net.Mail.Attachment(IO.Path.Combine(Application.StartupPath, nombre_archivo + ".pdf"))
 
         o_smtp_client.Credentials = New System.Net.NetworkCredential(Globales.correo_envio, Globales.correo_password)
         o_smtp_client.Host = Globales.correo_host

@@ -89,13 +89,18 @@ Public Class frmFacturaCancelacion
     ''' Runs on a worker thread and sends only when the address passes IsValidEmail.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
-        If IsValidEmail(txtCorreo.Text) Then
+        If IsValidEmail(correo_cliente_envio) Then
             envio_correo(Globales.file_direccion)
         Else
-            MessageBox.Show("No cumple el formato el correo", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Invoke(New MethodInvoker(Sub() MessageBox.Show("No cumple el formato el correo", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)))
         End If
 
 
+    End Sub
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
     End Sub
     Private Sub BarraMenu_ClickBoton(ByVal Nombre As String) Handles BarraMenu.ClickBoton
 
@@ -103,6 +108,7 @@ Public Class frmFacturaCancelacion
         Dim bw As New System.ComponentModel.BackgroundWorker()
         'añadiendo procedimientos a realizar
         AddHandler bw.DoWork, AddressOf BackgroundWorker1_DoWork
+        AddHandler bw.RunWorkerCompleted, AddressOf BackgroundWorker1_RunWorkerCompleted
 
         If Nombre = "Archivos" Then
             MensajeError.Clear()
@@ -133,11 +139,13 @@ Public Class frmFacturaCancelacion
                 file_direccion = SaveFileDialog1.FileName
                 If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
                     obtener_xml(SaveFileDialog1.FileName, txtFolio.Text, txtLetraFolio.Text, "XAXX010101000")
+                    file_direccion = IO.Path.ChangeExtension(SaveFileDialog1.FileName, Nothing)
                     ' The worker runs on another thread, so the success message shows without
                     ' waiting for the e-mail to be sent.
                     bw.RunWorkerAsync()
                     MessageBox.Show("Archivo guardado exitosamente!", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
+                SaveFileDialog1.Dispose()
 
             Catch ex As Exception
                 MsgBox(ex.Message.ToString)
@@ -239,6 +247,8 @@ Public Class frmFacturaCancelacion
                 .Iniciar(Nothing)
             End With
             frmReporteVisualizador.ShowDialog()
+            frmReporte.Dispose()
+            frmReporteVisualizador.Dispose()
             ' The form is cleared only after the report window closes.
             limpiar()
         End If
