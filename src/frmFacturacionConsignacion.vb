@@ -144,8 +144,8 @@ Public Class frmFacturacionConsignacion
             Exit Sub
         End If
 
-        ' Only exactly zero is rejected; negative amounts get through.
-        If CDbl(txtImporteAFacturar.Text) = 0 Then
+        ' Zero and negative amounts are rejected.
+        If CDbl(txtImporteAFacturar.Text) <= 0 Then
             MensajeError.SetError(txtImporteAFacturar, "No se puede facturar 0.00 (ceros)")
             Exit Sub
         End If
@@ -200,6 +200,8 @@ Public Class frmFacturacionConsignacion
             End With
             ' Modal, so the XML save dialog appears only after the report window closes.
             frmReporteVisualizador.ShowDialog()
+            frmReporte.Dispose()
+            frmReporteVisualizador.Dispose()
 
             Dim Guardar As New SaveFileDialog
             Guardar.Filter = "XML|*.xml"
@@ -213,6 +215,7 @@ Public Class frmFacturacionConsignacion
             If Guardar.ShowDialog = DialogResult.OK Then
                 obtener_xml(Guardar.FileName, msgaux(0), msgaux(1), "XAXX010101000")
             End If
+            Guardar.Dispose()
 
         Else
             'no se genera la factura
