@@ -7,6 +7,7 @@ Public Class frmFacturacionXRemision
 
     Dim texto As String = ""
     Dim facturacion_por As String = "Litros"
+    Dim limpiando As Boolean = False
 
     Private WithEvents frmReporte As New RG.Reports.frmViewer
     Private WithEvents frmReporteVisualizador As New frmReporteMain
@@ -125,6 +126,8 @@ Public Class frmFacturacionXRemision
                 .Iniciar()
             End With
             frmReporteVisualizador.ShowDialog()
+            frmReporteVisualizador.Dispose()
+            frmReporte.Dispose()
 
             Dim dialog As New SaveFileDialog
             dialog.Filter = "XML|*.xml"
@@ -136,6 +139,7 @@ Public Class frmFacturacionXRemision
             If dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Call obtener_xml(dialog.FileName, data(0), data(1), "AAA010101AAA")
             End If
+            dialog.Dispose()
         Else
             MessageBox.Show("Los archivos se mandaran por correo hasta que se emitan!", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -215,8 +219,10 @@ Public Class frmFacturacionXRemision
         txtSucursal.Text = ""
         retencion_flete = 0
         lblEntregado.Text = ""
+        limpiando = True
         txtLitros.Text = ""
         txtLitros.Enabled = False
+        limpiando = False
         lblProducto.Text = ""
         lblcliente.Text = ""
         txtID.Text = ""
@@ -267,6 +273,7 @@ Public Class frmFacturacionXRemision
     ''' shown.
     ''' </summary>
     Private Sub txtLitros_LostFocus(sender As Object, e As EventArgs) Handles txtLitros.LostFocus
+        If limpiando Then Exit Sub
         MessageBox.Show(ws.Modifica_Remision(intdallavio_session, txtID.Text, txtLitros.Text, maquina_session, usuario_session), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 End Class
