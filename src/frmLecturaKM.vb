@@ -50,8 +50,8 @@ Public Class frmLecturaKM
     ''' only one error shows at a time.
     ''' </summary>
     Private Sub guardar_informacion()
-        If IsNumeric(txtKmFinal.Text) = False Then
-            MensajeError.SetError(txtKmFinal, "Los KM Final debe ser numerico!")
+        If IsNumeric(txtKmFinal.Text) = False OrElse CDbl(txtKmFinal.Text) <> Fix(CDbl(txtKmFinal.Text)) Then
+            MensajeError.SetError(txtKmFinal, "Los KM Final debe ser numerico entero!")
             txtKmFinal.Focus()
             Exit Sub
         Else
@@ -99,8 +99,7 @@ Public Class frmLecturaKM
             MensajeError.Clear()
         End If
 
-        ' IsNumeric accepts decimals, but CInt rounds them with banker's rounding: "1234.5" is
-        ' saved as 1234 and "1235.5" as 1236.
+        ' The KM check above rejects decimals, so CInt stores the reading exactly as entered.
         MessageBox.Show(ws.GuardaLecturaKM(CInt(txtIDVehiculo.Text), CInt(txtIDPosicion.Text), CInt(txtIDLlanta.Text), CInt(txtKmFinal.Text), CDbl(txtProfundidadFinal.Text), dtFecha.Value, txtObservacion.Text, intdallavio_session, CDbl(txtPSI.Text), maquina_session, usuario_session), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
         limpiar()
         Me.Close()
