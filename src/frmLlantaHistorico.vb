@@ -29,9 +29,9 @@ Public Class frmLlantaHistorico
             ' unchanged.
             If Not numero = 0 Then
                 catalogo_apoyo_historico_llantas(dgResultados, numero)
-                lblCostoXKM.Text = FormatNumber(intcosto / km, 2)
+                lblCostoXKM.Text = If(km = 0, FormatNumber(0, 2), FormatNumber(intcosto / km, 2))
                 lblMesesVida.Text = FormatNumber(meses, 2)
-                lblPrecioMeses.Text = FormatNumber(intcosto / meses, 2)
+                lblPrecioMeses.Text = If(meses = 0, FormatNumber(0, 2), FormatNumber(intcosto / meses, 2))
                 lblPrecioLlanta.Text = FormatNumber(intcosto, 2)
             End If
 
