@@ -99,6 +99,10 @@ Public Class frmLogin
 
     Private Sub llenar_permisospadre_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles llenar_permisospadre.RunWorkerCompleted
         ' Runs back on the UI thread, so the label can be set here.
-        StatusMensaje.Text = "Permisos Padres Cargados"
+        If e.Error IsNot Nothing Then
+            StatusMensaje.Text = "Error al cargar permisos: " & e.Error.Message
+        Else
+            StatusMensaje.Text = "Permisos Padres Cargados"
+        End If
     End Sub
 End Class
