@@ -104,7 +104,11 @@ Public Class frmMenu
     End Sub
 
     Private Sub Cargaclientes_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CargaClientes.RunWorkerCompleted
-        StatusClientes.Text = "Clientes Cargados Exitosamente!"
+        If e.Error Is Nothing Then
+            StatusClientes.Text = "Clientes Cargados Exitosamente!"
+        Else
+            StatusClientes.Text = e.Error.Message
+        End If
     End Sub
 
     ''' <summary>
@@ -241,6 +245,7 @@ Public Class frmMenu
 
         formulario_ejecutado = nombreform
         llamarform(NuevaInstancia, Me)
+        NuevaInstancia.Dispose()
 
         ' ShowDialog blocks, so this check runs after frmGrupos closes. Group permissions may have
         ' changed there, so the permission list and the menu are rebuilt from the web service.
@@ -322,10 +327,11 @@ Public Class frmMenu
 
     Private Sub dgResultados_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgResultados.CellContentClick
         Dim Fila As Integer = 0
-        Fila = dgResultados.CurrentCell.RowIndex
+        Fila = e.RowIndex
+        If Fila < 0 Then Exit Sub
 
         Try
-            ' The hidden NODIAS value of the selected row decides which day's report opens.
+            ' The hidden NODIAS value of the clicked row decides which day's report opens.
             reporte_dia(dgResultados.Rows(Fila).Cells("NODIAS").Value.ToString())
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
