@@ -97,6 +97,7 @@ Public Class frmMenu_Principal
             If Not yaExiste Then
                 ' The form is shown modally, so this call returns only after it closes.
                 formulario.ShowDialog()
+                formulario.Dispose()
             ElseIf yaExiste Then
                 frm.Focus()
             End If
