@@ -86,17 +86,22 @@ Public Class frmNotasCredito
                 ' Line calls number the rows 1..n through registro and end with 0, 1, registro.
                 ' The closing call ends with 1, 0, 0.
                 cb_nota = Globales.ws.qrySIE_App_NotasCredito(intdallavio_session, 0, intdallavio_session, txtIDCliente.Text, txtIDSucursal.Text, Globales.intdallavio_session, dataGridRow.Cells("FACTURA").Value, dataGridRow.Cells("LETRAFOLIO").Value, dtFecha.Value, txtIDTipoNota.Text, txtConcepto.Text, subtotal_nc, iva_nc, total_nc, "", Globales.usuario_session, Globales.maquina_session, txtCuentaPago.Text, txtFormaPago.Text, registro, 1, dataGridRow.Cells("PRECIO").Value, dataGridRow.Cells("PTAJEIVA").Value, dataGridRow.Cells("IVA").Value, dataGridRow.Cells("DESCRIPCION").Value, 0, 1, registro)
+                If cb_nota <> "Ok" Then
+                    MsgBox(cb_nota)
+                    Exit Sub
+                End If
                 registro = registro + 1
 
         Next
 
         ' After the loop registro is n+1. Per-line fields are zero here, and the total is taken
-        ' from the text of txtMontoNota rather than total_nc. Only this call's result is shown to
-        ' the user.
+        ' from the text of txtMontoNota rather than total_nc. Its result is checked like each line
+        ' call's result.
         cb_nota = Globales.ws.qrySIE_App_NotasCredito(intdallavio_session, 0, intdallavio_session, txtIDCliente.Text, txtIDSucursal.Text, Globales.intdallavio_session, txtFactura.Text, cboLetraFolio.SelectedValue, dtFecha.Value, txtIDTipoNota.Text, txtConcepto.Text, subtotal_nc, iva_nc, txtMontoNota.Text, "", Globales.usuario_session, Globales.maquina_session, txtCuentaPago.Text, txtFormaPago.Text, registro, 1, 0, 0, 0, 0, 1, 0, 0)
 
         If cb_nota <> "Ok" Then
             MsgBox(cb_nota)
+            Exit Sub
         End If
         resultado = ""
         Try
@@ -262,6 +267,10 @@ Public Class frmNotasCredito
     Private Sub agregar_registro(ByVal dg As DataGridView)
         ' Rows are matched on the invoice number only. The same number under a different folio
         ' letter also counts as a duplicate.
+        If Not IsNumeric(txtFactura.Text) Then
+            MsgBox("Seleccione una factura!")
+            Exit Sub
+        End If
         If valida_si_existe_factura(txtFactura.Text) = 1 Then
             MsgBox("Ya existe un registro para esta factura")
             Exit Sub
@@ -331,15 +340,13 @@ Public Class frmNotasCredito
         strletrafolio = cboLetraFolio.SelectedValue
         intcliente = txtIDCliente.Text
         intarea_cliente = txtIDSucursal.Text
-        ' Tested before the dialog, so the folio letter locks only once an invoice was already
-        ' chosen on an earlier click.
-        If IsNumeric(txtFactura.Text) Then
-            cboLetraFolio.Enabled = False
-        End If
-
         frmCatalogo.formulario = Me
         formulario_origen = "frmFacturas_NotasCredito"
         frmCatalogo.ShowDialog()
+        ' Tested after the dialog, so the folio letter locks as soon as an invoice is chosen.
+        If IsNumeric(txtFactura.Text) Then
+            cboLetraFolio.Enabled = False
+        End If
         txtDescripcionNota.Enabled = True
         txtPrecioNota.Enabled = True
 
