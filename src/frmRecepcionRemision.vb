@@ -119,11 +119,11 @@ Public Class frmRecepcionRemision
                 txtLitros7.Text = "0"
             End If
             lblSumaLitros.Text = FormatNumber(CDbl(txtLitros1.Text) + CDbl(txtDevolucion.Text), 2)
-            ' The note total must equal delivered plus returned exactly, compared as Double. For
+            ' The note total must equal delivered plus returned exactly, compared as Decimal. For
             ' example, 1000 = 950 + 50 passes, but 1000 against 950 + 49.99 stops here with
             ' nothing saved. txtLitros2 to txtLitros7 are checked above but are not part of this
             ' sum.
-            If CDbl(txtLitros.Text) <> CDbl(txtLitros1.Text) + CDbl(txtDevolucion.Text) Then
+            If CDec(txtLitros.Text) <> CDec(txtLitros1.Text) + CDec(txtDevolucion.Text) Then
                 MensajeError.SetError(lblSumaLitros, "No cuadra la suma de los litros con el total de la remisión!")
                 MensajeError.SetError(txtLitros, "No cuadra la suma de los litros con el total de la remisión!")
                 Exit Sub
