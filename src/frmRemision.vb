@@ -275,7 +275,7 @@ Public Class frmRemision
                                 End If
                             End If
 
-                            If txtPosicionCarga.Text = "" Then
+                            If txtPosicionCarga.Text = "" Or txtPosicionCarga.Text = "No Asignado" Then
                                 MensajeError.SetError(txtPosicionCarga, "Se tiene que indicar la posicion de carga!")
                             Else
                                 If txtTotalizador.Text = "" Or IsNumeric(txtTotalizador.Text) = False Then
@@ -306,8 +306,8 @@ Public Class frmRemision
                                                             txtIEPS.Focus()
                                                         Else
                                                             ieps = txtIEPS.Text
-                                                            ' For type 8 a TAD is also required, but KeyDown
-                                                            ' only shows the TAD field for types 7 and 9.
+                                                            ' For type 8 a TAD is also required; KeyDown
+                                                            ' shows the TAD field for types 7, 8 and 9.
                                                             If inttipoRemision = 8 And IDTAD = 0 Then
                                                                 MensajeError.SetError(txtTAD, "Favor de indicar la TAD!")
                                                                 txtTAD.Focus()
@@ -507,7 +507,7 @@ Public Class frmRemision
         If e.KeyCode = Keys.F5 Then F5()
         If e.KeyCode = Keys.F1 Then
             F1()
-            If inttipoRemision = 7 Or inttipoRemision = 9 Then
+            If inttipoRemision = 7 Or inttipoRemision = 8 Or inttipoRemision = 9 Then
                 txtTAD.Visible = True
                 lblTAD.Visible = True
             Else
@@ -537,8 +537,8 @@ Public Class frmRemision
                     intposicion = 13
                 End If
             Else
-                txtTAD.Visible = False
-                lblTAD.Visible = False
+                txtTAD.Visible = (inttipoRemision = 8)
+                lblTAD.Visible = (inttipoRemision = 8)
                 txtTAD.Text = ""
                 txtPosicionCarga.Text = "No Asignado"
                 intposicion = 0
@@ -575,8 +575,8 @@ Public Class frmRemision
 
     End Sub
     ''' <summary>
-    ''' The label clicks call only the F-routines. The TAD and kilometre visibility updates that
-    ''' follow F1 and F2 live in KeyDown and do not run on a click.
+    ''' The label clicks call only the F-routines, except F2, which goes through KeyDown. The TAD
+    ''' visibility update that follows F1 lives in KeyDown and does not run on a click.
     ''' </summary>
     Private Sub lblF1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblF1.Click
         F1()
@@ -657,7 +657,7 @@ Public Class frmRemision
 
     End Sub
     Private Sub lblF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblF2.Click
-        F2()
+        frmRemision_KeyDown(Me, New System.Windows.Forms.KeyEventArgs(Keys.F2))
     End Sub
     Private Sub lblF3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblF3.Click
         F3()
