@@ -245,29 +245,7 @@ Public Class frmRemisionMultiple
 
         frmRemision = formulario
 
-        ' The note and the shared address and seal values are written before the seal checks
-        ' below. If a check fails, these writes have already happened, even though the dialog
-        ' stays open.
-        frmRemision.txtLitros.Text = lblSumaLitros.Text
-        frmRemision.txtCliente.Text = lblCliente1.Text
-        frmRemision.txtCliente.Text = llenar_nombres(lblCliente1, 1) & llenar_nombres(lblCliente2, 2) & llenar_nombres(lblCliente3, 3) & llenar_nombres(lblCliente4, 4) & llenar_nombres(lblCliente5, 5) & llenar_nombres(lblCliente6, 6) & llenar_nombres(lblCliente7, 7)
-        strDireccionEntrega1 = txtEntrega1.Text
-        strDireccionEntrega2 = txtEntrega2.Text
-        strDireccionEntrega3 = txtEntrega3.Text
-        strDireccionEntrega4 = txtEntrega4.Text
-        strDireccionEntrega5 = txtEntrega5.Text
-        strDireccionEntrega6 = txtEntrega6.Text
-        strDireccionEntrega7 = txtEntrega7.Text
-
-        strSellos1 = txtSellos1.Text
-        strSellos2 = txtSellos2.Text
-        strSellos3 = txtSellos3.Text
-        strSellos4 = txtSellos4.Text
-        strSellos5 = txtSellos5.Text
-        strSellos6 = txtSellos6.Text
-        strSellos7 = txtSellos7.Text
-
-        ' A slot that has seals must have an address. Only slots 1 to 3 are checked here.
+        ' A slot that has seals must have an address. Slots 1 to 7 are checked here.
         If txtSellos1.Text <> "" Then
             If txtEntrega1.Text = "" Then
                 MsgBox("Seleccione una dirección en el campo 1, dando doble click sobre el campo!")
@@ -286,6 +264,51 @@ Public Class frmRemisionMultiple
                 Exit Sub
             End If
         End If
+        If txtSellos4.Text <> "" Then
+            If txtEntrega4.Text = "" Then
+                MsgBox("Seleccione una dirección en el campo 4, dando doble click sobre el campo!")
+                Exit Sub
+            End If
+        End If
+        If txtSellos5.Text <> "" Then
+            If txtEntrega5.Text = "" Then
+                MsgBox("Seleccione una dirección en el campo 5, dando doble click sobre el campo!")
+                Exit Sub
+            End If
+        End If
+        If txtSellos6.Text <> "" Then
+            If txtEntrega6.Text = "" Then
+                MsgBox("Seleccione una dirección en el campo 6, dando doble click sobre el campo!")
+                Exit Sub
+            End If
+        End If
+        If txtSellos7.Text <> "" Then
+            If txtEntrega7.Text = "" Then
+                MsgBox("Seleccione una dirección en el campo 7, dando doble click sobre el campo!")
+                Exit Sub
+            End If
+        End If
+
+        ' The note and the shared address and seal values are written only after the seal checks
+        ' above have passed.
+        frmRemision.txtLitros.Text = lblSumaLitros.Text
+        frmRemision.txtCliente.Text = lblCliente1.Text
+        frmRemision.txtCliente.Text = llenar_nombres(lblCliente1, 1) & llenar_nombres(lblCliente2, 2) & llenar_nombres(lblCliente3, 3) & llenar_nombres(lblCliente4, 4) & llenar_nombres(lblCliente5, 5) & llenar_nombres(lblCliente6, 6) & llenar_nombres(lblCliente7, 7)
+        strDireccionEntrega1 = txtEntrega1.Text
+        strDireccionEntrega2 = txtEntrega2.Text
+        strDireccionEntrega3 = txtEntrega3.Text
+        strDireccionEntrega4 = txtEntrega4.Text
+        strDireccionEntrega5 = txtEntrega5.Text
+        strDireccionEntrega6 = txtEntrega6.Text
+        strDireccionEntrega7 = txtEntrega7.Text
+
+        strSellos1 = txtSellos1.Text
+        strSellos2 = txtSellos2.Text
+        strSellos3 = txtSellos3.Text
+        strSellos4 = txtSellos4.Text
+        strSellos5 = txtSellos5.Text
+        strSellos6 = txtSellos6.Text
+        strSellos7 = txtSellos7.Text
 
         Me.Close()
     End Sub
