@@ -106,6 +106,8 @@ Public Class frmReportePipasPemex
             End With
 
             frmReporteVisualizador.ShowDialog()
+            frmReporte.Dispose()
+            frmReporteVisualizador.Dispose()
         End If
 
         If Nombre = "Nuevo" Then
