@@ -103,6 +103,7 @@ Public Class frmResumenMovimientos
 
     Private Sub guardar_informacion()
         ' Validation stops at the first bad field and marks its caption label.
+        MensajeError.Clear()
         If txtCalibraciones.Text = "" Or Not IsNumeric(txtCalibraciones.Text) Then
             MensajeError.SetError(lbl1, "Proporcione dato correcto!")
             Exit Sub
