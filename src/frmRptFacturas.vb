@@ -104,6 +104,8 @@ Public Class frmRptFacturas
                 .Iniciar(Nothing)
             End With
             frmReporteVisualizador.ShowDialog()
+            frmReporte.Dispose()
+            frmReporteVisualizador.Dispose()
         End If
 
         If (rdVentasXEntrega.Checked = True) Then
@@ -120,6 +122,8 @@ Public Class frmRptFacturas
                 .Iniciar(Nothing)
             End With
             frmReporteVisualizador.ShowDialog()
+            frmReporte.Dispose()
+            frmReporteVisualizador.Dispose()
         End If
 
         If (rdTodos.Checked = True) Then
@@ -138,6 +142,8 @@ Public Class frmRptFacturas
                 .Iniciar(Nothing)
             End With
             frmReporteVisualizador.ShowDialog()
+            frmReporte.Dispose()
+            frmReporteVisualizador.Dispose()
         End If
 
     End Sub
