@@ -71,6 +71,8 @@ Public Class frmRptIEPS
         End With
 
         frmReporteVisualizador.ShowDialog()
+        frmReporte.Dispose()
+        frmReporteVisualizador.Dispose()
 
 
     End Sub
