@@ -101,6 +101,8 @@ Public Class frmRptIVA
             .Iniciar(Nothing)
         End With
         frmReporteVisualizador.ShowDialog()
+        frmReporte.Dispose()
+        frmReporteVisualizador.Dispose()
     End Sub
 
     ''' <summary>
