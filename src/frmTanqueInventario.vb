@@ -37,14 +37,14 @@ Public Class frmTanqueInventario
     End Sub
 
     Private Sub guardar_informacion()
-        ' IsNumeric accepts decimals such as 12.5, and CInt below rounds them to even, saving 12.
-        If txtInventario.Text = "" Or IsNumeric(txtInventario.Text) = False Then
+        ' IsNumeric accepts decimals such as 12.5, so values with a fraction are also rejected, as CInt below would round them.
+        If txtInventario.Text = "" Or IsNumeric(txtInventario.Text) = False OrElse CDec(txtInventario.Text) <> Int(CDec(txtInventario.Text)) Then
             MensajeError.SetError(txtInventario, "Capture el inventario!")
             txtInventario.Focus()
             Exit Sub
         End If
-        ' Only the first character of the combo text is taken as the tank id.
-        MessageBox.Show(ws.GuardaLecturaInventario(intLectura, intdallavio_session, CInt(Mid(cboTanque.Text, 1, 1)), dtFecha.Value, CInt(txtInventario.Text), chkEstatus.CheckState, usuario_session, maquina_session), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' The leading digits of the combo text are taken as the tank id.
+        MessageBox.Show(ws.GuardaLecturaInventario(intLectura, intdallavio_session, id_tanque(), dtFecha.Value, CInt(txtInventario.Text), chkEstatus.CheckState, usuario_session, maquina_session), "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' Resets the form and reloads the tank list and the reading for the shown tank and date.
         limpiar()
     End Sub
@@ -66,7 +66,16 @@ Public Class frmTanqueInventario
     Private Sub actualizar_datos()
         ' Cleared first so the box holds only what the lookup fills in for this tank and date.
         txtInventario.Text = ""
-        catalogo_Lectura_inventario(intdallavio_session, CInt(Mid(cboTanque.Text, 1, 1)), dtFecha.Value, txtInventario, chkEstatus)
+        catalogo_Lectura_inventario(intdallavio_session, id_tanque(), dtFecha.Value, txtInventario, chkEstatus)
         chkEstatus.Enabled = True
     End Sub
+
+    Private Function id_tanque() As Integer
+        Dim digitos As String = ""
+        For Each c As Char In cboTanque.Text
+            If Not Char.IsDigit(c) Then Exit For
+            digitos &= c
+        Next
+        Return CInt(digitos)
+    End Function
 End Class
