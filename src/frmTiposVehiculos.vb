@@ -50,10 +50,9 @@ Public Class frmTiposVehiculos
             txtDescripcion.Focus()
             Exit Sub
         End If
-        ' IsNumeric accepts decimals such as "4.5". CInt then rounds them to even, so "4.5"
-        ' becomes 4 and "0.4" becomes 0, which the next check rejects. Values beyond Integer range
-        ' throw here.
-        If Not IsNumeric(txtNoLlantas.Text) Or txtNoLlantas.Text = "" Then
+        ' IsNumeric accepts decimals such as "4.5", so values with a fraction are also rejected, as
+        ' CInt would round them. Values beyond Integer range throw here.
+        If Not IsNumeric(txtNoLlantas.Text) Or txtNoLlantas.Text = "" OrElse CDbl(txtNoLlantas.Text) <> Math.Floor(CDbl(txtNoLlantas.Text)) Then
             MensajeError.SetError(txtNoLlantas, "Dato No.Llantas no es numerico!")
             txtNoLlantas.Focus()
             Exit Sub
@@ -63,7 +62,7 @@ Public Class frmTiposVehiculos
             txtNoLlantas.Focus()
             Exit Sub
         End If
-        If txtCapacidad.Text = "" Or Not IsNumeric(txtCapacidad.Text) Then
+        If txtCapacidad.Text = "" OrElse Not IsNumeric(txtCapacidad.Text) OrElse CDbl(txtCapacidad.Text) <> Math.Floor(CDbl(txtCapacidad.Text)) Then
             MensajeError.SetError(txtCapacidad, "Dato Capacidad no valido")
             txtCapacidad.Focus()
             Exit Sub
