@@ -305,6 +305,8 @@ Public Class frmFacturacionDirecta
                 End With
                 ' Modal, so the XML save dialog appears only after the report window is closed.
                 frmReporteVisualizador.ShowDialog()
+                frmReporte.Dispose()
+                frmReporteVisualizador.Dispose()
                 '---------------------------------------------------------------------------------------
                 Dim file As New SaveFileDialog
                 file.Filter = "XML|*.xml"
@@ -319,6 +321,7 @@ Public Class frmFacturacionDirecta
                     ' a saved file.
                     obtener_xml(file.FileName, partes(1), partes(0), "ECN7809184IA")
                 End If
+                file.Dispose()
                 '---------------------------------------------------------------------------------------
             Else
                 MessageBox.Show("Los archivos se mandaran por correo hasta que se emitan!", "MENSAJE DE SISTEMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
