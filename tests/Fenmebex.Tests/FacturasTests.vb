@@ -234,6 +234,13 @@ Public Class FacturasTests
                        c.txtLetraFolio.Text = "NC"
                        Pulsar(c, "Consultar")
                        Assert.Equal("1,160.00", c.txtMontoNota.Text)
+                       ' A folio that has no note leaves nothing to cancel.
+                       c.txtFolio.Text = CStr(folio + 1)
+                       Pulsar(c, "Consultar")
+                       Pulsar(c, "Cancelar")
+                       Assert.Equal("Seleccione una nota de credito!", Mensajes.Last())
+                       c.txtFolio.Text = CStr(folio)
+                       Pulsar(c, "Consultar")
                        Pulsar(c, "Cancelar")
                        Assert.Contains("Nota NC-" & folio & " eliminada", Mensajes)
                        Assert.Equal(saldo, CDbl(Factura("A", 102)!saldopendiente), 2)
@@ -360,9 +367,8 @@ Public Class FacturasTests
                        f.txtLetraFolio.Text = "A"
                        f.txtFolio.Text = CStr(folio)
                        Llamar(f, "buscar_factura")
-                       ' envio_correo takes the pair from the program's folder, where the dialog saves it.
-                       Dim ruta = Application.StartupPath & "\XAXX010101000-A-" & folio
-                       IO.File.Delete(ruta & ".xml")
+                       ' The pair is saved where the user picks, and the mail takes it from there.
+                       Dim ruta = IO.Path.Combine(Carpeta(), "XAXX010101000-A-" & folio)
                        AlAbrirDialogo = Sub(d) Guardar(d, ruta & ".xml")
                        Pulsar(f, "Archivos")
                        Assert.Contains("Archivo guardado exitosamente!", Mensajes)

@@ -70,6 +70,20 @@ Public Class LecturasTests
                        f.cboTanque.SelectedIndex = 1
                        Assert.Equal("28000", f.txtInventario.Text)
                        f.Close()
+                       ' A tank whose id has two digits keeps its own readings.
+                       Dim tanque = Servidor.Almacen.Inserta("Tanques", New With {.id = 12, .intDallavio = 1, .descripcion = "TANQUE DIESEL 12", .foraneo = 0})
+                       Try
+                           f = New frmTanqueInventario
+                           f.Show()
+                           CType(Controles(f).First(Function(c) c.Name = "dtFecha"), DateTimePicker).Value = #6/11/2024#
+                           f.cboTanque.SelectedItem = "12 - TANQUE DIESEL 12"
+                           f.txtInventario.Text = "9000"
+                           Pulsar(f, "Guardar")
+                           Assert.Equal(9000, CInt(Servidor.Almacen.Filas("LecturasInventario", Function(r) r!intTanque = 12 AndAlso r!fecha = #6/11/2024#).Single()!intInicial))
+                           f.Close()
+                       Finally
+                           tanque.Table.Rows.Remove(tanque)
+                       End Try
                    End Sub)
     End Sub
 

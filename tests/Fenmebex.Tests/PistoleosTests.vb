@@ -60,6 +60,10 @@ Public Class PistoleosTests
         EnPantalla(Sub()
                        Sesion()
                        Dim f = NotasCapturadas()
+                       ' A ticket picked before switching views is not the one the next Guardar writes.
+                       Dim nota = f.dgResultados.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("FOLIO").Value) = "07001")
+                       f.dgResultados.CurrentCell = nota.Cells("FOLIO")
+                       f.GetType().GetMethod("dgResultados_CellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.dgResultados, New DataGridViewCellEventArgs(f.dgResultados.CurrentCell.ColumnIndex, nota.Index)})
                        Pulsar(f, "X Cliente")
                        Assert.False(f.txtFolio.Enabled)
                        Dim fila = f.dgResultados.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("NOMBRECLIENTE").Value) = "X FACTURAR: TRANSPORTES DEL NORTE SA DE CV")
@@ -73,6 +77,12 @@ Public Class PistoleosTests
                        Assert.True(f.txtFolio.Enabled)
                        Assert.True(f.dgResultados.Columns("FOLIO").Visible)
                        Assert.Contains("07001", Celdas(f.dgResultados, "FOLIO"))
+                       Assert.False(f.chkEstatus.Enabled)
+                       f.txtFolio.Text = "7301"
+                       f.txtLitros.Text = "10"
+                       Pulsar(f, "Guardar")
+                       Assert.Contains("PISTOLEO REGISTRADO", Mensajes)
+                       Assert.Equal({"07001", "7301"}, Celdas(f.dgResultados, "FOLIO").Where(Function(c) c = "07001" OrElse c = "7301"))
                        f.Close()
                    End Sub)
     End Sub

@@ -113,6 +113,12 @@ Public Class RemisionesTests
                        r.Show()
                        Pulsar(r, "Guardar")
                        Assert.Equal("Favor de indicar el tipo de Remisión!", r.MensajeError.GetError(r.txtTipoRemision))
+                       Con(r, Keys.F2, Elegir("ID", "2"))
+                       Con(r, Keys.F3, Elegir("ID", "1"))
+                       r.txtLitros.Text = "5000"
+                       r.txtTotalizador.Text = "123456"
+                       Pulsar(r, "Guardar")
+                       Assert.Equal("Se tiene que indicar la posicion de carga!", r.MensajeError.GetError(r.txtPosicionCarga))
                        Llenar(r)
                        Assert.Equal({"22.5", "0.4"}, {r.txtPrecio.Text, r.txtIEPS.Text})
                        r.txtLitros.Text = "5000"
@@ -202,6 +208,28 @@ Public Class RemisionesTests
                        Assert.Equal("ECN_rptReporteRelleno.rdlc", frmViewer.Ultimo.Text)
                        Assert.Equal(CInt(relleno!intSalida), Reportada())
                        Assert.Contains("REMISION # " & id & " MARCADA COMO REVISADA, LISTA PARA FACTURAR", Mensajes)
+                       Cerrar(r)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J22_LitrosConDecimalesQueCuadranSeAceptan()
+        EnPantalla(Sub()
+                       Sesion()
+                       Dim r As New frmRemision
+                       r.Show()
+                       Dim id = Nueva(r, "1000.3")
+                       Cargar(r, id)
+                       AlAbrirDialogo = Dialogo(Sub(d)
+                                            Dim rev = CType(d, frmRecepcionRemision)
+                                            rev.txtLitros1.Text = "1000.1"
+                                            rev.txtDevolucion.Text = "0.2"
+                                            Pulsar(rev, "Guardar")
+                                            If Not rev.IsDisposed Then rev.Close()
+                                        End Sub)
+                       Pulsar(r, "Revisión")
+                       Revisado()
+                       Assert.Equal({"2", "1000.1", "0.2"}, {Salida(id)!intestatusremision, Salida(id)!litros, Salida(id)!devolucion}.Select(Function(v) CStr(v)))
                        Cerrar(r)
                    End Sub)
     End Sub
