@@ -114,7 +114,7 @@ Public Class frmMenu
     ''' <summary>
     ''' Builds the main menu up to five levels deep, calling the web service once per item to fetch
     ''' its children, so deeper entries are never shown. Top-level items only open drop-downs;
-    ''' levels two to five open forms through mnuHola_Click. Any exception stops the build part-way
+    ''' levels two to five open forms through mnuFormulario_Click. Any exception stops the build part-way
     ''' and is only shown in a message box.
     ''' </summary>
     Private Sub menus()
@@ -159,7 +159,7 @@ Public Class frmMenu
                             oMenuItem.Text = fila2.Item("strNombre") 'LE ASIGNAMOS EL TEXTO
                             oMenuItem.Name = fila2.Item("strFormulario") 'LE ASIGNAMOS EL NOMBRE
                             aux2 = oMenuItem
-                            AddHandler aux2.Click, AddressOf mnuHola_Click
+                            AddHandler aux2.Click, AddressOf mnuFormulario_Click
                             oMenu.DropDownItems.Add(aux2)   'LO AGREGAMOS AL MENÚ PADRE
 
                             '------------ 3ER NIVEL---------------------------'
@@ -173,7 +173,7 @@ Public Class frmMenu
                                     oMenuItem.Text = fila3.Item("strNombre") 'LE ASIGNAMOS EL TEXTO
                                     oMenuItem.Name = fila3.Item("strFormulario") 'LE ASIGNAMOS EL NOMBRE
                                     aux3 = oMenuItem
-                                    AddHandler aux3.Click, AddressOf mnuHola_Click
+                                    AddHandler aux3.Click, AddressOf mnuFormulario_Click
                                     aux2.DropDownItems.Add(aux3) 'LO AGREGAMOS AL MENÚ PADRE
                                     '------------ 4TO NIVEL---------------------------'
 
@@ -187,7 +187,7 @@ Public Class frmMenu
                                             oMenuItem.Text = fila4.Item("strNombre") 'LE ASIGNAMOS EL TEXTO
                                             oMenuItem.Name = fila4.Item("strFormulario") 'LE ASIGNAMOS EL NOMBRE
                                             aux4 = oMenuItem
-                                            AddHandler aux4.Click, AddressOf mnuHola_Click
+                                            AddHandler aux4.Click, AddressOf mnuFormulario_Click
                                             aux3.DropDownItems.Add(aux4) 'LO AGREGAMOS AL MENÚ PADRE
 
                                             '------------- 5TO NIVEL---------------------------'
@@ -202,7 +202,7 @@ Public Class frmMenu
                                                     oMenuItem.Text = fila5.Item("strNombre") 'LE ASIGNAMOS EL TEXTO
                                                     oMenuItem.Name = fila5.Item("strFormulario") 'LE ASIGNAMOS EL NOMBRE
                                                     aux5 = oMenuItem
-                                                    AddHandler aux5.Click, AddressOf mnuHola_Click
+                                                    AddHandler aux5.Click, AddressOf mnuFormulario_Click
                                                     aux4.DropDownItems.Add(aux5) 'LO AGREGAMOS AL MENÚ PADRE
 
                                                 Next
@@ -225,7 +225,7 @@ Public Class frmMenu
         End Try
 
     End Sub
-    Private Sub mnuHola_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuFormulario_Click(ByVal sender As Object, ByVal e As EventArgs)
         mostrarForm(CType(sender, ToolStripMenuItem).Name)
     End Sub
 

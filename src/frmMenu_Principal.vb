@@ -29,25 +29,25 @@ Public Class frmMenu_Principal
                     For Each dr_hijo As DataRow In dtbl_hijos.Rows
                         ' Name carries strFormulario, which the click handler uses as the form to
                         ' open. Root entries have no handler.
-                        Dim objmenu1 As Object = objmenu.MenuItems.Add(dr_hijo.Item("strFormulario"), New EventHandler(AddressOf mnuHola_Click))
+                        Dim objmenu1 As Object = objmenu.MenuItems.Add(dr_hijo.Item("strFormulario"), New EventHandler(AddressOf mnuFormulario_Click))
                         objmenu1.Text = dr_hijo.Item("strNombre")
                         objmenu1.Name = dr_hijo.Item("strFormulario")
                         dtbl_nietos = carga_menus(dr_hijo.Item("intID"))
                         If dtbl_nietos.Rows.Count > 0 Then
                             For Each dr_nieto As DataRow In dtbl_nietos.Rows
-                                Dim objmenu2 As Object = objmenu1.MenuItems.Add(dr_nieto.Item("strNombre"), New EventHandler(AddressOf mnuHola_Click))
+                                Dim objmenu2 As Object = objmenu1.MenuItems.Add(dr_nieto.Item("strNombre"), New EventHandler(AddressOf mnuFormulario_Click))
                                 objmenu2.Text = dr_nieto.Item("strNombre")
                                 objmenu2.Name = dr_nieto.Item("strFormulario")
                                 dtbl_b = carga_menus(dr_nieto.Item("intID"))
                                 If dtbl_b.Rows.Count > 0 Then
                                     For Each dr_b As DataRow In dtbl_b.Rows
-                                        Dim objmenu3 As Object = objmenu2.MenuItems.Add(dr_b.Item("strNombre"), New EventHandler(AddressOf mnuHola_Click))
+                                        Dim objmenu3 As Object = objmenu2.MenuItems.Add(dr_b.Item("strNombre"), New EventHandler(AddressOf mnuFormulario_Click))
                                         objmenu3.Text = dr_b.Item("strNombre")
                                         objmenu3.Name = dr_b.Item("strFormulario")
                                         dtbl_c = carga_menus(dr_b.Item("intID"))
                                         If dtbl_c.Rows.Count > 0 Then
                                             For Each dr_c As DataRow In dtbl_c.Rows
-                                                Dim objmenu4 As Object = objmenu3.MenuItems.Add(dr_c.Item("strNombre"), New EventHandler(AddressOf mnuHola_Click))
+                                                Dim objmenu4 As Object = objmenu3.MenuItems.Add(dr_c.Item("strNombre"), New EventHandler(AddressOf mnuFormulario_Click))
                                                 objmenu4.Text = dr_c.Item("strNombre")
                                                 objmenu4.Name = dr_c.Item("strFormulario")
                                             Next
@@ -63,7 +63,7 @@ Public Class frmMenu_Principal
         End If
     End Sub
 
-    Private Sub mnuHola_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuFormulario_Click(ByVal sender As Object, ByVal e As EventArgs)
         mostrarForm(DirectCast(sender, MenuItem).Name)
     End Sub
 

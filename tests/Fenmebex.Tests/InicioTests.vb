@@ -67,7 +67,7 @@ Public Class InicioTests
                        Assert.Equal("frmRptIEPS", abierto)
                        abierto = Nothing
                        Dim inexistente As New ToolStripMenuItem With {.Name = "frmNoExiste"}
-                       menu.GetType().GetMethod("mnuHola_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {inexistente, EventArgs.Empty})
+                       menu.GetType().GetMethod("mnuFormulario_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {inexistente, EventArgs.Empty})
                        Esperar()
                        Assert.Null(abierto)
                    End Sub)
