@@ -70,7 +70,7 @@ Partial Module Functions
         Catch ex As Exception
             ' A service failure is only reported here and never rethrown, so callers continue with
             ' intLectura at 0.
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -85,7 +85,7 @@ Partial Module Functions
                 Inventario.Text = FormatNumber(l.intInicial, 2)
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

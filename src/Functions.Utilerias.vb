@@ -207,7 +207,7 @@ Partial Module Functions
             o_smtp_client = Nothing
         Catch ex As Exception
             o_mail_message.Dispose()
-            MessageBox.Show(ex.Message.ToString, "error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(ex.Message, "error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         ' Returns 1 whether or not Send succeeded. A send failure shows only in the message box.
         Return 1

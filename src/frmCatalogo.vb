@@ -1736,7 +1736,7 @@ Partial Public Class frmCatalogo
 
             Me.Dispose()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

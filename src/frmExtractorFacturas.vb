@@ -145,7 +145,7 @@ Public Class frmExtractorFacturas
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conerror = 1
         End Try
 

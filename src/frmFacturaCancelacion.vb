@@ -148,7 +148,7 @@ Public Class frmFacturaCancelacion
                 SaveFileDialog1.Dispose()
 
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
         End If
 

@@ -221,7 +221,7 @@ Public Class frmMenu
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -334,7 +334,7 @@ Public Class frmMenu
             ' The hidden NODIAS value of the clicked row decides which day's report opens.
             reporte_dia(dgResultados.Rows(Fila).Cells("NODIAS").Value.ToString())
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub

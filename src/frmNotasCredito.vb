@@ -112,7 +112,7 @@ Public Class frmNotasCredito
             MsgBox("La nota de credito se ha emitido:" + cadena(0) + "-" + cadena(1) + ", descarguelo desde el Extractor de facturas!")
             limpiar()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             limpiar()
         End Try
     End Sub

@@ -149,7 +149,7 @@ Public Class frmRecepcionRemision
             End If
             Me.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Me.Close()
         End Try
     End Sub

@@ -12,7 +12,7 @@ Public Class frmRemision
             Me.Name = "frmRemision"
             limpiar()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
