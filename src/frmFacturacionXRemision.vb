@@ -269,8 +269,8 @@ Public Class frmFacturacionXRemision
     End Sub
 
     ''' <summary>
-    ''' Each time the field loses focus, the current liters are sent to the service and its reply is
-    ''' shown.
+    ''' Each time the field loses focus, except while the form is being cleared, the current liters
+    ''' are sent to the service and its reply is shown.
     ''' </summary>
     Private Sub txtLitros_LostFocus(sender As Object, e As EventArgs) Handles txtLitros.LostFocus
         If limpiando Then Exit Sub
