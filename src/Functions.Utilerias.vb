@@ -257,6 +257,14 @@ Partial Module Functions
         Return 1
     End Function
 
+    ''' <summary>
+    ''' True when texto is a number without a fractional part, e.g. "12" or "12.0"; "12.5", "" and
+    ''' "abc" give False.
+    ''' </summary>
+    Public Function es_entero(ByVal texto As String) As Boolean
+        Return IsNumeric(texto) AndAlso CDbl(texto) = Int(CDbl(texto))
+    End Function
+
     Public Function IsValidEmail(ByVal email As String) As Boolean
         ' In VB, Nothing compares equal to String.Empty, so a Nothing argument also returns False.
         If email = String.Empty Then

@@ -50,7 +50,7 @@ Public Class frmLecturaKM
     ''' only one error shows at a time.
     ''' </summary>
     Private Sub guardar_informacion()
-        If IsNumeric(txtKmFinal.Text) = False OrElse CDbl(txtKmFinal.Text) <> Fix(CDbl(txtKmFinal.Text)) Then
+        If Not es_entero(txtKmFinal.Text) Then
             MensajeError.SetError(txtKmFinal, "Los KM Final debe ser numerico entero!")
             txtKmFinal.Focus()
             Exit Sub

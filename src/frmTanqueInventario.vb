@@ -37,9 +37,8 @@ Public Class frmTanqueInventario
     End Sub
 
     Private Sub guardar_informacion()
-        ' IsNumeric accepts decimals such as 12.5, so values with a fraction are also rejected, as
-        ' CInt below would round them.
-        If txtInventario.Text = "" Or IsNumeric(txtInventario.Text) = False OrElse CDec(txtInventario.Text) <> Int(CDec(txtInventario.Text)) Then
+        ' A value with a fraction, such as 12.5, is rejected as well, as CInt below would round it.
+        If txtInventario.Text = "" Or Not es_entero(txtInventario.Text) Then
             MensajeError.SetError(txtInventario, "Capture el inventario!")
             txtInventario.Focus()
             Exit Sub

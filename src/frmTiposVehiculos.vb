@@ -50,9 +50,9 @@ Public Class frmTiposVehiculos
             txtDescripcion.Focus()
             Exit Sub
         End If
-        ' IsNumeric accepts decimals such as "4.5", so values with a fraction are also rejected, as
-        ' CInt would round them. Values beyond Integer range throw here.
-        If Not IsNumeric(txtNoLlantas.Text) Or txtNoLlantas.Text = "" OrElse CDbl(txtNoLlantas.Text) <> Math.Floor(CDbl(txtNoLlantas.Text)) Then
+        ' A value with a fraction, such as "4.5", is rejected as well, as CInt would round it.
+        ' Values beyond Integer range throw at the next check.
+        If Not es_entero(txtNoLlantas.Text) Or txtNoLlantas.Text = "" Then
             MensajeError.SetError(txtNoLlantas, "Dato No.Llantas no es numerico!")
             txtNoLlantas.Focus()
             Exit Sub
@@ -62,7 +62,7 @@ Public Class frmTiposVehiculos
             txtNoLlantas.Focus()
             Exit Sub
         End If
-        If txtCapacidad.Text = "" OrElse Not IsNumeric(txtCapacidad.Text) OrElse CDbl(txtCapacidad.Text) <> Math.Floor(CDbl(txtCapacidad.Text)) Then
+        If txtCapacidad.Text = "" Or Not es_entero(txtCapacidad.Text) Then
             MensajeError.SetError(txtCapacidad, "Dato Capacidad no valido")
             txtCapacidad.Focus()
             Exit Sub
