@@ -317,7 +317,7 @@ Partial Module Functions
         End Try
     End Sub
 
-    Public Function Facturacion_Consignacion(ByVal dallavio As Integer, ByVal intCliente As Integer, ByVal retencion As Double, ByVal maniobra As Double, ByVal ivarentencion As Double, ByVal idremision As Integer, ByVal facturar As Integer, ByVal maquina As String, ByVal usuario As String, ByVal observacion As String, ByVal formapago As String, ByVal cuentapago As String, ByVal intArea As Integer, ByVal intDepto As Integer, ByVal dia_siguiente As Integer, ByVal operador As String, ByVal unidad As String, ByVal sellos As String, ByVal entrega As String, ByVal Fecha As Date)
+    Public Function Facturacion_Consignacion(ByVal dallavio As Integer, ByVal intCliente As Integer, ByVal retencion As Double, ByVal maniobra As Double, ByVal ivarentencion As Double, ByVal idremision As Integer, ByVal facturar As Double, ByVal maquina As String, ByVal usuario As String, ByVal observacion As String, ByVal formapago As String, ByVal cuentapago As String, ByVal intArea As Integer, ByVal intDepto As Integer, ByVal dia_siguiente As Integer, ByVal operador As String, ByVal unidad As String, ByVal sellos As String, ByVal entrega As String, ByVal Fecha As Date)
         Dim respuesta As String = ""
 
         ' The service reply is returned as received. No grid or total is touched here.

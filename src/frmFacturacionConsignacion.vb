@@ -160,8 +160,7 @@ Public Class frmFacturacionConsignacion
         End If
 
         msgerror = ""
-        ' CInt rounds to a whole number, ties to even: "1234.56" is sent as 1235 and "2.5" as 2.
-        Facturacion_Consignacion(intdallavio_session, intcliente, 0, 0, 0, 0, CInt(txtImporteAFacturar.Text), maquina_session, usuario_session, observacion_facturacion, formapago_facturacion, cuentapago_facturacion, clientearea, clientedepto, CInt(generar_factura), operador_directa, unidad_directa, sellos_directa, entrega_directa, Now)
+        Facturacion_Consignacion(intdallavio_session, intcliente, 0, 0, 0, 0, CDbl(txtImporteAFacturar.Text), maquina_session, usuario_session, observacion_facturacion, formapago_facturacion, cuentapago_facturacion, clientearea, clientedepto, CInt(generar_factura), operador_directa, unidad_directa, sellos_directa, entrega_directa, Now)
         msg = busqueda_de_factura_x_cliente(intcliente)
         ' The reply is split on commas; element 0 is the folio and element 1 the series, and a
         ' reply without a comma makes msgaux(1) throw.

@@ -172,7 +172,7 @@ Partial Public Class Servicio
 
     ''' <summary>Consignment: invoices the amount (facturar, IVA included) of the customer's consignment stock (type 1, status 3, as
     ''' frmFacturacionConsignacion lists it), charged to its remisiones oldest first; answers "folio,serie".</summary>
-    Public Function FacturacionConsignacion(intDallavio As Integer, intCliente As Integer, retencion As Double, maniobra As Double, ivaRetencion As Double, idRemision As Integer, facturar As Integer, maquina As String, usuario As String, observacion As String, formaPago As String, cuentaPago As String, intArea As Integer, intDepto As Integer, diaSiguiente As Integer, operador As String, unidad As String, sellos As String, entrega As String, fecha As Date) As String
+    Public Function FacturacionConsignacion(intDallavio As Integer, intCliente As Integer, retencion As Double, maniobra As Double, ivaRetencion As Double, idRemision As Integer, facturar As Double, maquina As String, usuario As String, observacion As String, formaPago As String, cuentaPago As String, intArea As Integer, intDepto As Integer, diaSiguiente As Integer, operador As String, unidad As String, sellos As String, entrega As String, fecha As Date) As String
         Dim remisiones = Consignadas(intDallavio, intCliente, 1, 3).OrderBy(Function(r) r!intSalida).ToList()
         If facturar > remisiones.Sum(Function(r) PesosRemision(r) - PesosFacturados(r)) + 0.005 Then Return "El importe excede lo consignado sin facturar"
         Dim lineas As New List(Of FacturacionXRemision) From {Linea(1, "COMBUSTIBLE EN CONSIGNACION", "SERVICIO", 1, facturar, 0, 0)}

@@ -340,14 +340,14 @@ Public Class FacturasTests
                        Assert.Contains(a, listadas)
                        Assert.Contains(b, listadas)
                        Con(f, Keys.F5, "strNomarea", "TRANSPORTES DEL NORTE PATIO MONTERREY")
-                       f.txtImporteAFacturar.Text = "3000"
+                       f.txtImporteAFacturar.Text = "3000.40"
                        Dim folio = CInt(Almacen.Filas("LetraFolios", Function(r) r!letrafolio = "A").First()!ultimo_folio) + 1
                        VerReporteYGuardar(IO.Path.Combine(Carpeta(), "consigna.xml"), Sub(t) Assert.Equal(CStr(folio), t.Rows(0)!NoFactura))
                        Pulsar(f, "Facturar")
                        Assert.Contains("Factura Serie: A Factura " & folio, Mensajes)
-                       Assert.Equal(3000, CDbl(Factura("A", folio)!total), 1)
+                       Assert.Equal(3000.4, CDbl(Factura("A", folio)!total), 2)
                        Dim cargos = Almacen.Filas("ConsignacionFacturada", Function(r) r!folio = folio)
-                       Assert.Equal({2250.0, 750.0}, cargos.Select(Function(r) CDbl(r!importe)).ToArray())
+                       Assert.Equal({2250.0, 750.4}, cargos.Select(Function(r) Math.Round(CDbl(r!importe), 2)).ToArray())
                        f.Close()
                    End Sub)
     End Sub
