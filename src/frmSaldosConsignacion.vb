@@ -23,17 +23,21 @@ Public Class frmSaldosConsignacion
 
         ' The label text minus " Lts" is converted to Decimal, so it relies on the "<number> Lts"
         ' format written in saldos_consignacion. A label that no returned row filled keeps its
-        ' designer text and will not convert.
-        calcula_porcentaje(Replace(Me.lblCapacidadMaxima1.Text, " Lts", ""), Replace(Me.lblLitrosRemision1.Text, " Lts", ""), Me.tlp1)
-        calcula_porcentaje(Replace(Me.lblCapacidadMaxima2.Text, " Lts", ""), Replace(Me.lblLitrosRemision2.Text, " Lts", ""), Me.tlp2)
-        calcula_porcentaje(Replace(Me.lblCapacidadMaxima3.Text, " Lts", ""), Replace(Me.lblLitrosRemision3.Text, " Lts", ""), Me.tlp3)
+        ' designer text, so its hidden panel gets no gauge.
+        If Me.lblCapacidadMaxima1.Text.EndsWith(" Lts") Then calcula_porcentaje(Replace(Me.lblCapacidadMaxima1.Text, " Lts", ""), Replace(Me.lblLitrosRemision1.Text, " Lts", ""), Me.tlp1)
+        If Me.lblCapacidadMaxima2.Text.EndsWith(" Lts") Then calcula_porcentaje(Replace(Me.lblCapacidadMaxima2.Text, " Lts", ""), Replace(Me.lblLitrosRemision2.Text, " Lts", ""), Me.tlp2)
+        If Me.lblCapacidadMaxima3.Text.EndsWith(" Lts") Then calcula_porcentaje(Replace(Me.lblCapacidadMaxima3.Text, " Lts", ""), Replace(Me.lblLitrosRemision3.Text, " Lts", ""), Me.tlp3)
     End Sub
 
     Sub saldos_consignacion(intDallavio As Integer)
         Dim res() As wsDallavio.clsSaldosConsignacion, i As Integer
         i = 1
         res = ws.Consulta_qrySaldos_consignacion(intDallavio)
-        ' The first three records fill panels 1 to 3 in order. Any further record is skipped.
+        ' The first three records fill panels 1 to 3 in order. Any further record is skipped, and
+        ' a panel past the last record is hidden.
+        TableLayoutPanel3.Visible = res.Length > 0
+        TableLayoutPanel4.Visible = res.Length > 1
+        TableLayoutPanel6.Visible = res.Length > 2
         For Each a As wsDallavio.clsSaldosConsignacion In res
             If i = 1 Then
                 lblCapacidadMaxima1.Text = FormatNumber(a.Capacidad, 2) + " Lts"

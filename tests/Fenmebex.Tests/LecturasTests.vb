@@ -207,6 +207,18 @@ Public Class LecturasTests
                        Assert.Equal(f.TableLayoutPanel4.GetPositionFromControl(f.Label4).Row, f.TableLayoutPanel4.GetPositionFromControl(f.lblUltimaRemision2).Row)
                        Assert.NotNull(f.tlp2.BackgroundImage)
                        f.Close()
+                       ' With two clients in consignment the third panel is hidden and the form still opens.
+                       Dim tercera = Servidor.Almacen.Filas("Consignaciones", Function(r) r!id = 3).First()
+                       tercera!intDallavio = 0
+                       Try
+                           Dim g As New frmSaldosConsignacion
+                           g.Show()
+                           Assert.False(g.TableLayoutPanel6.Visible)
+                           Assert.True(g.TableLayoutPanel4.Visible)
+                           g.Close()
+                       Finally
+                           tercera!intDallavio = 1
+                       End Try
                    End Sub)
     End Sub
 
