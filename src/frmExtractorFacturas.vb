@@ -50,7 +50,8 @@ Public Class frmExtractorFacturas
         Contador = 0
         conerror = 0
 
-        Hilo.RunWorkerAsync()
+        ' The worker gets the filters as read here; it does not read the form's controls.
+        Hilo.RunWorkerAsync({txtRFC.Text, txtSerie.Text, txtFolioInicial.Text, txtFolioFinal.Text, dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd")})
 
     End Sub
     Private Sub frmExtractorFacturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -76,6 +77,7 @@ Public Class frmExtractorFacturas
         Dim Facturas_Konesh_CFD() As wsDallavio.ExtraerFacturas
         Dim Facturas_Konesh() As wsDallavio.ExtraerFacturas
         Dim Facturas_SIO8() As wsDallavio.ExtraerFacturasSIO8
+        Dim filtro() As String = e.Argument
 
         'Verificar carpetas para PDF
         If Not IO.Directory.Exists("C:\GalnodorSystem\Temporales\EMP800101AB1\KONESH\PDF") Then
@@ -94,7 +96,7 @@ Public Class frmExtractorFacturas
 
 
         Try
-            Facturas_Konesh_CFD = ws.ExtraerFacturas_CFD(txtRFC.Text, txtSerie.Text, txtFolioInicial.Text, txtFolioFinal.Text, dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd"))
+            Facturas_Konesh_CFD = ws.ExtraerFacturas_CFD(filtro(0), filtro(1), filtro(2), filtro(3), filtro(4), filtro(5))
             Total_Facturas_Konesh = Facturas_Konesh_CFD.Length
             ' The values 10, 20 and 30 tag the pass for Hilo_ProgressChanged and are not
             ' percentages.
@@ -110,7 +112,7 @@ Public Class frmExtractorFacturas
 
             Next
 
-            Facturas_Konesh = ws.ExtraerFacturas(txtRFC.Text, txtSerie.Text, txtFolioInicial.Text, txtFolioFinal.Text, dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd"))
+            Facturas_Konesh = ws.ExtraerFacturas(filtro(0), filtro(1), filtro(2), filtro(3), filtro(4), filtro(5))
             ' This overwrites the CFD total, so from here on the label and bar use the CFDI total.
             Total_Facturas_Konesh = Facturas_Konesh.Length
             Hilo.ReportProgress(20)
@@ -127,7 +129,7 @@ Public Class frmExtractorFacturas
             Next
 
 
-            Facturas_SIO8 = ws.ExtraerFacturasSIO8(txtRFC.Text, txtSerie.Text, txtFolioInicial.Text, txtFolioFinal.Text, dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd"))
+            Facturas_SIO8 = ws.ExtraerFacturasSIO8(filtro(0), filtro(1), filtro(2), filtro(3), filtro(4), filtro(5))
             Total_Facturas_SIO8 = Facturas_SIO8.Length
             Hilo.ReportProgress(30)
 
