@@ -22,8 +22,8 @@ Public Class frmSaldosConsignacion
         saldos_consignacion(intdallavio_session)
 
         ' The label text minus " Lts" is converted to Decimal, so it relies on the "<number> Lts"
-        ' format written in saldos_consignacion. A label that no returned row filled keeps its
-        ' designer text, so its hidden panel gets no gauge.
+        ' format written in saldos_consignacion. A label that no returned row has filled since the
+        ' form opened keeps its designer text, so its hidden panel gets no gauge.
         If Me.lblCapacidadMaxima1.Text.EndsWith(" Lts") Then calcula_porcentaje(Replace(Me.lblCapacidadMaxima1.Text, " Lts", ""), Replace(Me.lblLitrosRemision1.Text, " Lts", ""), Me.tlp1)
         If Me.lblCapacidadMaxima2.Text.EndsWith(" Lts") Then calcula_porcentaje(Replace(Me.lblCapacidadMaxima2.Text, " Lts", ""), Replace(Me.lblLitrosRemision2.Text, " Lts", ""), Me.tlp2)
         If Me.lblCapacidadMaxima3.Text.EndsWith(" Lts") Then calcula_porcentaje(Replace(Me.lblCapacidadMaxima3.Text, " Lts", ""), Replace(Me.lblLitrosRemision3.Text, " Lts", ""), Me.tlp3)
