@@ -15,31 +15,48 @@ Public Module Apoyo
     ''' <summary>Runs once on the next modal form that is not a message box (a lookup, a save dialog...).</summary>
     Public AlAbrirDialogo As Action(Of Form)
 
-    Private ReadOnly cola As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private cola As System.Collections.Concurrent.BlockingCollection(Of Action)
     Private hilo As Thread
+    ''' <summary>What was on screen when a test hung twice; later tests then fail at once.</summary>
+    Private colgado As String
 
+    ''' <summary>Runs the test body on the user-interface thread. If that thread hangs, it is left behind and the
+    ''' body runs once more on a new one.</summary>
     Public Sub EnPantalla(ByVal accion As Action)
-        If hilo Is Nothing Then
-            hilo = New Thread(AddressOf Bucle) With {.IsBackground = True}
-            hilo.SetApartmentState(ApartmentState.STA)
-            hilo.Start()
-        End If
-        Dim fallo As Exception = Nothing
-        Dim hecho As New ManualResetEventSlim
-        cola.Add(Sub()
-                     Try
-                         Mensajes.Clear()
-                         Respuesta = "Yes"
-                         AlAbrirDialogo = Nothing
-                         accion()
-                     Catch ex As Exception
-                         fallo = ex
-                     Finally
-                         hecho.Set()
-                     End Try
-                 End Sub)
-        If Not hecho.Wait(180000) Then Throw New TimeoutException("the test did not finish")
-        If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
+        If colgado IsNot Nothing Then Throw New TimeoutException("an earlier test hung: " & colgado)
+        Dim pantalla As String = ""
+        For intento = 1 To 2
+            If hilo Is Nothing Then
+                Dim propia As New System.Collections.Concurrent.BlockingCollection(Of Action)
+                cola = propia
+                hilo = New Thread(Sub() Bucle(propia)) With {.IsBackground = True}
+                hilo.SetApartmentState(ApartmentState.STA)
+                hilo.Start()
+            End If
+            Dim fallo As Exception = Nothing
+            Dim hecho As New ManualResetEventSlim
+            cola.Add(Sub()
+                         Try
+                             Mensajes.Clear()
+                             Respuesta = "Yes"
+                             AlAbrirDialogo = Nothing
+                             accion()
+                         Catch ex As Exception
+                             fallo = ex
+                         Finally
+                             hecho.Set()
+                         End Try
+                     End Sub)
+            If hecho.Wait(180000) Then
+                If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
+                Return
+            End If
+            pantalla &= "[" & intento & "] open forms: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & If(f.Modal, " (modal)", ""))) &
+                      "; messages: " & String.Join(" | ", Mensajes.ToArray()) & " "
+            hilo = Nothing
+        Next
+        colgado = pantalla
+        Throw New TimeoutException("the test did not finish, twice; " & pantalla)
     End Sub
 
     Public Puerto As Integer
@@ -63,7 +80,7 @@ Public Module Apoyo
         Assert.Equal("1", Functions.validacion_usuario("USUARIO_DEMO", "<CONTRASENA>"))
     End Sub
 
-    Private Sub Bucle()
+    Private Sub Bucle(ByVal cola As System.Collections.Concurrent.BlockingCollection(Of Action))
         ' A timer does not tick while its own handler runs, so several take turns: while one runs a dialog's action,
         ' another answers what that action opens in turn.
         For i = 1 To 6
@@ -87,6 +104,8 @@ Public Module Apoyo
     Private ReadOnly atendidos As New HashSet(Of Form)
 
     Private Sub Revisar(ByVal sender As Object, ByVal e As EventArgs)
+        ' A thread left behind by a hang answers nothing more.
+        If Thread.CurrentThread IsNot hilo Then Exit Sub
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
                 Mensajes.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
